@@ -1,0 +1,76 @@
+Public Class ctrlProjectInfo
+    Inherits AirXBaseForm
+    Public Sub New()
+        InitializeComponent()
+        Me.HasProjectBindings = True
+        Me.IsInput = True
+    End Sub
+
+    Public Overrides Sub RefreshBinding()
+
+        ' Each editor's bindings are cleared before re-adding, because adding a second binding to
+        ' the same property throws. This lets RefreshBinding run again whenever the project data
+        ' changes, not just on Load.
+        Me.txtProjName.DataBindings.Clear()
+        Me.txtProjID.DataBindings.Clear()
+        Me.txtProjLoc.DataBindings.Clear()
+        Me.txtEngineer.DataBindings.Clear()
+        Me.txtContractor.DataBindings.Clear()
+        Me.dteProjectDate.DataBindings.Clear()
+
+
+        ' The bindings point at the objects gProjectData holds at this moment. If those objects
+        ' are replaced, RefreshBinding must be called again or the editors stay tied to the old
+        ' data.
+        Me.txtProjName.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXProjectInfo, "Name")
+        Me.txtProjID.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXProjectInfo, "ID")
+        Me.txtProjLoc.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXProjectInfo, "Location")
+        Me.txtEngineer.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXProjectInfo, "Engineer")
+        Me.txtContractor.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXProjectInfo, "Contractor")
+        ' Binds DateTime rather than Text, so ProjectDate is exchanged as a date value and not as
+        ' a formatted string.
+        Me.dteProjectDate.DataBindings.Add("DateTime", AirXGlobals.gProjectData.AIRXProjectInfo, "ProjectDate")
+
+        Me.txtCoAddr.DataBindings.Clear()
+        Me.txtCoCity.DataBindings.Clear()
+        Me.txtCoFax.DataBindings.Clear()
+        Me.txtCoName.DataBindings.Clear()
+        Me.txtContact.DataBindings.Clear()
+        Me.txtCoPhone.DataBindings.Clear()
+        Me.txtCoState.DataBindings.Clear()
+        Me.txtCoZip.DataBindings.Clear()
+        Me.txtEmail.DataBindings.Clear()
+        Me.txtFaxExt.DataBindings.Clear()
+        Me.txtPhoneExt.DataBindings.Clear()
+        Me.txtWebsite.DataBindings.Clear()
+
+        Me.txtCoAddr.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyAddress")
+        Me.txtCoCity.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyCity")
+        Me.txtCoFax.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyFax")
+        Me.txtCoName.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyName")
+        Me.txtContact.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyContact")
+        Me.txtCoPhone.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyPhone")
+        Me.txtCoState.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyState")
+        Me.txtCoZip.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyZip")
+        Me.txtEmail.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyEmail")
+        Me.txtFaxExt.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyFaxExt")
+        Me.txtPhoneExt.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyPhoneExt")
+        Me.txtWebsite.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyWebsite")
+
+    End Sub
+
+    Private Sub ctrlProjectInfo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        RefreshBinding()
+    End Sub
+
+    Private Sub ctrlProjectInfo_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Me.Visible Then
+        End If
+    End Sub
+
+    Private Sub txtProjLoc_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtProjLoc.EditValueChanged
+        ' Runs on every change to the editor's value, so the global copy follows the field as it
+        ' is edited.
+        AirXGlobals.gloProjectLocation = Me.txtProjLoc.Text
+    End Sub
+End Class

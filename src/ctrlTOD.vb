@@ -1,0 +1,95 @@
+Option Explicit On
+
+Imports AIRXDLL.AirXGlobals
+Imports System.Windows.Forms
+Imports DevExpress.XtraGrid.Views.Grid
+
+Public Class ctrlTOD
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        HasProjectBindings = True
+        Title = "Time-of-Day Usage Cost Schedule in $/kWh"
+
+        CloseButtons.Add(btnOK)
+    End Sub
+
+    Public Overrides Sub RefreshBinding()
+        DisplayProjectData()
+
+    End Sub
+    Private Sub ctrlTOD_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        RefreshBinding()
+    End Sub
+
+    Private Sub ctrlTOD_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+
+
+        If Me.Visible = True Then
+
+        Else
+
+        End If
+
+    End Sub
+    Private Sub DisplayProjectData()
+
+        ' TOD0 to TOD5 are the four-hour periods in order, starting at midnight.
+        With gProjectData.AIRXDesignConditions
+
+            ' Setting Text raises EditValueChanged, so showing the data writes each value back
+            ' rounded to three places: a stored 0.12345 becomes 0.123.
+            txtTOD0.Text = .TOD0.ToString("0.000")
+            txtTOD1.Text = .TOD1.ToString("0.000")
+            txtTOD2.Text = .TOD2.ToString("0.000")
+            txtTOD3.Text = .TOD3.ToString("0.000")
+            txtTOD4.Text = .TOD4.ToString("0.000")
+            txtTOD5.Text = .TOD5.ToString("0.000")
+
+        End With
+
+
+    End Sub
+    Private Sub txtTOD0_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTOD0.EditValueChanged
+        ' Val reads only the leading number, with "." as the decimal point whatever the culture.
+        ' An empty box stores 0, and "0.12x" stores 0.12. The project is updated on every
+        ' keystroke.
+        gProjectData.AIRXDesignConditions.TOD0 = Val(txtTOD0.Text)
+    End Sub
+
+    Private Sub txtTOD1_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTOD1.EditValueChanged
+        gProjectData.AIRXDesignConditions.TOD1 = Val(txtTOD1.Text)
+    End Sub
+
+    Private Sub txtTOD2_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTOD2.EditValueChanged
+        gProjectData.AIRXDesignConditions.TOD2 = Val(txtTOD2.Text)
+    End Sub
+
+    Private Sub txtTOD3_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTOD3.EditValueChanged
+        gProjectData.AIRXDesignConditions.TOD3 = Val(txtTOD3.Text)
+    End Sub
+
+    Private Sub txtTOD4_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTOD4.EditValueChanged
+        gProjectData.AIRXDesignConditions.TOD4 = Val(txtTOD4.Text)
+    End Sub
+
+    Private Sub txtTOD5_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTOD5.EditValueChanged
+        gProjectData.AIRXDesignConditions.TOD5 = Val(txtTOD5.Text)
+    End Sub
+
+    Private Sub txtTOD0_KeyPress(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtTOD0.KeyPress, txtTOD1.KeyPress, txtTOD2.KeyPress, txtTOD3.KeyPress, txtTOD4.KeyPress, txtTOD5.KeyPress
+
+        ' A zero code after NumericInput marks the key as rejected, and Handled stops the editor
+        ' from inserting it.
+        Dim KeyAscii As Integer = Asc(EventArgs.KeyChar)
+        GlobalFunctions.NumericInput(KeyAscii, sender, False, True)
+        EventArgs.KeyChar = Chr(KeyAscii)
+        If KeyAscii = 0 Then EventArgs.Handled = True
+
+    End Sub
+
+End Class

@@ -1,0 +1,372 @@
+Public Class frmUpdate
+    Dim MyCities = New Object
+    Dim MyModel = New Object
+    Dim MyOEMModel = New Object
+    Dim Auto As Boolean = False
+
+    Private Sub frmUpdate_Load(sender As Object, e As EventArgs) Handles Me.Load
+        If Auto = True Then
+            DoAutoUpdate()
+        End If
+    End Sub
+
+    Protected Overrides Function GetAllowSkin() As Boolean
+        If Me.DesignMode Then Return False
+        Return True
+    End Function
+
+    Private Sub btnFindUpdates_Click(sender As Object, e As EventArgs) Handles btnFindUpdates.Click
+        Dim dRow As DataRow
+        Dim dTable As DataTable
+
+        Cursor = Cursors.WaitCursor
+
+        Using s As New AirXDataService.AIRXDataService
+            s.Url = txtUpdateURL.Text
+
+            Try
+                'Check to see if Web method could be reached
+                s.HelloWorld()
+            Catch ex As Exception
+
+            End Try
+
+            Try
+                'Get models
+                Dim xml As Xml.XmlNode
+                Dim doc As Xml.XmlDocument
+                xml = Nothing
+                xml = s.GetModels
+                doc = New Xml.XmlDocument
+                doc.LoadXml(xml.OuterXml)
+                If Not xml Is Nothing Then
+                    AIRXXML.IO.GetConfigDataFromDocument(MyModel, doc, GetType(AIRXData.ModelsCollection))
+                End If
+                xml = Nothing
+
+            Catch ex As Exception
+
+            End Try
+
+            Try
+                'Get  cities
+                Dim xml As Xml.XmlNode
+                Dim doc As Xml.XmlDocument
+                xml = Nothing
+                xml = s.GetCities
+                doc = New Xml.XmlDocument
+                doc.LoadXml(xml.OuterXml)
+                If Not xml Is Nothing Then
+                    AIRXXML.IO.GetConfigDataFromDocument(MyCities, doc, GetType(AIRXData.CitiesCollection))
+                End If
+                xml = Nothing
+
+            Catch ex As Exception
+
+            End Try
+
+            Try
+                'Get OEM models
+                Dim xml As Xml.XmlNode
+                Dim doc As Xml.XmlDocument
+                xml = Nothing
+                xml = s.GetOEMModels(ModuleData.MyLoadedCustomer.AIRXCompanyRegCode.ToString)
+                doc = New Xml.XmlDocument
+                doc.LoadXml(xml.OuterXml)
+                If Not doc Is Nothing Then
+                    AIRXXML.IO.GetConfigDataFromDocument(MyOEMModel, doc, GetType(AIRXData.OEMModelsCollection))
+                End If
+                xml = Nothing
+
+            Catch ex As Exception
+
+            End Try
+        End Using
+
+        dTable = New DataTable
+        dTable.Columns.Add("UpdateName", GetType(String), "")
+        dTable.Columns.Add("UpdateType", GetType(String), "")
+
+        If TypeOf MyCities Is AIRXData.CitiesCollection Then
+            For Each City As AIRXData.AIRXCities.City In CType(MyCities, AIRXData.CitiesCollection).CityArrayList
+                dRow = dTable.Rows.Add()
+                With dRow
+                    .Item("UpdateName") = City.City
+                    .Item("UpdateType") = "City"
+                End With
+            Next
+        End If
+
+        If TypeOf MyModel Is AIRXData.ModelsCollection Then
+            For Each Model As AIRXData.AIRXModels.Model In CType(MyModel, AIRXData.ModelsCollection).ModelArrayList
+                dRow = dTable.Rows.Add()
+                With dRow
+                    .Item("UpdateName") = Model.ModelName
+                    .Item("UpdateType") = "Model"
+                End With
+            Next
+        End If
+
+        If TypeOf MyOEMModel Is AIRXData.OEMModelsCollection Then
+            For Each OEMModel As AIRXData.AIRXOEMModels.OEMModel In CType(MyOEMModel, AIRXData.OEMModelsCollection).OEMModelArrayList
+                dRow = dTable.Rows.Add()
+                With dRow
+                    .Item("UpdateName") = OEMModel.OEMModelName
+                    .Item("UpdateType") = "OEMModel"
+                End With
+            Next
+        End If
+        grdUpdatesAvail.DataSource = dTable
+
+        Cursor = Cursors.Default
+    End Sub
+
+    Private Sub btnUpdate_Click(sender As Object, e As EventArgs) Handles btnUpdate.Click
+        If Not TypeOf (MyCities) Is AIRXData.CitiesCollection And Not TypeOf (MyModel) Is AIRXData.ModelsCollection Then
+            DevExpress.XtraEditors.XtraMessageBox.Show(Main.lafmc, "No Updates Are in The List", Main.title, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+
+        Dim EmptyItems As Integer = 0
+
+        If TypeOf (MyCities) Is AIRXData.CitiesCollection Then
+            If CType(MyCities, AIRXData.CitiesCollection).CityArrayList.Count < 1 Then EmptyItems += 1
+        End If
+
+        If TypeOf (MyModel) Is AIRXData.ModelsCollection Then
+            If CType(MyModel, AIRXData.ModelsCollection).ModelArrayList.Count < 1 Then EmptyItems += 1
+        End If
+
+        If TypeOf (MyOEMModel) Is AIRXData.OEMModelsCollection Then
+            If CType(MyOEMModel, AIRXData.OEMModelsCollection).OEMModelArrayList.Count < 1 Then EmptyItems += 1
+        End If
+
+        If EmptyItems = 3 Then
+            DevExpress.XtraEditors.XtraMessageBox.Show(Main.lafmc, "No Updates Are in The List", Main.title, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+
+        PerformUpdate()
+    End Sub
+
+    Sub New(ByVal iAuto As Boolean)
+        InitializeComponent()
+        Auto = iAuto
+        If Auto = True Then
+            tbcAutoManual.SelectedTabPage = tpgAutoUpdate
+        Else
+            tbcAutoManual.SelectedTabPage = tpgManual
+        End If
+    End Sub
+
+#Region "Automatic Updates"
+    Private Sub DoAutoUpdate()
+
+        ModuleData.AIRXAppConfig.LastUpdateCheck = Now
+        CType(GroupControl4.Controls.Find("AutoUpdateStatus", True)(0), Label).Text = "Checking for updates..."
+        ProgressBarControl2.Position = 0
+        ProgressBarControl2.Properties.Minimum = 0
+        ProgressBarControl2.Properties.Step = 1
+        ProgressBarControl2.Properties.Maximum = 3
+
+        'Check For Updates
+        If Not CheckAutoUpdateAvail() Then
+            'no updates, or error connecting
+            Me.Close()
+            Exit Sub
+        End If
+
+        ProgressBarControl2.PerformStep()
+        CType(GroupControl4.Controls.Find("AutoUpdateStatus", True)(0), Label).Text = "Updating files..."
+
+        'Download them
+        PerformUpdate()
+
+        Close()
+    End Sub
+
+    Private Function CheckAutoUpdateAvail() As Boolean
+        Cursor = Cursors.WaitCursor
+
+        Using s As New AirXDataService.AIRXDataService
+
+            Try
+                'Check to see if Web method could be reached
+                s.HelloWorld()
+            Catch ex As Exception
+            End Try
+
+            Try
+                'Get models
+                Dim xml As Xml.XmlNode
+                Dim doc As Xml.XmlDocument
+                xml = Nothing
+                xml = s.GetModels
+                doc = New Xml.XmlDocument
+                doc.LoadXml(xml.OuterXml)
+                If Not xml Is Nothing Then
+                    AIRXXML.IO.GetConfigDataFromDocument(MyModel, doc, GetType(AIRXData.ModelsCollection))
+                End If
+                xml = Nothing
+
+            Catch ex As Exception
+
+            End Try
+
+            Try
+                'Get  cities
+                Dim xml As Xml.XmlNode
+                Dim doc As Xml.XmlDocument
+                xml = Nothing
+                xml = s.GetCities
+                doc = New Xml.XmlDocument
+                doc.LoadXml(xml.OuterXml)
+                If Not xml Is Nothing Then
+                    AIRXXML.IO.GetConfigDataFromDocument(MyCities, doc, GetType(AIRXData.CitiesCollection))
+                End If
+                xml = Nothing
+
+            Catch ex As Exception
+
+            End Try
+
+            Try
+                'Get OEM models
+                Dim xml As Xml.XmlNode
+                Dim doc As Xml.XmlDocument
+                xml = Nothing
+                xml = s.GetOEMModels(ModuleData.MyLoadedCustomer.AIRXCompanyRegCode.ToString)
+                doc = New Xml.XmlDocument
+                doc.LoadXml(xml.OuterXml)
+                If Not xml Is Nothing Then
+                    AIRXXML.IO.GetConfigDataFromDocument(MyOEMModel, doc, GetType(AIRXData.OEMModelsCollection))
+                End If
+                xml = Nothing
+
+            Catch ex As Exception
+
+            End Try
+        End Using
+
+        If Not TypeOf (MyCities) Is AIRXData.CitiesCollection And Not TypeOf (MyModel) Is AIRXData.ModelsCollection Then
+            Return 0
+        Else
+
+            Dim EmptyItems As Integer = 0
+
+            If TypeOf (MyCities) Is AIRXData.CitiesCollection Then
+                If CType(MyCities, AIRXData.CitiesCollection).CityArrayList.Count < 1 Then EmptyItems += 1
+            End If
+
+            If TypeOf (MyModel) Is AIRXData.ModelsCollection Then
+                If CType(MyModel, AIRXData.ModelsCollection).ModelArrayList.Count < 1 Then EmptyItems += 1
+            End If
+
+            If TypeOf (MyOEMModel) Is AIRXData.OEMModelsCollection Then
+                If CType(MyOEMModel, AIRXData.OEMModelsCollection).OEMModelArrayList.Count < 1 Then EmptyItems += 1
+            End If
+
+            If EmptyItems = 3 Then
+                Return 0
+            End If
+            Return 1
+        End If
+    End Function
+
+#End Region
+
+    Private Sub PerformUpdate()
+        Cursor = Cursors.WaitCursor
+
+        If TypeOf MyCities Is AIRXData.CitiesCollection Then
+            If Not chkRemoveCustomItems.Checked Then
+                Dim MyCities2 = New Object
+
+                MyCities2 = AIRXXML.IO.GetConfigData("Cities.xml", GetType(AIRXData.CitiesCollection), True)
+                If TypeOf MyCities2 Is AIRXData.CitiesCollection Then
+                    For Each City As AIRXData.AIRXCities.City In CType(MyCities2, AIRXData.CitiesCollection).CityArrayList
+                        If City.IsCustom Then
+                            CType(MyCities, AIRXData.CitiesCollection).AddCity(City)
+                        End If
+                    Next
+                End If
+            End If
+
+            If CType(MyCities, AIRXData.CitiesCollection).CityArrayList.Count > 0 Then
+                AIRXXML.IO.SaveConfigData("Cities.xml", MyCities, GetType(AIRXData.CitiesCollection), True)
+                Logger.WriteToLog("Cities data downloaded successfully.")
+            End If
+            ModuleData.MyLoadedCitiesCollection = MyCities
+            CType(MyCities, AIRXData.CitiesCollection).ClearCities()
+            ProgressBarControl2.PerformStep()
+        End If
+
+        If TypeOf MyModel Is AIRXData.ModelsCollection Then
+            If Not chkRemoveCustomItems.Checked Then
+                Dim MyModel2 = New Object
+
+                MyModel2 = AIRXXML.IO.GetConfigData("Models.xml", GetType(AIRXData.ModelsCollection), True)
+                If TypeOf MyModel2 Is AIRXData.ModelsCollection Then
+                    For Each Model As AIRXData.AIRXModels.Model In CType(MyModel2, AIRXData.ModelsCollection).ModelArrayList
+                        If Model.IsCustom Then
+                            CType(MyModel, AIRXData.ModelsCollection).AddModel(Model)
+                        End If
+                    Next
+                End If
+            End If
+            If CType(MyModel, AIRXData.ModelsCollection).ModelArrayList.Count > 0 Then
+                AIRXXML.IO.SaveConfigData("Models.xml", MyModel, GetType(AIRXData.ModelsCollection), True)
+                Logger.WriteToLog("Models data downloaded successfully.")
+            End If
+            ModuleData.MyLoadedModelsCollection = MyModel
+            CType(MyModel, AIRXData.ModelsCollection).ClearModels()
+            ProgressBarControl2.PerformStep()
+        End If
+
+        If TypeOf MyOEMModel Is AIRXData.OEMModelsCollection Then
+            If Not chkRemoveCustomItems.Checked Then
+
+                Dim MyOEMModel2 = New Object
+
+                MyOEMModel2 = AIRXXML.IO.GetConfigData(String.Format("OEMModels_{0}.xml", ModuleData.MyLoadedCustomer.AIRXCompanyRegCode), GetType(AIRXData.OEMModelsCollection), True)
+
+                If TypeOf MyOEMModel2 Is AIRXData.OEMModelsCollection Then
+                    For Each Model As AIRXData.AIRXOEMModels.OEMModel In CType(MyOEMModel2, AIRXData.OEMModelsCollection).OEMModelArrayList
+                        If Model.IsCustom Then
+                            CType(MyOEMModel, AIRXData.OEMModelsCollection).AddModel(Model)
+                        End If
+                    Next
+                End If
+            End If
+            If CType(MyOEMModel, AIRXData.OEMModelsCollection).OEMModelArrayList.Count > 0 Then
+                AIRXXML.IO.SaveConfigData(String.Format("OEMModels_{0}.xml", ModuleData.MyLoadedCustomer.AIRXCompanyRegCode), MyOEMModel, GetType(AIRXData.OEMModelsCollection), True)
+                Logger.WriteToLog("OEMModels data downloaded successfully.")
+            End If
+            ModuleData.MyLoadedOEMModelsCollection = MyOEMModel
+            CType(MyOEMModel, AIRXData.OEMModelsCollection).ClearModels()
+            ProgressBarControl2.PerformStep()
+        End If
+
+        Try
+            Dim MyServerVersion As AIRXData.AIRXVersions.Versions = GlobalFunctions.GetServerVersion(ModuleData.AIRXAppConfig.CurrentVersionNumber)
+            ModuleData.AIRXAppConfig.CurrentVersionNumber = MyServerVersion.VersionNumber
+        Catch ex As Exception
+        End Try
+
+        If TypeOf ModuleData.AIRXAppConfig Is AIRXData.AIRXAppConfig Then
+            ModuleData.AIRXAppConfig.LastUpdate = DateTime.Now
+        Else
+            ModuleData.AIRXAppConfig = New AIRXData.AIRXAppConfig()
+            ModuleData.AIRXAppConfig.LastUpdate = DateTime.Now
+        End If
+
+        AIRXXML.IO.SaveConfigData("AIRXAppConfig.xml", ModuleData.AIRXAppConfig, GetType(AIRXData.AIRXAppConfig), True)
+        CType(GroupControl3.Controls.Find("txtLastUpdate", True)(0), Label).Text = DateTime.Now.ToShortDateString & " " & DateTime.Now.ToShortTimeString()
+        If Auto = False Then
+            CType(grdUpdatesAvail.DataSource, DataTable).Clear()
+        End If
+        Utility.LoadConifgData("Customer.xml")
+        Cursor = Cursors.Default
+    End Sub
+
+End Class
