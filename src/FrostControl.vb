@@ -25,18 +25,18 @@ Public Class FrostControl
         C = 0.007332
         D = 0.000146
 
-        Wi = WetBulbHR(gProjectData.AIRXDesignConditions.WinterDBIndoor, gloWbwini)
+        Wi = WetBulbHR(gProjectData.TELBENEXDesignConditions.WinterDBIndoor, gloWbwini)
         ' Below −20 the outdoor humidity ratio is taken as zero and the slope uses −20.
-        If gProjectData.AIRXDesignConditions.WinterDBOutdoor >= -20 Then
+        If gProjectData.TELBENEXDesignConditions.WinterDBOutdoor >= -20 Then
             Try
-                Wos = HumidityRatio(0.8, gProjectData.AIRXDesignConditions.WinterDBOutdoor)
-                Qr = (gProjectData.AIRXDesignConditions.WinterDBIndoor - gProjectData.AIRXDesignConditions.WinterDBOutdoor) / (Wi - Wos)
+                Wos = HumidityRatio(0.8, gProjectData.TELBENEXDesignConditions.WinterDBOutdoor)
+                Qr = (gProjectData.TELBENEXDesignConditions.WinterDBIndoor - gProjectData.TELBENEXDesignConditions.WinterDBOutdoor) / (Wi - Wos)
             Catch ex As Exception
             End Try
         Else
             Try
                 Wos = 0.0
-                Qr = (gProjectData.AIRXDesignConditions.WinterDBIndoor + 20) / (Wi - Wos)
+                Qr = (gProjectData.TELBENEXDesignConditions.WinterDBIndoor + 20) / (Wi - Wos)
             Catch ex As Exception
             End Try
         End If
@@ -53,7 +53,7 @@ Public Class FrostControl
                 Flags = MsgBoxStyle.OKOnly
                 DevExpress.XtraEditors.XtraMessageBox.Show(message, title, MessageBoxButtons.OK, MessageBoxIcon.None)
                 Capacity = 0.0
-                Tfrost = gProjectData.AIRXDesignConditions.WinterDBOutdoor
+                Tfrost = gProjectData.TELBENEXDesignConditions.WinterDBOutdoor
                 Exit Sub
             Case -1#
                 Phi = 3.14149
@@ -73,7 +73,7 @@ Public Class FrostControl
                     Tfrost1 = (value2 + value1) / 2
 
                     ys = SaturationHR(Tfrost1, gloElevation)
-                    Qs = (gProjectData.AIRXDesignConditions.WinterDBIndoor - Tfrost1) / (Wi - ys)
+                    Qs = (gProjectData.TELBENEXDesignConditions.WinterDBIndoor - Tfrost1) / (Wi - ys)
                     Delta = M
                     M = CosPhi(Qs)
                     Phi = Arccos(M)
@@ -81,7 +81,7 @@ Public Class FrostControl
         End Select
 
         ' Example: indoor 21, Qs 3000, Wi − Wos 0.005, outdoor −10 gives 21 − 15 + 10 = 16.
-        Capacity = gProjectData.AIRXDesignConditions.WinterDBIndoor - (Qs * (Wi - Wos)) - gProjectData.AIRXDesignConditions.WinterDBOutdoor
+        Capacity = gProjectData.TELBENEXDesignConditions.WinterDBIndoor - (Qs * (Wi - Wos)) - gProjectData.TELBENEXDesignConditions.WinterDBOutdoor
         Try
             D1 = 0.8 * A
         Catch ex As Exception
@@ -93,7 +93,7 @@ Public Class FrostControl
         D4 = 0.8 * D
         value1 = D3 / D4
         value2 = (D2 - (1 / Qs)) / D4
-        S1 = (D1 + (gProjectData.AIRXDesignConditions.WinterDBIndoor / Qs) - Wi) / D4
+        S1 = (D1 + (gProjectData.TELBENEXDesignConditions.WinterDBIndoor / Qs) - Wi) / D4
 
 
         Alpha1 = (3 * value2 - (value1 * value1)) / 3
@@ -117,7 +117,7 @@ Public Class FrostControl
         End Try
         P = C / D
         Q = (B - x) / D
-        R = (A - Wi + (x * gProjectData.AIRXDesignConditions.WinterDBIndoor)) / D
+        R = (A - Wi + (x * gProjectData.TELBENEXDesignConditions.WinterDBIndoor)) / D
 
         Alpha = (3 * Q - (P * P)) / 3
         Beta = ((2 * (P * P * P)) - (9 * P * Q) + (27 * R)) / 27
@@ -139,9 +139,9 @@ Public Class FrostControl
         With Ind
             .Elevation = gloElevation
 
-            .OutDBWin = gProjectData.AIRXDesignConditions.WinterDBOutdoor
-            .InWBWin = gProjectData.AIRXDesignConditions.WinterWBIndoor
-            .InDBWin = gProjectData.AIRXDesignConditions.WinterDBIndoor
+            .OutDBWin = gProjectData.TELBENEXDesignConditions.WinterDBOutdoor
+            .InWBWin = gProjectData.TELBENEXDesignConditions.WinterWBIndoor
+            .InDBWin = gProjectData.TELBENEXDesignConditions.WinterDBIndoor
 
         End With
 

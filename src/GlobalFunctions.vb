@@ -24,7 +24,7 @@ Public Class GlobalFunctions
             ERTRef = 1 / ERTRef
             MinFlow = ExhaustFlow
         End If
-        Dim Model As AIRXData.AIRXModels.Model = ModuleData.MyLoadedModelsCollection.
+        Dim Model As TELBENEXData.TELBENEXModels.Model = ModuleData.MyLoadedModelsCollection.
                     Model(ModelID, True)
         ' Both streams must lie within the model's MINFLOW to MAXFLOW range. If either is outside,
         ' the result is 0 rather than an extrapolated value.
@@ -62,7 +62,7 @@ Public Class GlobalFunctions
     ''' </summary>
     Public Shared Function PressureDrop(ByVal ModelID As Integer, ByRef SupplyFlow As Double, ByRef ExhaustFlow As Double) As Double
         Dim MaxPD, PDSup, PDExh As Double
-        Dim Model As AIRXData.AIRXModels.Model = ModuleData.MyLoadedModelsCollection.
+        Dim Model As TELBENEXData.TELBENEXModels.Model = ModuleData.MyLoadedModelsCollection.
                     Model(ModelID, True)
         If (SupplyFlow <= Model.ModelData.MAXFLOW And SupplyFlow >= Model.ModelData.MINFLOW) Then
             ' Pressure drop is linear in flow. With B1 of 0.001, supply 1000 and exhaust 800 give
@@ -178,7 +178,7 @@ Public Class GlobalFunctions
     ''' are rebuilt.
     ''' </summary>
     Public Shared Function RecalculateOutputs() As Boolean
-        Dim myProject As AIRXData.AIRXProjects.AIRXProject = gProjectData
+        Dim myProject As TELBENEXData.TELBENEXProjects.TELBENEXProject = gProjectData
         Dim ErrorString As String
         AXOutputs.mfRHError = False 'not used for 5.0
         AXOutputs.SupFlow = 0 'this will hold the total CFM
@@ -193,14 +193,14 @@ Public Class GlobalFunctions
         ' one Inputs object serves all units.
         With tempInputs
             .Elevation = gloElevation
-            .OutDBSum = myProject.AIRXDesignConditions.SummerDBOutdoor
-            .InDBSum = myProject.AIRXDesignConditions.SummerDBIndoor
-            .InDBWin = myProject.AIRXDesignConditions.WinterDBIndoor
-            .OutWBSum = myProject.AIRXDesignConditions.SummerWBOutdoor
-            .InWBSum = myProject.AIRXDesignConditions.SummerWBIndoor
-            .InWBWin = myProject.AIRXDesignConditions.WinterWBIndoor
-            .OutWBWin = myProject.AIRXDesignConditions.WinterWBOutdoor
-            .OutDBWin = myProject.AIRXDesignConditions.WinterDBOutdoor
+            .OutDBSum = myProject.TELBENEXDesignConditions.SummerDBOutdoor
+            .InDBSum = myProject.TELBENEXDesignConditions.SummerDBIndoor
+            .InDBWin = myProject.TELBENEXDesignConditions.WinterDBIndoor
+            .OutWBSum = myProject.TELBENEXDesignConditions.SummerWBOutdoor
+            .InWBSum = myProject.TELBENEXDesignConditions.SummerWBIndoor
+            .InWBWin = myProject.TELBENEXDesignConditions.WinterWBIndoor
+            .OutWBWin = myProject.TELBENEXDesignConditions.WinterWBOutdoor
+            .OutDBWin = myProject.TELBENEXDesignConditions.WinterDBOutdoor
 
             ' Each unit's own Wheels overwrites this in the loop.
             .Wheels = gTempUnit.Wheels
@@ -213,7 +213,7 @@ Public Class GlobalFunctions
         ' One error list collects flags from every unit; it is not cleared between units.
         Dim ErrorList As New List(Of AirXDLL.ErrFlags)
 
-        For Each myUnit As AIRXData.clsUnit In myProject.AIRXGlobalPD.ModelArrayList
+        For Each myUnit As TELBENEXData.clsUnit In myProject.TELBENEXGlobalPD.ModelArrayList
             'Run airX functions and pass outputs back
             With myUnit
                 tempInputs.ModelID = .Cassette
@@ -239,7 +239,7 @@ Public Class GlobalFunctions
                 AXOutputs.ExhFlow = AXOutputs.ExhFlow + .ExhaustReturnFlow
                 gloExhFlow = AXOutputs.ExhFlow 'needed for reheat
                 ' don't worry about total cfm, just add all the heater values associated with all units
-                If myProject.AIRXDesignConditions.optFrost = 1 Then
+                If myProject.TELBENEXDesignConditions.optFrost = 1 Then
                     gloTotalHeater = gloTotalHeater + tempOutputs.PreHeater
                 Else
                     .Preheater = 0.0
@@ -260,7 +260,7 @@ Public Class GlobalFunctions
         Next
         ' Validation runs after the loop, so units already carry new results even when False is
         ' returned.
-        With myProject.AIRXDesignConditions
+        With myProject.TELBENEXDesignConditions
             If gloSyvolioSpecial = False Then
                 If .SummerDBOutdoor < .SummerDBIndoor Then
                     MsgBox("Summer outdoor temperature must be greater than summer indoor temperature." & vbCrLf & "Please return to inputs and adjust." & vbCrLf, MsgBoxStyle.OkOnly, " Invalid input")
@@ -288,14 +288,14 @@ Public Class GlobalFunctions
         If Not gloSyvolioSpecial Then
             ' Compares the enthalpies left by the last unit.
             If ((AXOutputs.Enthwini > AXOutputs.Enthsumi)) Then
-                MsgBox("Winter indoor Psychrometrics.Enthalpy must be less than summer indoor Psychrometrics.Enthalpy." & vbCrLf & "Please return to inputs and adjust." & vbCrLf & "Consider using a lower wet bulb temperature", MsgBoxStyle.OkOnly, " Invalid input")
+                MsgBox("Winter indoor Enthalpy must be less than summer indoor Enthalpy." & vbCrLf & "Please return to inputs and adjust." & vbCrLf & "Consider using a lower wet bulb temperature", MsgBoxStyle.OkOnly, " Invalid input")
                 Cursor.Current = Cursors.Default
                 Return False
             End If
         End If
 
 
-        With myProject.AIRXDesignConditions
+        With myProject.TELBENEXDesignConditions
             ' In the expanded version the user is asked whether to switch unit type. Either answer
             ' leaves city and temperature data unloaded. Only the Else branch returns True.
             If (.SummerHROutdoor < .SummerHRIndoor) And gloExpandedVersion = True And gloChkSensible = False Then
@@ -314,10 +314,10 @@ Public Class GlobalFunctions
 
             ElseIf (.SummerHROutdoor > .SummerHRIndoor) And gloExpandedVersion = True And gloChkSensible = True Then
                 ErrorString = "Indoor humidity at summer design is below outdoor humidity."
-                ErrorString += vbCrLf & "Outside air can be dehumidified and energy saved if Psychrometrics.Enthalpy recovery is chosen."
-                ErrorString += vbCrLf & "Psychrometrics.Enthalpy recovery is preferred."
+                ErrorString += vbCrLf & "Outside air can be dehumidified and energy saved if Enthalpy recovery is chosen."
+                ErrorString += vbCrLf & "Enthalpy recovery is preferred."
                 ErrorString += vbCrLf & vbCrLf & "Do you want to return to inputs and "
-                ErrorString += vbCrLf & "make all current units to be Psychrometrics.Enthalpy units?"
+                ErrorString += vbCrLf & "make all current units to be Enthalpy units?"
                 Dim lMsg As MsgBoxResult = (MsgBox(ErrorString, MsgBoxStyle.YesNo, Main.title))
                 If lMsg = MsgBoxResult.Yes Then
                     Return False
@@ -349,9 +349,9 @@ Public Class GlobalFunctions
     End Sub
 
     Private Shared Sub LoadCityData()
-        Dim myProject As AIRXData.AIRXProjects.AIRXProject = gProjectData
-        Dim myCity As AIRXData.AIRXCities.City
-        myCity = ModuleData.MyLoadedCitiesCollection.City(myProject.AIRXDesignConditions.WeatherCity, myProject.AIRXDesignConditions.WeatherState)
+        Dim myProject As TELBENEXData.TELBENEXProjects.TELBENEXProject = gProjectData
+        Dim myCity As TELBENEXData.AIRXCities.City
+        myCity = ModuleData.MyLoadedCitiesCollection.City(myProject.TELBENEXDesignConditions.WeatherCity, myProject.TELBENEXDesignConditions.WeatherState)
         ' These sentinels make the first temperature replace both. If the city has no rows they
         ' stay as they are, and LoadTempData then gets mNumRows -59 and a single Temp entry.
         AXOutputs.TLmax = -150
@@ -383,9 +383,9 @@ Public Class GlobalFunctions
     Public Shared Function GenerateFormImage(ByRef J As Integer, ByVal isWinter As Boolean) As Drawing.Bitmap
         Dim tempFrame As Control
         Dim fPopup As frmPopup
-        Dim mUnit As AIRXData.clsUnit
+        Dim mUnit As TELBENEXData.clsUnit
 
-        mUnit = DirectCast(gProjectData.AIRXGlobalPD.ModelArrayList.Item(J), AIRXData.clsUnit)
+        mUnit = DirectCast(gProjectData.TELBENEXGlobalPD.ModelArrayList.Item(J), TELBENEXData.clsUnit)
 
         ' Purge units render with ctrlPOutput, others with ctrlOutput. Both paths show, refresh,
         ' capture and then close the popup.
@@ -432,17 +432,17 @@ Public Class GlobalFunctions
         rptOS.CreateDocument()
         EntireReport.Pages.AddRange(rptOS.Pages)
 
-        Dim unitsCount As Integer = gProjectData.AIRXGlobalPD.ModelArrayList.Count
+        Dim unitsCount As Integer = gProjectData.TELBENEXGlobalPD.ModelArrayList.Count
 
         If unitsCount > 0 Then
             'design point performance
             Dim DesignPoint(unitsCount) As rptDesignPoint
             Dim rptDPC As New ctrlDesignPointPerformance
 
-            For J = 0 To gProjectData.AIRXGlobalPD.ModelArrayList.Count - 1
+            For J = 0 To gProjectData.TELBENEXGlobalPD.ModelArrayList.Count - 1
                 rptDPC.SingleDesign(J)
                 ' Each unit gets two images: the winter view first, then the non-winter view.
-                DesignPoint(J) = New rptDesignPoint(gProjectData.AIRXGlobalPD.ModelArrayList.Item(J), J, GenerateFormImage(J, True),
+                DesignPoint(J) = New rptDesignPoint(gProjectData.TELBENEXGlobalPD.ModelArrayList.Item(J), J, GenerateFormImage(J, True),
                                                      GenerateFormImage(J, False))
                 DesignPoint(J).CreateDocument()
                 EntireReport.Pages.AddRange(DesignPoint(J).Pages)
@@ -492,9 +492,9 @@ Public Class GlobalFunctions
     End Sub
 
 #End Region
-    Public Shared Function GetServerVersion(ByVal ClientVersion As Integer) As AIRXData.AIRXVersions.Versions
+    Public Shared Function GetServerVersion(ByVal ClientVersion As Integer) As TELBENEXData.TELBENEXVersions.Versions
         Dim lVersion As Object = New Object
-        Using myDS As New AirXDataService.AIRXDataService
+        Using myDS As New TelbeNexDataService.TELBENEXDataService
             ' On failure, lVersion stays the plain Object created above.
             Try
                 Dim xml As XmlNode = myDS.GetVersion(ClientVersion)
@@ -505,7 +505,7 @@ Public Class GlobalFunctions
                 xmld.XmlResolver = Nothing
                 xmld.LoadXml(xml.OuterXml)
                 If xml IsNot Nothing Then
-                    AIRXXML.IO.GetConfigDataFromDocument(lVersion, xmld, GetType(AIRXData.AIRXVersions.Versions))
+                    AIRXXML.IO.GetConfigDataFromDocument(lVersion, xmld, GetType(TELBENEXData.TELBENEXVersions.Versions))
                 End If
                 xml = Nothing
             Catch ex As Exception
@@ -536,8 +536,8 @@ Public Class GlobalFunctions
         Dim lCities As Object = New Object
         Dim lOEMModels As Object = New Object
         Dim lModels As Object = New Object
-        Dim mCity As AIRXData.AIRXCities.City = AIRXAppConfig.DefaultCity
-        Using myDS As New AirXDataService.AIRXDataService
+        Dim mCity As TELBENEXData.AIRXCities.City = TELBENEXAppConfig.DefaultCity
+        Using myDS As New TelbeNexDataService.TELBENEXDataService
             Try
                 Dim xml As XmlNode = myDS.GetCustomer(regCode)
                 Dim xmld As XmlDocument
@@ -545,7 +545,7 @@ Public Class GlobalFunctions
                 xmld.XmlResolver = Nothing
                 xmld.LoadXml(xml.OuterXml)
                 If xml IsNot Nothing Then
-                    AIRXXML.IO.GetConfigDataFromDocument(lCustomer, xmld, GetType(AIRXData.AIRXCustomers.AIRXCustomer))
+                    AIRXXML.IO.GetConfigDataFromDocument(lCustomer, xmld, GetType(TELBENEXData.TELBENEXCustomers.TELBENEXCustomer))
                 End If
                 xml = Nothing
             Catch ex As Exception
@@ -555,31 +555,31 @@ Public Class GlobalFunctions
 
         ' lCustomer starts as a plain Object, so this check catches both a failed call and XML
         ' that did not deserialize to a customer. Nothing else is downloaded in that case.
-        If TypeOf (lCustomer) IsNot AIRXData.AIRXCustomers.AIRXCustomer Then
+        If TypeOf (lCustomer) IsNot TELBENEXData.TELBENEXCustomers.TELBENEXCustomer Then
             ' Registration failed create error msg and return false
             Logger.WriteToLog("No registration data was found")
             Return False
         End If
 
-        If TypeOf (lCustomer) Is AIRXData.AIRXCustomers.AIRXCustomer Then
-            AIRXXML.IO.SaveConfigData("Customer.xml", lCustomer, GetType(AIRXData.AIRXCustomers.AIRXCustomer), True)
-            MyLoadedCustomer = DirectCast(lCustomer, AIRXData.AIRXCustomers.AIRXCustomer)
+        If TypeOf (lCustomer) Is TELBENEXData.TELBENEXCustomers.TELBENEXCustomer Then
+            AIRXXML.IO.SaveConfigData("Customer.xml", lCustomer, GetType(TELBENEXData.TELBENEXCustomers.TELBENEXCustomer), True)
+            MyLoadedCustomer = DirectCast(lCustomer, TELBENEXData.TELBENEXCustomers.TELBENEXCustomer)
             Logger.WriteToLog("Customers data downloaded successfully.")
         End If
 
-        Dim lVersion As AIRXData.AIRXVersions.Versions = GetServerVersion(AIRXAppConfig.CurrentVersionNumber)
+        Dim lVersion As TELBENEXData.TELBENEXVersions.Versions = GetServerVersion(TELBENEXAppConfig.CurrentVersionNumber)
 
-        Using myDS As New AirXDataService.AIRXDataService
+        Using myDS As New TelbeNexDataService.TELBENEXDataService
             Try
                 ' The OEM call needs the customer's company reg code, so the customer must be
                 ' loaded first.
-                Dim xml As XmlNode = myDS.GetOEMModels(MyLoadedCustomer.AIRXCompanyRegCode.ToString())
+                Dim xml As XmlNode = myDS.GetOEMModels(MyLoadedCustomer.TELBENEXCompanyRegCode.ToString())
                 Dim xmld As XmlDocument
                 xmld = New XmlDocument()
                 xmld.XmlResolver = Nothing
                 xmld.LoadXml(xml.OuterXml)
                 If xml IsNot Nothing Then
-                    AIRXXML.IO.GetConfigDataFromDocument(lOEMModels, xmld, GetType(AIRXData.OEMModelsCollection))
+                    AIRXXML.IO.GetConfigDataFromDocument(lOEMModels, xmld, GetType(TELBENEXData.OEMModelsCollection))
                 End If
                 xml = Nothing
             Catch ex As Exception
@@ -588,28 +588,28 @@ Public Class GlobalFunctions
 
             ' OEM models are processed on every registration. Models and cities depend on the
             ' version flags.
-            If TypeOf (lOEMModels) Is AIRXData.OEMModelsCollection Then
+            If TypeOf (lOEMModels) Is TELBENEXData.OEMModelsCollection Then
                 Dim oOEMModels As New Object
                 'check for custom models and add them to the new models.
-                oOEMModels = AIRXXML.IO.GetConfigData(String.Format("OEMModels_{0}.xml", MyLoadedCustomer.AIRXCompanyRegCode), GetType(AIRXData.OEMModelsCollection), True)
+                oOEMModels = AIRXXML.IO.GetConfigData(String.Format("OEMModels_{0}.xml", MyLoadedCustomer.TELBENEXCompanyRegCode), GetType(TELBENEXData.OEMModelsCollection), True)
                 ' Locally saved entries flagged IsCustom are appended to the download, so server
                 ' data replaces stock entries while user-made ones survive. Models and cities use
                 ' the same merge.
-                If TypeOf (oOEMModels) Is AIRXData.OEMModelsCollection Then
-                    For Each lOEMModel As AIRXData.AIRXOEMModels.OEMModel In DirectCast(oOEMModels, AIRXData.OEMModelsCollection).OEMModelArrayList
+                If TypeOf (oOEMModels) Is TELBENEXData.OEMModelsCollection Then
+                    For Each lOEMModel As TELBENEXData.AIRXOEMModels.OEMModel In DirectCast(oOEMModels, TELBENEXData.OEMModelsCollection).OEMModelArrayList
                         If lOEMModel.IsCustom = True Then
-                            DirectCast(lOEMModels, AIRXData.OEMModelsCollection).AddModel(lOEMModel)
+                            DirectCast(lOEMModels, TELBENEXData.OEMModelsCollection).AddModel(lOEMModel)
                         End If
                     Next
                 End If
                 ' An empty download does not overwrite the saved file.
-                If DirectCast(lOEMModels, AIRXData.OEMModelsCollection).OEMModelArrayList.Count > 0 Then
-                    AIRXXML.IO.SaveConfigData(String.Format("OEMModels_{0}.xml", MyLoadedCustomer.AIRXCompanyRegCode), lOEMModels, GetType(AIRXData.OEMModelsCollection), True)
+                If DirectCast(lOEMModels, TELBENEXData.OEMModelsCollection).OEMModelArrayList.Count > 0 Then
+                    AIRXXML.IO.SaveConfigData(String.Format("OEMModels_{0}.xml", MyLoadedCustomer.TELBENEXCompanyRegCode), lOEMModels, GetType(TELBENEXData.OEMModelsCollection), True)
                     Logger.WriteToLog("OEMModels data downloaded successfully.")
                 End If
                 ' Sync the loaded models data and the downloaded models data
                 MyLoadedOEMModelsCollection = lOEMModels
-                DirectCast(lOEMModels, AIRXData.OEMModelsCollection).ClearModels()
+                DirectCast(lOEMModels, TELBENEXData.OEMModelsCollection).ClearModels()
             End If
 
             ' Models are fetched only when the server version reports a Model or ModelData change.
@@ -621,30 +621,30 @@ Public Class GlobalFunctions
                     xmld.XmlResolver = Nothing
                     xmld.LoadXml(xml.OuterXml)
                     If xml IsNot Nothing Then
-                        AIRXXML.IO.GetConfigDataFromDocument(lModels, xmld, GetType(AIRXData.ModelsCollection))
+                        AIRXXML.IO.GetConfigDataFromDocument(lModels, xmld, GetType(TELBENEXData.ModelsCollection))
                     End If
                     xml = Nothing
                 Catch ex As Exception
                     'Dont display error message, error will be thrown if conecction is lost, and it will try again
                 End Try
 
-                If TypeOf (lModels) Is AIRXData.ModelsCollection Then
+                If TypeOf (lModels) Is TELBENEXData.ModelsCollection Then
                     Dim oModels As New Object
                     'check for custom models and add them to the new models.
-                    oModels = AIRXXML.IO.GetConfigData("Models.xml", GetType(AIRXData.ModelsCollection), True)
-                    If TypeOf (oModels) Is AIRXData.ModelsCollection Then
-                        For Each lModel As AIRXData.AIRXModels.Model In DirectCast(oModels, AIRXData.ModelsCollection).ModelArrayList
+                    oModels = AIRXXML.IO.GetConfigData("Models.xml", GetType(TELBENEXData.ModelsCollection), True)
+                    If TypeOf (oModels) Is TELBENEXData.ModelsCollection Then
+                        For Each lModel As TELBENEXData.TELBENEXModels.Model In DirectCast(oModels, TELBENEXData.ModelsCollection).ModelArrayList
                             If lModel.IsCustom = True Then
-                                DirectCast(lModels, AIRXData.ModelsCollection).AddModel(lModel)
+                                DirectCast(lModels, TELBENEXData.ModelsCollection).AddModel(lModel)
                             End If
                         Next
                     End If
-                    If DirectCast(lModels, AIRXData.ModelsCollection).ModelArrayList.Count > 0 Then
-                        AIRXXML.IO.SaveConfigData("Models.xml", lModels, GetType(AIRXData.ModelsCollection), True)
+                    If DirectCast(lModels, TELBENEXData.ModelsCollection).ModelArrayList.Count > 0 Then
+                        AIRXXML.IO.SaveConfigData("Models.xml", lModels, GetType(TELBENEXData.ModelsCollection), True)
                         Logger.WriteToLog("Models data downloaded successfully.")
                     End If
                     MyLoadedModelsCollection = lModels
-                    DirectCast(lModels, AIRXData.ModelsCollection).ClearModels()
+                    DirectCast(lModels, TELBENEXData.ModelsCollection).ClearModels()
                 End If
             End If
 
@@ -657,26 +657,26 @@ Public Class GlobalFunctions
                     xmld.XmlResolver = Nothing
                     xmld.LoadXml(xml.OuterXml)
                     If xml IsNot Nothing Then
-                        AIRXXML.IO.GetConfigDataFromDocument(lCities, xmld, GetType(AIRXData.CitiesCollection))
+                        AIRXXML.IO.GetConfigDataFromDocument(lCities, xmld, GetType(TELBENEXData.CitiesCollection))
                     End If
                     xml = Nothing
                 Catch ex As Exception
                     'Dont display error message, error will be thrown if conecction is lost, and it will try again
                 End Try
 
-                If TypeOf (lCities) Is AIRXData.CitiesCollection Then
+                If TypeOf (lCities) Is TELBENEXData.CitiesCollection Then
                     Dim oCities As New Object
                     'check for custom cities and add them to the new cities.
-                    oCities = AIRXXML.IO.GetConfigData("Cities.xml", GetType(AIRXData.CitiesCollection), True)
-                    If TypeOf (oCities) Is AIRXData.CitiesCollection Then
-                        For Each lCity As AIRXData.AIRXCities.City In DirectCast(oCities, AIRXData.CitiesCollection).CityArrayList
+                    oCities = AIRXXML.IO.GetConfigData("Cities.xml", GetType(TELBENEXData.CitiesCollection), True)
+                    If TypeOf (oCities) Is TELBENEXData.CitiesCollection Then
+                        For Each lCity As TELBENEXData.AIRXCities.City In DirectCast(oCities, TELBENEXData.CitiesCollection).CityArrayList
                             If lCity.IsCustom = True Then
-                                DirectCast(lCities, AIRXData.CitiesCollection).AddCity(lCity)
+                                DirectCast(lCities, TELBENEXData.CitiesCollection).AddCity(lCity)
                             End If
                         Next
                     End If
-                    If DirectCast(lCities, AIRXData.CitiesCollection).CityArrayList.Count > 0 Then
-                        AIRXXML.IO.SaveConfigData("Cities.xml", lCities, GetType(AIRXData.CitiesCollection), True)
+                    If DirectCast(lCities, TELBENEXData.CitiesCollection).CityArrayList.Count > 0 Then
+                        AIRXXML.IO.SaveConfigData("Cities.xml", lCities, GetType(TELBENEXData.CitiesCollection), True)
                         Logger.WriteToLog("Cities data downloaded successfully.")
                     End If
                     ' Sync the loaded cities data and the downloaded cities data
@@ -684,8 +684,8 @@ Public Class GlobalFunctions
                     ' Re-read from the new collection so the saved default city refers to an entry
                     ' in it. If cities are not fetched, the default city loaded at the start is
                     ' kept.
-                    mCity = ModuleData.MyLoadedCitiesCollection.City(ModuleData.AIRXAppConfig.DefaultCity.City, ModuleData.AIRXAppConfig.DefaultCity.State)
-                    DirectCast(lCities, AIRXData.CitiesCollection).ClearCities()
+                    mCity = ModuleData.MyLoadedCitiesCollection.City(ModuleData.TELBENEXAppConfig.DefaultCity.City, ModuleData.TELBENEXAppConfig.DefaultCity.State)
+                    DirectCast(lCities, TELBENEXData.CitiesCollection).ClearCities()
                 End If
             End If
         End Using
@@ -693,30 +693,30 @@ Public Class GlobalFunctions
         ' The version number is recorded after the downloads, even if some of them failed
         ' silently.
         Dim iVers As Integer = lVersion.VersionNumber
-        AIRXAppConfig.CurrentVersionNumber = iVers
+        TELBENEXAppConfig.CurrentVersionNumber = iVers
 
         ' Creates a config when none was loaded, so the reg code can still be saved.
-        If TypeOf (AIRXAppConfig) Is AIRXData.AIRXAppConfig Then
-            AIRXAppConfig.RegCode = regCode
+        If TypeOf (TELBENEXAppConfig) Is TELBENEXData.TELBENEXAppConfig Then
+            TELBENEXAppConfig.RegCode = regCode
         Else
-            AIRXAppConfig = New AIRXData.AIRXAppConfig
-            AIRXAppConfig.RegCode = regCode
+            TELBENEXAppConfig = New TELBENEXData.TELBENEXAppConfig
+            TELBENEXAppConfig.RegCode = regCode
 
         End If
-        AIRXAppConfig.DefaultCity = mCity
-        AIRXXML.IO.SaveConfigData("AIRXAppConfig.xml", AIRXAppConfig, GetType(AIRXData.AIRXAppConfig), True)
+        TELBENEXAppConfig.DefaultCity = mCity
+        AIRXXML.IO.SaveConfigData("AIRXAppConfig.xml", TELBENEXAppConfig, GetType(TELBENEXData.TELBENEXAppConfig), True)
 
         ' A customer ID of -1 returns False after the config has already been saved.
-        If MyLoadedCustomer.AIRXCustomerID = -1 Then
+        If MyLoadedCustomer.TELBENEXCustomerID = -1 Then
             Return False
         Else
-            Dim strLogoFile As String = String.Format("{0}\Logo_{1}.bmp", String.Concat(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "\MeldaLor ERC 5.0"), MyLoadedCustomer.AIRXCompanyRegCode)
+            Dim strLogoFile As String = String.Format("{0}\Logo_{1}.bmp", String.Concat(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "\MeldaLor ERC 5.0"), MyLoadedCustomer.TELBENEXCompanyRegCode)
             Dim strLogoFile2 As String = String.Format("{0}\Logo.bmp", String.Concat(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "\MeldaLor ERC 5.0"))
             Dim fi As FileInfo = New FileInfo(strLogoFile)
             ' The logo is downloaded only when no file for this reg code exists. The URL uses the
             ' customer name with spaces removed.
             If fi.Exists = False Then
-                GetImage(String.Format("{0}Images/{1}/logo.bmp", My.Settings.ImageURL, MyLoadedCustomer.AIRXCustomerName.Replace(" ", "")), strLogoFile)
+                GetImage(String.Format("{0}Images/{1}/logo.bmp", My.Settings.ImageURL, MyLoadedCustomer.TELBENEXCustomerName.Replace(" ", "")), strLogoFile)
             End If
         End If
         Return True

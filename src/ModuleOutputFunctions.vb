@@ -1,6 +1,6 @@
 Option Strict On
 
-Imports AIRXData
+Imports TELBENEXData
 
 
 Public Class OutputFunctions
@@ -22,10 +22,10 @@ Public Class OutputFunctions
 		Dim DB As Double, DBx As Double, TL As Double
 		Dim HRy As Double, Es As Double, CapCf As Double
 
-		Dim proj As AIRXData.AIRXProjects.AIRXProject = AirXGlobals.gProjectData
+		Dim proj As TELBENEXData.TELBENEXProjects.TELBENEXProject = TelbeNexGlobals.gProjectData
 
 		Dim N As Integer
-		N = CType(proj.AIRXGlobalPD.ModelArrayList, List(Of AIRXData.clsUnit)).Count
+		N = CType(proj.TELBENEXGlobalPD.ModelArrayList, List(Of TELBENEXData.clsUnit)).Count
 		' ReDim(N) gives indexes 0..N, but only 0..N-1 are filled, one per unit in
 		' ModelArrayList.
 		ReDim AXOutputs.SAF(N)
@@ -49,7 +49,7 @@ Public Class OutputFunctions
 
 		' Scales all loads by operating days out of 63. For example, index 0 gives 45/63 ≈
 		' 0.714. Any other index leaves Factor at its previous value.
-		Select Case proj.AIRXDesignConditions.DaysIndex
+		Select Case proj.TELBENEXDesignConditions.DaysIndex
 			Case 0
 				AXOutputs.Factor = (45.0 / 63.0)
 			Case 1
@@ -61,7 +61,7 @@ Public Class OutputFunctions
 		' CALCULATE THE SCFM IN EACH CWAH
 		Dim u As New clsUnit
 		For I = 0 To N - 1
-			u = CType(proj.AIRXGlobalPD.ModelArrayList, List(Of AIRXData.clsUnit)).Item(I)
+			u = CType(proj.TELBENEXGlobalPD.ModelArrayList, List(Of TELBENEXData.clsUnit)).Item(I)
 			' Recovery and fan cost factors are per-unit sums across all months, so they are
 			' cleared once here before the month loop.
 			AXOutputs.RecFactorC(I) = 0
@@ -107,8 +107,8 @@ Public Class OutputFunctions
 		' STARTS SEQUENCE FOR MONTH
 
 		' SET INDEX FOR PROJECT OBJECT
-		Dim dc As AIRXData.AIRXProjects.DesignConditions
-		dc = AirXGlobals.gProjectData.AIRXDesignConditions
+		Dim dc As TELBENEXData.TELBENEXProjects.DesignConditions
+		dc = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions
 		Dim tmon As Boolean   ' MONTH OFF SWITCH
 
 		Dim FuelUnits As Double, ElecUnits As Double
@@ -348,7 +348,7 @@ Public Class OutputFunctions
 								ModuleData.AXOutputs.HoursOp(H) = ModuleData.AXOutputs.HoursOp(H) + ModuleData.AXOutputs.HR(J)
 								ModuleData.AXOutputs.TotEnthO(H) = ModuleData.AXOutputs.TotEnthO(H) + ModuleData.AXOutputs.Enth(J) * ModuleData.AXOutputs.HR(J)
 
-							ElseIf ModuleData.AXOutputs.Enth(J) < ModuleData.AXOutputs.Enthwini And DB < proj.AIRXDesignConditions.WinterDBIndoor Then
+							ElseIf ModuleData.AXOutputs.Enth(J) < ModuleData.AXOutputs.Enthwini And DB < proj.TELBENEXDesignConditions.WinterDBIndoor Then
 
 								' EXITS FOR IF A ZERO EFFICIENCY IS USED
 								If EH = 0 Then
@@ -549,10 +549,10 @@ Public Class OutputFunctions
 			DmdSav = dc.SummerDemandCost * 4.5 * SCFMSA(I) * MaxCapFac
 			ModuleData.AXOutputs.RecCostC(I) = 4.5 * SCFMSA(I) * ModuleData.AXOutputs.Factor * ModuleData.AXOutputs.RecFactorC(I) + DmdSav
 			ModuleData.AXOutputs.RecCostH(I) = 4.5 * SCFMSA(I) * ModuleData.AXOutputs.Factor * ModuleData.AXOutputs.RecFactorH(I)
-			u = CType(proj.AIRXGlobalPD.ModelArrayList, List(Of AIRXData.clsUnit)).Item(I)
+			u = CType(proj.TELBENEXGlobalPD.ModelArrayList, List(Of TELBENEXData.clsUnit)).Item(I)
 			' Fan cost combines energy (Factor × ElecUnits·hours) and summer demand (one
 			' charge per month the fan ran).
-			ModuleData.AXOutputs.FanCost(I) = u.FanPower * (ModuleData.AXOutputs.Factor * ModuleData.AXOutputs.FanFactor(I) + FanCapFac * proj.AIRXDesignConditions.SummerDemandCost)
+			ModuleData.AXOutputs.FanCost(I) = u.FanPower * (ModuleData.AXOutputs.Factor * ModuleData.AXOutputs.FanFactor(I) + FanCapFac * proj.TELBENEXDesignConditions.SummerDemandCost)
 			' TotSeasHr counts every bin hour in enabled months and periods, not only the
 			' heating or cooling hours in HoursOp.
 			ModuleData.AXOutputs.FanLd(I) = u.FanPower * TotSeasHr

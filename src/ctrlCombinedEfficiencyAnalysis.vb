@@ -19,7 +19,7 @@ Public Class ctrlCombinedEfficiencyAnalysis
 
         MyBase.New()
 
-        glP = TELBENEXData.Helpers.TelbeNexGlobals.gProjectData
+        glP = TelbeNexGlobals.gProjectData
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
@@ -33,7 +33,7 @@ Public Class ctrlCombinedEfficiencyAnalysis
     Public Overrides Sub RefreshBinding()
         ' The global project is read again on every refresh because FillEERGrid reads glP. A stale
         ' reference would keep showing the old project's units.
-        glP = TELBENEXData.Helpers.TelbeNexGlobals.gProjectData
+        glP = TelbeNexGlobals.gProjectData
         LoadMe()
 
     End Sub
@@ -57,7 +57,7 @@ Public Class ctrlCombinedEfficiencyAnalysis
 
     Private Sub LoadMe()
 
-        With TELBENEXData.Helpers.TelbeNexGlobals.gProjectData
+        With TelbeNexGlobals.gProjectData
 
 
             If .TELBENEXGlobalPD.ModelArrayList.Count <> 1 Then
@@ -93,7 +93,7 @@ Public Class ctrlCombinedEfficiencyAnalysis
 
 
     Private Sub SetCmdPrintAll()
-        With TELBENEXData.Helpers.TelbeNexGlobals.gProjectData
+        With TelbeNexGlobals.gProjectData
             ' Print All is enabled only when at least one unit exists and every unit has EERDone.
             ' An empty list leaves it disabled.
             cmdPrintAll.Enabled = IIf(.TELBENEXGlobalPD.ModelArrayList.Count > 0, True, False)
@@ -121,7 +121,7 @@ Public Class ctrlCombinedEfficiencyAnalysis
                     Dim AXIn As New AirXDLL.Inputs
                     Dim AXOut As New AirXDLL.Outputs
                     Dim Flags As New List(Of AirXDLL.ErrFlags)
-                    AXIn.Elevation = TELBENEXData.Helpers.TelbeNexGlobals.gloElevation
+                    AXIn.Elevation = TelbeNexGlobals.gloElevation
                     AXIn.InDBSum = .TELBENEXDesignConditions.SummerDBIndoor
                     AXIn.InWBSum = .TELBENEXDesignConditions.SummerWBIndoor
                     AXIn.OutWBSum = .TELBENEXDesignConditions.SummerWBOutdoor
@@ -132,7 +132,7 @@ Public Class ctrlCombinedEfficiencyAnalysis
                     AXIn.EffValues.SupLatentEffectiveness = (mymodel.SupLatentEffectiveness)
 
                     AXIn.NeededValues = New AirXDLL.Values
-                    AXIn.NeededValues.EnthSumO = TELBENEXData.Helpers.TelbeNexGlobals.gdEnthsumo
+                    AXIn.NeededValues.EnthSumO = TelbeNexGlobals.gdEnthsumo
                     AXIn.FreshSCFM = mymodel.FreshSCFM
                     AXIn.FanPower = mymodel.FanPower
                     AXIn.Wheels = mymodel.Wheels

@@ -1,6 +1,6 @@
 Imports DevExpress.XtraEditors
-Imports AIRXUtils
-Imports AIRXUtils.Utility
+Imports TELBENEXUtility
+Imports TELBENEXUtility.Utility
 
 Imports AirXDLL
 Imports System.Xml.Serialization
@@ -41,7 +41,7 @@ Public Class ctrlDefaults
         Dim StatesList As New ArrayList(50)
         Me.cboState.Properties.Items.Clear()
         ' Each state is listed once and sorted; with no loaded cities the list stays empty.
-        For Each MyCity As AIRXData.AIRXCities.City In ModuleData.MyLoadedCitiesCollection.CityArrayList
+        For Each MyCity As TELBENEXData.AIRXCities.City In ModuleData.MyLoadedCitiesCollection.CityArrayList
             If Not StatesList.Contains(MyCity.State) Then
                 StatesList.Add(MyCity.State)
             End If
@@ -68,16 +68,16 @@ Public Class ctrlDefaults
 #End Region
 
     Private Sub DisplayDefaults()
-        If ModuleData.AIRXAppConfig IsNot Nothing Then
-            If ModuleData.AIRXAppConfig.DefaultCity IsNot Nothing Then
-                If ModuleData.AIRXAppConfig.DefaultCity.State IsNot Nothing Then
-                    Me.cboState.EditValue = ModuleData.AIRXAppConfig.DefaultCity.State
+        If ModuleData.TELBENEXAppConfig IsNot Nothing Then
+            If ModuleData.TELBENEXAppConfig.DefaultCity IsNot Nothing Then
+                If ModuleData.TELBENEXAppConfig.DefaultCity.State IsNot Nothing Then
+                    Me.cboState.EditValue = ModuleData.TELBENEXAppConfig.DefaultCity.State
                     ' Fills the cities for the saved state. This must come before the saved city
                     ' is set, since it clears the city list and selection.
                     Me.cboState_SelectedIndexChanged(Nothing, Nothing)
                 End If
-                If ModuleData.AIRXAppConfig.DefaultCity.City IsNot Nothing Then
-                    Me.cboCity.EditValue = ModuleData.AIRXAppConfig.DefaultCity.City
+                If ModuleData.TELBENEXAppConfig.DefaultCity.City IsNot Nothing Then
+                    Me.cboCity.EditValue = ModuleData.TELBENEXAppConfig.DefaultCity.City
                     ' The panel becomes closable only once a saved default city exists; the
                     ' constructor starts it as not closable.
                     Me.CanClose = True
@@ -96,7 +96,7 @@ Public Class ctrlDefaults
 
         Dim CitiesList As New ArrayList(50)
 
-        For Each MyCity As AIRXData.AIRXCities.City In ModuleData.MyLoadedCitiesCollection.CityArrayList
+        For Each MyCity As TELBENEXData.AIRXCities.City In ModuleData.MyLoadedCitiesCollection.CityArrayList
             If MyCity.State = Me.cboState.EditValue.ToString Then
                 If Not CitiesList.Contains(MyCity.City) Then
                     CitiesList.Add(MyCity.City)
@@ -113,9 +113,9 @@ Public Class ctrlDefaults
         ' Unless both a state and a city are entered, nothing is saved and the window stays open.
         If Not Me.cboCity.Text = "" And Not Me.cboState.Text = "" Then
             ' Looked up by the pair, since one city name can occur under several states.
-            Dim my_city As AIRXData.AIRXCities.City = ModuleData.MyLoadedCitiesCollection.City(cboCity.Text, cboState.Text)
-            ModuleData.AIRXAppConfig.DefaultCity = my_city
-            AIRXXML.IO.SaveConfigData("AIRXAppConfig.xml", ModuleData.AIRXAppConfig, GetType(AIRXData.AIRXAppConfig), True)
+            Dim my_city As TELBENEXData.AIRXCities.City = ModuleData.MyLoadedCitiesCollection.City(cboCity.Text, cboState.Text)
+            ModuleData.TELBENEXAppConfig.DefaultCity = my_city
+            AIRXXML.IO.SaveConfigData("AIRXAppConfig.xml", ModuleData.TELBENEXAppConfig, GetType(TELBENEXData.TELBENEXAppConfig), True)
             ' Marked closable before the parent form is closed.
             Me.CanClose = True
             ' Without a parent form the panel only saves.

@@ -1,8 +1,8 @@
-Imports AIRXData
+Imports TELBENEXData
 Imports DevExpress.XtraEditors
 
 Public Class ctrlDesignConditions
-    Inherits AirXBaseForm
+    Inherits TelbeNexBaseForm
 
     Private optFrostEntry As Boolean ' Yes if user is changing values in Preheat popup
     ''' <summary>
@@ -63,28 +63,28 @@ Public Class ctrlDesignConditions
     Private Sub DisplayProjectData()
         ' This method does not raise gfLoading itself. Unless the caller has, each Text assignment
         ' below fires its EditValueChanged handler and stores the value back after "#.0" rounding.
-        Dim aProjectData As AIRXData.AIRXProjects.AIRXProject = AirXGlobals.gProjectData
+        Dim aProjectData As TELBENEXData.TELBENEXProjects.TELBENEXProject = TelbeNexGlobals.gProjectData
         'Change field labels depending on Metric/IP
         'Design Conditions
         'Summer
-        lblDBTempUnits.Text = IIf(aProjectData.AIRXGlobalPD.Metric, "C", "F").ToString
-        lblWBTempUnits.Text = IIf(aProjectData.AIRXGlobalPD.Metric, "C", "F").ToString
+        lblDBTempUnits.Text = IIf(aProjectData.TELBENEXGlobalPD.Metric, "C", "F").ToString
+        lblWBTempUnits.Text = IIf(aProjectData.TELBENEXGlobalPD.Metric, "C", "F").ToString
         ' "#.0" keeps one decimal and drops the leading zero, so 0.5 shows as ".5" and 0 as ".0".
-        txtDbsumo.Text = AXConversions.TemperatureToDisplay(aProjectData.AIRXDesignConditions.SummerDBOutdoor).ToString("#.0")
-        txtWbsumo.Text = AXConversions.TemperatureToDisplay(aProjectData.AIRXDesignConditions.SummerWBOutdoor).ToString("#.0")
-        txtDbsumi.Text = AXConversions.TemperatureToDisplay(aProjectData.AIRXDesignConditions.SummerDBIndoor).ToString("#.0")
-        txtWbsumi.Text = AXConversions.TemperatureToDisplay(aProjectData.AIRXDesignConditions.SummerWBIndoor).ToString("#.0")
+        txtDbsumo.Text = AXConversions.TemperatureToDisplay(aProjectData.TELBENEXDesignConditions.SummerDBOutdoor).ToString("#.0")
+        txtWbsumo.Text = AXConversions.TemperatureToDisplay(aProjectData.TELBENEXDesignConditions.SummerWBOutdoor).ToString("#.0")
+        txtDbsumi.Text = AXConversions.TemperatureToDisplay(aProjectData.TELBENEXDesignConditions.SummerDBIndoor).ToString("#.0")
+        txtWbsumi.Text = AXConversions.TemperatureToDisplay(aProjectData.TELBENEXDesignConditions.SummerWBIndoor).ToString("#.0")
         'Winter
-        txtDbwino.Text = AXConversions.TemperatureToDisplay(aProjectData.AIRXDesignConditions.WinterDBOutdoor).ToString("#.0")
-        txtWbwino.Text = AXConversions.TemperatureToDisplay(aProjectData.AIRXDesignConditions.WinterWBOutdoor).ToString("#.0")
-        txtDbwini.Text = AXConversions.TemperatureToDisplay(aProjectData.AIRXDesignConditions.WinterDBIndoor).ToString("#.0")
-        txtWbwini.Text = AXConversions.TemperatureToDisplay(aProjectData.AIRXDesignConditions.WinterWBIndoor).ToString("#.0")
+        txtDbwino.Text = AXConversions.TemperatureToDisplay(aProjectData.TELBENEXDesignConditions.WinterDBOutdoor).ToString("#.0")
+        txtWbwino.Text = AXConversions.TemperatureToDisplay(aProjectData.TELBENEXDesignConditions.WinterWBOutdoor).ToString("#.0")
+        txtDbwini.Text = AXConversions.TemperatureToDisplay(aProjectData.TELBENEXDesignConditions.WinterDBIndoor).ToString("#.0")
+        txtWbwini.Text = AXConversions.TemperatureToDisplay(aProjectData.TELBENEXDesignConditions.WinterWBIndoor).ToString("#.0")
         'Elevation
-        txtElevation.Text = AXConversions.LengthToDisplay(aProjectData.AIRXDesignConditions.Elevation).ToString("0")
+        txtElevation.Text = AXConversions.LengthToDisplay(aProjectData.TELBENEXDesignConditions.Elevation).ToString("0")
 
-        If (aProjectData.AIRXDesignConditions IsNot Nothing) Then
-            If (aProjectData.AIRXDesignConditions.WeatherState IsNot Nothing) Then
-                cboState.EditValue = aProjectData.AIRXDesignConditions.WeatherState
+        If (aProjectData.TELBENEXDesignConditions IsNot Nothing) Then
+            If (aProjectData.TELBENEXDesignConditions.WeatherState IsNot Nothing) Then
+                cboState.EditValue = aProjectData.TELBENEXDesignConditions.WeatherState
                 ' The state handler is called directly to rebuild the city list, and its
                 ' parameters are unused, so Nothing is fine. It clears the city list, selects the
                 ' first city and sets the frost radio to index 0. That is why WeatherCity is
@@ -93,23 +93,23 @@ Public Class ctrlDesignConditions
                 cboState_SelectedIndexChanged(Nothing, Nothing)
             End If
 
-            If (aProjectData.AIRXDesignConditions.WeatherCity IsNot Nothing) Then
-                cboCity.EditValue = aProjectData.AIRXDesignConditions.WeatherCity
+            If (aProjectData.TELBENEXDesignConditions.WeatherCity IsNot Nothing) Then
+                cboCity.EditValue = aProjectData.TELBENEXDesignConditions.WeatherCity
             End If
         End If
 
-        lblElevUnits.Text = IIf(aProjectData.AIRXGlobalPD.Metric, "m:", "ft:").ToString
+        lblElevUnits.Text = IIf(aProjectData.TELBENEXGlobalPD.Metric, "m:", "ft:").ToString
 
         'Frost
-        grpFrostControl.EditValue = aProjectData.AIRXDesignConditions.optFrost '// 0 = None, 1 =Pre, 2=Post
-        If aProjectData.AIRXDesignConditions.optFrost = 1 Then ' Preheat frost control
-            lblSetTemp.Text = "Frost Threshold/Control Set Point is, " & IIf(AirXGlobals.gloMetric, " C", " F").ToString
-            txtSetTempValue.Text = AXConversions.TemperatureToDisplay(aProjectData.AIRXDesignConditions.ControlTemperature).ToString("#0.00")
-            lblCapacity.Text = "Preheat Capacity, Delta-T, is " & IIf(AirXGlobals.gloMetric, " C", " F").ToString
+        grpFrostControl.EditValue = aProjectData.TELBENEXDesignConditions.optFrost '// 0 = None, 1 =Pre, 2=Post
+        If aProjectData.TELBENEXDesignConditions.optFrost = 1 Then ' Preheat frost control
+            lblSetTemp.Text = "Frost Threshold/Control Set Point is, " & IIf(TelbeNexGlobals.gloMetric, " C", " F").ToString
+            txtSetTempValue.Text = AXConversions.TemperatureToDisplay(aProjectData.TELBENEXDesignConditions.ControlTemperature).ToString("#0.00")
+            lblCapacity.Text = "Preheat Capacity, Delta-T, is " & IIf(TelbeNexGlobals.gloMetric, " C", " F").ToString
             ' Capacity is a temperature difference, so metric display only scales it with no 32
             ' offset: a 9 F rise shows as 9 * 5 / 9 = 5.00 C.
-            txtCapacityValue.Text = CDbl(IIf(AirXGlobals.gloMetric, aProjectData.AIRXDesignConditions.ControlCapacity * 5.0# / 9.0#, aProjectData.AIRXDesignConditions.ControlCapacity)).ToString("#0.00")
-        ElseIf aProjectData.AIRXDesignConditions.optFrost = 0 Then ' No frost control
+            txtCapacityValue.Text = CDbl(IIf(TelbeNexGlobals.gloMetric, aProjectData.TELBENEXDesignConditions.ControlCapacity * 5.0# / 9.0#, aProjectData.TELBENEXDesignConditions.ControlCapacity)).ToString("#0.00")
+        ElseIf aProjectData.TELBENEXDesignConditions.optFrost = 0 Then ' No frost control
             lblSetTemp.Text = "      No frost control used"
             lblCapacity.Text = ""
             txtCapacityValue.Text = ""
@@ -131,14 +131,14 @@ Public Class ctrlDesignConditions
 
         Dim aryCities As New ArrayList(50)
 
-        For Each MyCity As AIRXData.AIRXCities.City In ModuleData.MyLoadedCitiesCollection.CityArrayList
+        For Each MyCity As TELBENEXData.AIRXCities.City In ModuleData.MyLoadedCitiesCollection.CityArrayList
             If MyCity.State = cboState.EditValue.ToString AndAlso Not aryCities.Contains(MyCity.City) Then aryCities.Add(MyCity.City)
         Next
         aryCities.Sort()
         For Each City As String In aryCities
             cboCity.Properties.Items.Add(City)
         Next
-        AirXGlobals.gProjectData.AIRXDesignConditions.WeatherState = cboState.Text
+        TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.WeatherState = cboState.Text
         ' Selecting index 0 fires cboCity_SelectedIndexChanged. Outside gfLoading, and unless
         ' gfLoadingSavedData is set, that handler overwrites all eight temperatures with the first
         ' city's design data.
@@ -166,21 +166,21 @@ Public Class ctrlDesignConditions
                 ' PreheatCancel re-enable it.
                 grpFrostControl.Properties.Items(0).Enabled = False
                 FrostControl.Preheat2(mSetTemp, mSetCapacity)
-                AirXGlobals.gProjectData.AIRXDesignConditions.ControlCapacity = mSetCapacity
-                AirXGlobals.gProjectData.AIRXDesignConditions.ControlTemperature = mSetTemp
+                TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.ControlCapacity = mSetCapacity
+                TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.ControlTemperature = mSetTemp
                 Dim ctr As New ctrlPreheat()
-                ctr.lblPreheat0.Text = "Frost Threshold/Control Setpoint, " & IIf(AirXGlobals.gloMetric, "C", "F").ToString
-                ctr.lblPreheat1.Text = "Preheat Capacity, Delta-T, " & IIf(AirXGlobals.gloMetric, "C", "F").ToString
+                ctr.lblPreheat0.Text = "Frost Threshold/Control Setpoint, " & IIf(TelbeNexGlobals.gloMetric, "C", "F").ToString
+                ctr.lblPreheat1.Text = "Preheat Capacity, Delta-T, " & IIf(TelbeNexGlobals.gloMetric, "C", "F").ToString
                 ' gfLoading is raised around filling the popup boxes; it is the same flag this
                 ' control's change handlers check before writing back.
-                AirXGlobals.gfLoading = True
+                TelbeNexGlobals.gfLoading = True
                 ctr.txtControlTemp.Text = AXConversions.TemperatureToDisplay(mSetTemp).ToString("#0.00")
-                ctr.txtControlCap.Text = CDbl(IIf(AirXGlobals.gloMetric, mSetCapacity * 5.0# / 9.0#, mSetCapacity)).ToString("#0.00")
-                AirXGlobals.gfLoading = False
+                ctr.txtControlCap.Text = CDbl(IIf(TelbeNexGlobals.gloMetric, mSetCapacity * 5.0# / 9.0#, mSetCapacity)).ToString("#0.00")
+                TelbeNexGlobals.gfLoading = False
                 Dim typeOfFrm As New frmPopup(ctr)
                 typeOfFrm.ShowDialog()
                 ' gfChangesMade is set whichever button closed the popup.
-                AirXGlobals.gfChangesMade = True
+                TelbeNexGlobals.gfChangesMade = True
                 ' If the popup closes without either flag, neither handler runs.
                 If ctr.cancelClicked Then
                     PreheatCancel()
@@ -189,30 +189,30 @@ Public Class ctrlDesignConditions
                 End If
             Else
                 Dim ctr As New ctrlPreheat()
-                ctr.lblPreheat0.Text = "Frost Threshold/Control Setpoint, " & IIf(AirXGlobals.gloMetric, "C", "F").ToString
-                ctr.lblPreheat1.Text = "Preheat Capacity, Delta-T, " & IIf(AirXGlobals.gloMetric, "C", "F").ToString
-                AirXGlobals.gfLoading = True
-                ctr.txtControlTemp.Text = AXConversions.TemperatureToDisplay(AirXGlobals.gProjectData.AIRXDesignConditions.ControlTemperature).ToString("#0.00")
-                ctr.txtControlCap.Text = CDbl(IIf(AirXGlobals.gloMetric, AirXGlobals.gProjectData.AIRXDesignConditions.ControlCapacity * 5.0# / 9.0#, AirXGlobals.gProjectData.AIRXDesignConditions.ControlCapacity)).ToString("#0.00")
-                AirXGlobals.gfLoading = False
+                ctr.lblPreheat0.Text = "Frost Threshold/Control Setpoint, " & IIf(TelbeNexGlobals.gloMetric, "C", "F").ToString
+                ctr.lblPreheat1.Text = "Preheat Capacity, Delta-T, " & IIf(TelbeNexGlobals.gloMetric, "C", "F").ToString
+                TelbeNexGlobals.gfLoading = True
+                ctr.txtControlTemp.Text = AXConversions.TemperatureToDisplay(TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.ControlTemperature).ToString("#0.00")
+                ctr.txtControlCap.Text = CDbl(IIf(TelbeNexGlobals.gloMetric, TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.ControlCapacity * 5.0# / 9.0#, TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.ControlCapacity)).ToString("#0.00")
+                TelbeNexGlobals.gfLoading = False
                 Dim typeOfFrm As New frmPopup(ctr)
                 typeOfFrm.ShowDialog()
-                AirXGlobals.gfChangesMade = True
+                TelbeNexGlobals.gfChangesMade = True
                 If ctr.cancelClicked Then
                     PreheatCancel()
                 ElseIf ctr.okClicked Then
                     PreheatOK(ctr)
                 End If
-                AirXGlobals.gfChangesMade = True
+                TelbeNexGlobals.gfChangesMade = True
                 grpFrostControl.Properties.Items(0).Enabled = True
                 btnFrost.Enabled = True
             End If
         Catch ex As Exception
             ' Any exception in the popup path, including CDbl in PreheatOK, lands here. It leaves
             ' optFrost at 1 and re-enables the radio item and the button.
-            mSetTemp = AirXGlobals.gProjectData.AIRXDesignConditions.ControlTemperature
-            lblSetTemp.Text = "Exhaust Set Point is " & AXConversions.TemperatureToDisplay(mSetTemp).ToString("#0.0#") & IIf(AirXGlobals.gloMetric, " C", " F").ToString
-            AirXGlobals.gProjectData.AIRXDesignConditions.optFrost = 1  ' //2/18/04 - Set in All schools mode (workaround for adding in OA prog)
+            mSetTemp = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.ControlTemperature
+            lblSetTemp.Text = "Exhaust Set Point is " & AXConversions.TemperatureToDisplay(mSetTemp).ToString("#0.0#") & IIf(TelbeNexGlobals.gloMetric, " C", " F").ToString
+            TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.optFrost = 1  ' //2/18/04 - Set in All schools mode (workaround for adding in OA prog)
             grpFrostControl.Properties.Items(0).Enabled = True
             btnFrost.Enabled = True
         End Try
@@ -226,7 +226,7 @@ Public Class ctrlDesignConditions
     Private Sub PreheatCancel()
         grpFrostControl.Properties.Items(0).Enabled = True
         btnFrost.Enabled = True
-        If AirXGlobals.gProjectData.AIRXDesignConditions.optFrost = 0 Then
+        If TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.optFrost = 0 Then
             grpFrostControl.EditValue = 0 '  //Set to "No Frost Control"
         End If
     End Sub
@@ -238,26 +238,26 @@ Public Class ctrlDesignConditions
     Private Sub PreheatOK(ByRef ctr As ctrlPreheat)
         If CDbl(ctr.txtControlCap.Text) = 0 Then
             grpFrostControl.EditValue = 0 '  //Set to "No Frost Control"
-            AirXGlobals.gProjectData.AIRXDesignConditions.optFrost = 0
+            TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.optFrost = 0
             grpFrostControl.Properties.Items(0).Enabled = True
             btnFrost.Enabled = True
             lblSetTemp.Text = "      No frost control used"
             lblCapacity.Text = ""
             txtSetTempValue.Visible = False
             txtCapacityValue.Visible = False
-            AirXGlobals.gfChangesMade = True
+            TelbeNexGlobals.gfChangesMade = True
         Else
-            lblSetTemp.Text = "Frost Threshold/Control Set Point is, " & IIf(AirXGlobals.gloMetric, " C", " F").ToString
+            lblSetTemp.Text = "Frost Threshold/Control Set Point is, " & IIf(TelbeNexGlobals.gloMetric, " C", " F").ToString
             ' The values shown come from the project data, not from the popup boxes.
-            txtSetTempValue.Text = AXConversions.TemperatureToDisplay(AirXGlobals.gProjectData.AIRXDesignConditions.ControlTemperature).ToString("#0.00")
-            lblCapacity.Text = "Preheat Capacity, Delta-T, is, " & IIf(AirXGlobals.gloMetric, " C", " F").ToString
-            txtCapacityValue.Text = CDbl(IIf(AirXGlobals.gloMetric, 5.0# * AirXGlobals.gProjectData.AIRXDesignConditions.ControlCapacity / 9.0#, AirXGlobals.gProjectData.AIRXDesignConditions.ControlCapacity)).ToString("#0.00")
-            AirXGlobals.gProjectData.AIRXDesignConditions.optFrost = 1  ' //2/18/04 - Set in All schools mode (workaround for adding in OA prog)
+            txtSetTempValue.Text = AXConversions.TemperatureToDisplay(TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.ControlTemperature).ToString("#0.00")
+            lblCapacity.Text = "Preheat Capacity, Delta-T, is, " & IIf(TelbeNexGlobals.gloMetric, " C", " F").ToString
+            txtCapacityValue.Text = CDbl(IIf(TelbeNexGlobals.gloMetric, 5.0# * TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.ControlCapacity / 9.0#, TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.ControlCapacity)).ToString("#0.00")
+            TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.optFrost = 1  ' //2/18/04 - Set in All schools mode (workaround for adding in OA prog)
             grpFrostControl.Properties.Items(0).Enabled = True
             btnFrost.Enabled = True
             txtSetTempValue.Visible = True
             txtCapacityValue.Visible = True
-            AirXGlobals.gfChangesMade = True
+            TelbeNexGlobals.gfChangesMade = True
         End If
     End Sub
 
@@ -270,8 +270,8 @@ Public Class ctrlDesignConditions
         ' values are zeroed.
         If gfLoading Then
             If grpFrostControl.SelectedIndex = 1 Then ' Preheat frost control
-                lblSetTemp.Text = "Frost Threshold/Control Set Point is " & gProjectData.AIRXDesignConditions.ControlTemperature.ToString("#0.00") & IIf(gloMetric, " C", " F").ToString()
-                lblCapacity.Text = "Preheat Capacity, Delta-T, is " & gProjectData.AIRXDesignConditions.ControlCapacity.ToString("#0.00") & IIf(gloMetric, " C", " F").ToString()
+                lblSetTemp.Text = "Frost Threshold/Control Set Point is " & gProjectData.TELBENEXDesignConditions.ControlTemperature.ToString("#0.00") & IIf(gloMetric, " C", " F").ToString()
+                lblCapacity.Text = "Preheat Capacity, Delta-T, is " & gProjectData.TELBENEXDesignConditions.ControlCapacity.ToString("#0.00") & IIf(gloMetric, " C", " F").ToString()
                 txtSetTempValue.Visible = True
                 txtCapacityValue.Visible = True
             ElseIf grpFrostControl.SelectedIndex = 0 Then ' No frost control
@@ -295,19 +295,19 @@ Public Class ctrlDesignConditions
             txtSetTempValue.Visible = False
             txtCapacityValue.Visible = False
             ' Zeroing here means choosing preheat again starts from Preheat2 defaults.
-            AirXGlobals.gProjectData.AIRXDesignConditions.ControlCapacity = 0.0#
-            AirXGlobals.gProjectData.AIRXDesignConditions.ControlTemperature = 0.0#
+            TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.ControlCapacity = 0.0#
+            TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.ControlTemperature = 0.0#
         End If
     End Sub
 
 
     Private Sub txtDbsumi_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDbsumi.EditValueChanged
-        If Not AirXGlobals.gfLoading Then
-            AirXGlobals.gProjectData.AIRXDesignConditions.SummerDBIndoor = AXConversions.DisplayToTemperature(txtDbsumi.Text)
+        If Not TelbeNexGlobals.gfLoading Then
+            TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.SummerDBIndoor = AXConversions.DisplayToTemperature(txtDbsumi.Text)
             ' The humidity ratio pairs the new dry bulb with the stored wet bulb, so both must
             ' already be in internal units.
-            AirXGlobals.gProjectData.AIRXDesignConditions.SummerHRIndoor = Psychrometrics.WetBulbHR(AirXGlobals.gProjectData.AIRXDesignConditions.SummerDBIndoor, AirXGlobals.gProjectData.AIRXDesignConditions.SummerWBIndoor)
-            AirXGlobals.gfChangesMade = True
+            TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.SummerHRIndoor = Psychrometrics.WetBulbHR(TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.SummerDBIndoor, TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.SummerWBIndoor)
+            TelbeNexGlobals.gfChangesMade = True
         End If
     End Sub
 
@@ -335,7 +335,7 @@ Public Class ctrlDesignConditions
         ' limits apply to the value after DisplayToTemperature, and the metric message states the
         ' same bounds in C: (60 - 32) * 5 / 9 = 15.6, (90 - 32) * 5 / 9 = 32.2.
         If (Not gloJimSpecial Or Not gloBedeSpecial) AndAlso (tDb > 90 Or tDb < 60) Then
-            XtraMessageBox.Show("Indoor Summer Design Temperature Must Be Between " & IIf(AirXGlobals.gloMetric, "15.6 C and 32.2 C", "60 F and 90 F").ToString, " Message", Windows.Forms.MessageBoxButtons.OK)
+            XtraMessageBox.Show("Indoor Summer Design Temperature Must Be Between " & IIf(TelbeNexGlobals.gloMetric, "15.6 C and 32.2 C", "60 F and 90 F").ToString, " Message", Windows.Forms.MessageBoxButtons.OK)
             txtDbsumi.Focus()
             Exit Sub
         ElseIf tDb < tWb Then
@@ -346,7 +346,7 @@ Public Class ctrlDesignConditions
             txtWbsumi.Text = txtDbsumi.Text
             txtWbsumi.Focus()
             Exit Sub
-        ElseIf Not gloBedeSpecial AndAlso tDb < AirXGlobals.gProjectData.AIRXDesignConditions.WinterDBIndoor Then
+        ElseIf Not gloBedeSpecial AndAlso tDb < TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.WinterDBIndoor Then
             XtraMessageBox.Show("Summer Indoor Dry Bulb must be greater than or equal to Winter Indoor Dry Bulb!", " Stop!", Windows.Forms.MessageBoxButtons.OK)
             ' Lowering summer to the winter value goes through txtDbsumi_EditValueChanged, so it
             ' is stored too.
@@ -362,10 +362,10 @@ Public Class ctrlDesignConditions
     End Sub
 
     Private Sub txtDbsumo_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDbsumo.EditValueChanged
-        If Not AirXGlobals.gfLoading Then
-            AirXGlobals.gProjectData.AIRXDesignConditions.SummerDBOutdoor = AXConversions.DisplayToTemperature(txtDbsumo.Text)
-            AirXGlobals.gProjectData.AIRXDesignConditions.SummerHROutdoor = Psychrometrics.WetBulbHR(AirXGlobals.gProjectData.AIRXDesignConditions.SummerDBOutdoor, AirXGlobals.gProjectData.AIRXDesignConditions.SummerWBOutdoor)
-            AirXGlobals.gfChangesMade = True
+        If Not TelbeNexGlobals.gfLoading Then
+            TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.SummerDBOutdoor = AXConversions.DisplayToTemperature(txtDbsumo.Text)
+            TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.SummerHROutdoor = Psychrometrics.WetBulbHR(TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.SummerDBOutdoor, TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.SummerWBOutdoor)
+            TelbeNexGlobals.gfChangesMade = True
         End If
     End Sub
 
@@ -385,7 +385,7 @@ Public Class ctrlDesignConditions
         Dim rHum As Double = Psychrometrics.RelativeHumidity(tDb, HR)
         ' Same flag rule as the indoor check; 70 F is 21.1 C and 120 F is 48.9 C.
         If (Not gloJimSpecial Or Not gloBedeSpecial) AndAlso (tDb > 120 Or tDb < 70) Then
-            XtraMessageBox.Show("Outdoor Summer Design Temperature Must Be Between " & IIf(AirXGlobals.gloMetric, "21.1 C and 48.9 C", "70 F and 120 F").ToString, " Message", Windows.Forms.MessageBoxButtons.OK)
+            XtraMessageBox.Show("Outdoor Summer Design Temperature Must Be Between " & IIf(TelbeNexGlobals.gloMetric, "21.1 C and 48.9 C", "70 F and 120 F").ToString, " Message", Windows.Forms.MessageBoxButtons.OK)
             txtDbsumo.Focus()
             Exit Sub
         ElseIf tDb < tWb Then
@@ -402,10 +402,10 @@ Public Class ctrlDesignConditions
     End Sub
 
     Private Sub txtDbwini_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDbwini.EditValueChanged
-        If Not AirXGlobals.gfLoading Then
-            AirXGlobals.gProjectData.AIRXDesignConditions.WinterDBIndoor = AXConversions.DisplayToTemperature(txtDbwini.Text)
-            AirXGlobals.gProjectData.AIRXDesignConditions.WinterHRIndoor = Psychrometrics.WetBulbHR(AirXGlobals.gProjectData.AIRXDesignConditions.WinterDBIndoor, AirXGlobals.gProjectData.AIRXDesignConditions.WinterWBIndoor)
-            AirXGlobals.gfChangesMade = True
+        If Not TelbeNexGlobals.gfLoading Then
+            TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.WinterDBIndoor = AXConversions.DisplayToTemperature(txtDbwini.Text)
+            TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.WinterHRIndoor = Psychrometrics.WetBulbHR(TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.WinterDBIndoor, TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.WinterWBIndoor)
+            TelbeNexGlobals.gfChangesMade = True
         End If
     End Sub
 
@@ -425,7 +425,7 @@ Public Class ctrlDesignConditions
         Dim HR As Double = Psychrometrics.WetBulbHR(tDb, tWb)
         Dim rHum As Double = Psychrometrics.RelativeHumidity(tDb, HR)
         If (Not gloJimSpecial Or Not gloBedeSpecial) AndAlso (tDb > 90 Or tDb < 60) Then
-            XtraMessageBox.Show("Indoor Winter Design Temperature Must Be Between " & IIf(AirXGlobals.gloMetric, "15.6 C and 32.2 C", "60 F and 90 F").ToString, " Message", Windows.Forms.MessageBoxButtons.OK)
+            XtraMessageBox.Show("Indoor Winter Design Temperature Must Be Between " & IIf(TelbeNexGlobals.gloMetric, "15.6 C and 32.2 C", "60 F and 90 F").ToString, " Message", Windows.Forms.MessageBoxButtons.OK)
             txtDbwini.Focus()
             Exit Sub
         ElseIf tDb < tWb Then
@@ -433,7 +433,7 @@ Public Class ctrlDesignConditions
             txtWbwini.Text = txtDbwini.Text
             txtWbwini.Focus()
             Exit Sub
-        ElseIf Not gloBedeSpecial AndAlso tDb > AirXGlobals.gProjectData.AIRXDesignConditions.SummerDBIndoor Then
+        ElseIf Not gloBedeSpecial AndAlso tDb > TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.SummerDBIndoor Then
             XtraMessageBox.Show("Winter Indoor Dry Bulb must be less than or equal to Summer Indoor Dry Bulb!", " Stop!", Windows.Forms.MessageBoxButtons.OK)
             ' On a winter value above summer, the summer field is raised to match rather than the
             ' winter one lowered. The new summer value is stored through its EditValueChanged
@@ -450,10 +450,10 @@ Public Class ctrlDesignConditions
     End Sub
 
     Private Sub txtDbwino_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDbwino.EditValueChanged
-        If Not AirXGlobals.gfLoading Then
-            AirXGlobals.gProjectData.AIRXDesignConditions.WinterDBOutdoor = AXConversions.DisplayToTemperature(txtDbwino.Text)
-            AirXGlobals.gProjectData.AIRXDesignConditions.WinterHROutdoor = Psychrometrics.WetBulbHR(AirXGlobals.gProjectData.AIRXDesignConditions.WinterDBOutdoor, AirXGlobals.gProjectData.AIRXDesignConditions.WinterWBOutdoor)
-            AirXGlobals.gfChangesMade = True
+        If Not TelbeNexGlobals.gfLoading Then
+            TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.WinterDBOutdoor = AXConversions.DisplayToTemperature(txtDbwino.Text)
+            TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.WinterHROutdoor = Psychrometrics.WetBulbHR(TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.WinterDBOutdoor, TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.WinterWBOutdoor)
+            TelbeNexGlobals.gfChangesMade = True
         End If
     End Sub
 
@@ -475,7 +475,7 @@ Public Class ctrlDesignConditions
         Dim rHum As Double = Psychrometrics.RelativeHumidity(tDb, HR)
         ' -50 F is (-50 - 32) * 5 / 9 = -45.6 C and 50 F is 10 C.
         If (Not gloJimSpecial Or Not gloBedeSpecial) AndAlso (tDb > 50 Or tDb < -50) Then
-            XtraMessageBox.Show("Outdoor Winter Design Temperature Must Be Between " & IIf(AirXGlobals.gloMetric, "-45.6 C and 10 C", "-50 F and 50 F").ToString, " Message", Windows.Forms.MessageBoxButtons.OK)
+            XtraMessageBox.Show("Outdoor Winter Design Temperature Must Be Between " & IIf(TelbeNexGlobals.gloMetric, "-45.6 C and 10 C", "-50 F and 50 F").ToString, " Message", Windows.Forms.MessageBoxButtons.OK)
             txtDbwino.Focus()
             Exit Sub
         ElseIf tDb < tWb Then
@@ -492,12 +492,12 @@ Public Class ctrlDesignConditions
     End Sub
 
     Private Sub txtWbsumi_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtWbsumi.EditValueChanged
-        If Not AirXGlobals.gfLoading Then
-            With AirXGlobals.gProjectData.AIRXDesignConditions
+        If Not TelbeNexGlobals.gfLoading Then
+            With TelbeNexGlobals.gProjectData.TELBENEXDesignConditions
                 .SummerWBIndoor = AXConversions.DisplayToTemperature(txtWbsumi.Text)
                 .SummerHRIndoor = Psychrometrics.WetBulbHR(.SummerDBIndoor, .SummerWBIndoor)
             End With
-            AirXGlobals.gfChangesMade = True
+            TelbeNexGlobals.gfChangesMade = True
         End If
     End Sub
 
@@ -533,12 +533,12 @@ Public Class ctrlDesignConditions
     End Sub
 
     Private Sub txtWbsumo_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtWbsumo.EditValueChanged
-        If Not AirXGlobals.gfLoading Then  '/* Will get triggered during "load" and could set to zero */
-            With AirXGlobals.gProjectData.AIRXDesignConditions
+        If Not TelbeNexGlobals.gfLoading Then  '/* Will get triggered during "load" and could set to zero */
+            With TelbeNexGlobals.gProjectData.TELBENEXDesignConditions
                 .SummerWBOutdoor = AXConversions.DisplayToTemperature(txtWbsumo.Text)
                 .SummerHROutdoor = Psychrometrics.WetBulbHR(.SummerDBOutdoor, .SummerWBOutdoor)
             End With
-            AirXGlobals.gfChangesMade = True
+            TelbeNexGlobals.gfChangesMade = True
         End If
     End Sub
 
@@ -574,12 +574,12 @@ Public Class ctrlDesignConditions
     End Sub
 
     Private Sub txtWbwini_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtWbwini.EditValueChanged
-        If Not AirXGlobals.gfLoading Then
-            With AirXGlobals.gProjectData.AIRXDesignConditions
+        If Not TelbeNexGlobals.gfLoading Then
+            With TelbeNexGlobals.gProjectData.TELBENEXDesignConditions
                 .WinterWBIndoor = AXConversions.DisplayToTemperature(txtWbwini.Text)
                 .WinterHRIndoor = Psychrometrics.WetBulbHR(.WinterDBIndoor, .WinterWBIndoor)
             End With
-            AirXGlobals.gfChangesMade = True
+            TelbeNexGlobals.gfChangesMade = True
         End If
     End Sub
 
@@ -617,12 +617,12 @@ Public Class ctrlDesignConditions
     End Sub
 
     Private Sub txtWbwino_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtWbwino.EditValueChanged
-        If Not AirXGlobals.gfLoading Then
-            With AirXGlobals.gProjectData.AIRXDesignConditions
+        If Not TelbeNexGlobals.gfLoading Then
+            With TelbeNexGlobals.gProjectData.TELBENEXDesignConditions
                 .WinterWBOutdoor = AXConversions.DisplayToTemperature(txtWbwino.Text)
                 .WinterHROutdoor = Psychrometrics.WetBulbHR(.WinterDBOutdoor, .WinterWBOutdoor)
             End With
-            AirXGlobals.gfChangesMade = True
+            TelbeNexGlobals.gfChangesMade = True
         End If
     End Sub
 
@@ -660,16 +660,16 @@ Public Class ctrlDesignConditions
     Private Sub cboCity_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboCity.SelectedIndexChanged
         ' Ignored while gfLoading is set, so programmatic selection during loading changes neither
         ' elevation nor temperatures.
-        If Not AirXGlobals.gfLoading Then
+        If Not TelbeNexGlobals.gfLoading Then
             Dim MyCity As AIRXCities.City
             ' The lookup needs both names; the city list is deduplicated only within one state.
             MyCity = ModuleData.MyLoadedCitiesCollection.City(cboCity.Text, cboState.Text)
             If MyCity IsNot Nothing Then
                 txtElevation.Text = AXConversions.LengthToDisplay(MyCity.Elevation).ToString("0")
-                AirXGlobals.gProjectData.AIRXDesignConditions.Elevation = MyCity.Elevation
+                TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.Elevation = MyCity.Elevation
                 ' SetAirProperties takes no arguments, so keep the global elevation updated before
                 ' calling it.
-                AirXGlobals.gloElevation = AirXGlobals.gProjectData.AIRXDesignConditions.Elevation '* Note: global variable
+                TelbeNexGlobals.gloElevation = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.Elevation '* Note: global variable
                 Call Psychrometrics.SetAirProperties()
                 '// user data if not loading a saved project
                 If (Not gfLoadingSavedData) Then
@@ -685,7 +685,7 @@ Public Class ctrlDesignConditions
                     txtWbwino.Text = AXConversions.TemperatureToDisplay(MyCity.DesignData.WinterWBOutdoor).ToString("#.0")
                     txtDbwini.Text = AXConversions.TemperatureToDisplay(MyCity.DesignData.WinterDBIndoor).ToString("#.0")
                     txtWbwini.Text = AXConversions.TemperatureToDisplay(MyCity.DesignData.WinterWBIndoor).ToString("#.0")
-                    With AirXGlobals.gProjectData.AIRXDesignConditions
+                    With TelbeNexGlobals.gProjectData.TELBENEXDesignConditions
                         .SummerDBOutdoor = MyCity.DesignData.SummerDBOutdoor
                         .SummerWBOutdoor = MyCity.DesignData.SummerWBOutdoor
                         .SummerDBIndoor = MyCity.DesignData.SummerDBIndoor
@@ -700,9 +700,9 @@ Public Class ctrlDesignConditions
                         .WinterHRIndoor = Psychrometrics.WetBulbHR(.WinterDBIndoor, .WinterWBIndoor)
                     End With
                 End If
-                AirXGlobals.gfChangesMade = True
+                TelbeNexGlobals.gfChangesMade = True
                 ' WeatherCity is stored only when the lookup found the city.
-                AirXGlobals.gProjectData.AIRXDesignConditions.WeatherCity = cboCity.Text
+                TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.WeatherCity = cboCity.Text
             Else
                 ' An unknown city clears the selection and leaves the project data untouched.
                 cboCity.SelectedIndex = -1
@@ -715,8 +715,8 @@ Public Class ctrlDesignConditions
         ' just the default city.
         If cboCity.Text <> "" And cboState.Text <> "" Then
             Dim city As AIRXCities.City = ModuleData.MyLoadedCitiesCollection.City(cboCity.Text, cboState.Text)
-            ModuleData.AIRXAppConfig.DefaultCity = city
-            AIRXXML.IO.SaveConfigData("AIRXAppConfig.xml", ModuleData.AIRXAppConfig, GetType(AIRXData.AIRXAppConfig), True)
+            ModuleData.TELBENEXAppConfig.DefaultCity = city
+            AIRXXML.IO.SaveConfigData("AIRXAppConfig.xml", ModuleData.TELBENEXAppConfig, GetType(TELBENEXData.TELBENEXAppConfig), True)
         End If
 
     End Sub

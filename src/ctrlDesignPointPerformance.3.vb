@@ -181,7 +181,7 @@ Partial Public Class ctrlDesignPointPerformance
             txtDbsupw.Text = TemperatureToDisplay(gDbsupwNet).ToString("#0.00")
             ' Enthalpy display takes a humidity ratio as well as the enthalpy value.
             txtEnthsups.Text = EnthalpyToDisplayMetricOffset(gEnthsupsNet, gHrsupsNet).ToString("#0.00")
-            txtEnthsupw.Text = EnthalpyToDisplayMetricOffset(gEnthsupwNet, gHrsupsNet).ToString("#0.00")
+            txtEnthsupw.Text = EnthalpyToDisplayMetricOffset(gEnthsupwNet, gHrsupwNet).ToString("#0.00")
             txtWbsups.Text = TemperatureToDisplay(gWbsupsNet).ToString("#0.00")
             txtWbsupw.Text = TemperatureToDisplay(gWbsupwNet).ToString("#0.00")
             ' Relative humidity is shown as calculated, with no unit conversion.

@@ -2,7 +2,7 @@ Imports DevExpress.XtraGrid
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class ctrlDesignPointPerformance
-    Inherits AirXBaseForm
+    Inherits TelbeNexBaseForm
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

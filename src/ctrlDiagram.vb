@@ -456,7 +456,7 @@ Public Class ctrlDiagram
         InputClass.FanEff = gTempUnit.FanEfficiency
         InputClass.Elevation = gloElevation
         ' The leakage library reads its configuration from this folder under My Documents.
-        InputClass.ConfigFileLocation = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\TelbeNexChange ERC 5.0\"
+        InputClass.ConfigFileLocation = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\MeldaLor ERC 5.0\"
         InputClass.ModelID = gsLeakageModel
         Dim Return1 As New AirXDLL.Outputs
 

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ctrlFuelCost
-    Inherits DALVIVIO.AirXBaseForm
+    Inherits DALVIVIO.TelbeNexBaseForm
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

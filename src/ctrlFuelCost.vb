@@ -4,7 +4,7 @@ Option Explicit On
 Imports DevExpress.XtraEditors
 
 Public Class ctrlFuelCost
-    Inherits DALVIVIO.AirXBaseForm
+    Inherits DALVIVIO.TelbeNexBaseForm
 
     Public Sub New()
         InitializeComponent() 'This call is required by the designer.
@@ -31,7 +31,7 @@ Public Class ctrlFuelCost
     Private Sub DisplayProjectData()
         ' Setting Text here raises EditValueChanged, so the rounded display values are written
         ' back unless gfLoading is set.
-        With gProjectData.AIRXDesignConditions
+        With gProjectData.TELBENEXDesignConditions
             txtEff.Text = CStr(.HeatingEfficiency)
             ' This label and the factor below must change together, or the stored fuel cost will
             ' be off by 3.413.
@@ -41,13 +41,13 @@ Public Class ctrlFuelCost
                     (.FuelCost))).ToString("0.0000")
             ' The "#.000" format drops the leading zero, so 0.12 shows as ".120".
             txtElecWin.Text = .WinterElecCost.ToString("#.000")
-        End With 'gProjectData.AIRXDesignConditions
+        End With 'gProjectData.TELBENEXDesignConditions
 
     End Sub
 
     Private Sub txtEff_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEff.EditValueChanged
         If Not gfLoading Then
-            gProjectData.AIRXDesignConditions.HeatingEfficiency = Val(txtEff.Text)
+            gProjectData.TELBENEXDesignConditions.HeatingEfficiency = Val(txtEff.Text)
         End If 'Loading
 
     End Sub
@@ -74,7 +74,7 @@ Public Class ctrlFuelCost
 
     Private Sub txtElecWin_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtElecWin.EditValueChanged
         If Not gfLoading Then
-            gProjectData.AIRXDesignConditions.WinterElecCost = Val(txtElecWin.Text)
+            gProjectData.TELBENEXDesignConditions.WinterElecCost = Val(txtElecWin.Text)
         End If 'Loading
         
     End Sub
@@ -93,7 +93,7 @@ Public Class ctrlFuelCost
         If Not gfLoading Then
             ' Fuel cost is always stored per MMBtu, so metric entries are divided by the factor
             ' that DisplayProjectData multiplies by: entering 34.13 stores 10.
-            gProjectData.AIRXDesignConditions.FuelCost = IIf(gloMetric, _
+            gProjectData.TELBENEXDesignConditions.FuelCost = IIf(gloMetric, _
                                         Val(txtFuelCost.Text) / 3.413, _
                                         Val(txtFuelCost.Text))
         End If 'Loading

@@ -33,9 +33,9 @@ Public Class ctrlHPCost
         fVisible = Me.Visible
     End Sub
     Private Sub DisplayProjectData()
-        Dim DesignCond As AIRXData.AIRXProjects.DesignConditions
+        Dim DesignCond As TELBENEXData.TELBENEXProjects.DesignConditions
 
-        DesignCond = gProjectData.AIRXDesignConditions
+        DesignCond = gProjectData.TELBENEXDesignConditions
 
         lblHPEER.Text = "Heating COP"
         ' HeatingEER is stored in Btu/h per watt, so dividing by 3.413 shows it as COP; a stored
@@ -59,11 +59,17 @@ Public Class ctrlHPCost
         End If
     End Sub
 
+    Private Sub txtHPCost_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHPCost.EditValueChanged
+        If Not gfLoading Then
+            gProjectData.TELBENEXDesignConditions.WinterElecCost = Val(txtHPCost.Text)
+        End If
+    End Sub
+
     Private Sub txtHPEER_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHPEER.EditValueChanged
         If Not gfLoading Then
             ' Converts the COP back to EER before storing, so 3.0 is saved as 10.239. Val returns
             ' 0 for empty or non-numeric text. Nothing is written while gfLoading is set.
-            gProjectData.AIRXDesignConditions.HeatingEER = 3.413 * Val(txtHPEER.Text)
+            gProjectData.TELBENEXDesignConditions.HeatingEER = 3.413 * Val(txtHPEER.Text)
         End If
     End Sub
 

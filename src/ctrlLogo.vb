@@ -1,5 +1,5 @@
 Public Class ctrlLogo
-    Inherits AirXBaseForm
+    Inherits TelbeNexBaseForm
   
     Public Sub New()
 

@@ -1,5 +1,5 @@
 Public Class ctrlPreheat
-    Inherits AirXBaseForm
+    Inherits TelbeNexBaseForm
 
     Public cancelClicked As Boolean = False
     Public okClicked As Boolean = False
@@ -40,7 +40,7 @@ Public Class ctrlPreheat
         End If
         ' Capacity is a temperature difference, so metric input is scaled by 9/5 with no +32
         ' offset: a rise of 10 C is stored as 18 F.
-        gProjectData.AIRXDesignConditions.ControlCapacity = IIf(gloMetric = True, (Val(txtControlCap.Text) * 9 / 5), Val(txtControlCap.Text))
+        gProjectData.TELBENEXDesignConditions.ControlCapacity = IIf(gloMetric = True, (Val(txtControlCap.Text) * 9 / 5), Val(txtControlCap.Text))
 
         gfChangesMade = True
     End Sub
@@ -60,7 +60,7 @@ Public Class ctrlPreheat
             Exit Sub
         End If
 
-        gProjectData.AIRXDesignConditions.ControlTemperature = AXConversions.DisplayToTemperature(txtControlTemp.Text)
+        gProjectData.TELBENEXDesignConditions.ControlTemperature = AXConversions.DisplayToTemperature(txtControlTemp.Text)
 
         gfChangesMade = True
     End Sub

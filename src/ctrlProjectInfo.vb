@@ -1,5 +1,5 @@
 Public Class ctrlProjectInfo
-    Inherits AirXBaseForm
+    Inherits TelbeNexBaseForm
     Public Sub New()
         InitializeComponent()
         Me.HasProjectBindings = True
@@ -22,14 +22,14 @@ Public Class ctrlProjectInfo
         ' The bindings point at the objects gProjectData holds at this moment. If those objects
         ' are replaced, RefreshBinding must be called again or the editors stay tied to the old
         ' data.
-        Me.txtProjName.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXProjectInfo, "Name")
-        Me.txtProjID.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXProjectInfo, "ID")
-        Me.txtProjLoc.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXProjectInfo, "Location")
-        Me.txtEngineer.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXProjectInfo, "Engineer")
-        Me.txtContractor.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXProjectInfo, "Contractor")
+        Me.txtProjName.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXProjectInfo, "Name")
+        Me.txtProjID.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXProjectInfo, "ID")
+        Me.txtProjLoc.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXProjectInfo, "Location")
+        Me.txtEngineer.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXProjectInfo, "Engineer")
+        Me.txtContractor.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXProjectInfo, "Contractor")
         ' Binds DateTime rather than Text, so ProjectDate is exchanged as a date value and not as
         ' a formatted string.
-        Me.dteProjectDate.DataBindings.Add("DateTime", AirXGlobals.gProjectData.AIRXProjectInfo, "ProjectDate")
+        Me.dteProjectDate.DataBindings.Add("DateTime", TelbeNexGlobals.gProjectData.TELBENEXProjectInfo, "ProjectDate")
 
         Me.txtCoAddr.DataBindings.Clear()
         Me.txtCoCity.DataBindings.Clear()
@@ -44,18 +44,18 @@ Public Class ctrlProjectInfo
         Me.txtPhoneExt.DataBindings.Clear()
         Me.txtWebsite.DataBindings.Clear()
 
-        Me.txtCoAddr.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyAddress")
-        Me.txtCoCity.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyCity")
-        Me.txtCoFax.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyFax")
-        Me.txtCoName.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyName")
-        Me.txtContact.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyContact")
-        Me.txtCoPhone.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyPhone")
-        Me.txtCoState.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyState")
-        Me.txtCoZip.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyZip")
-        Me.txtEmail.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyEmail")
-        Me.txtFaxExt.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyFaxExt")
-        Me.txtPhoneExt.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyPhoneExt")
-        Me.txtWebsite.DataBindings.Add("Text", AirXGlobals.gProjectData.AIRXSubmitterInfo, "CompanyWebsite")
+        Me.txtCoAddr.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXSubmitterInfo, "CompanyAddress")
+        Me.txtCoCity.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXSubmitterInfo, "CompanyCity")
+        Me.txtCoFax.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXSubmitterInfo, "CompanyFax")
+        Me.txtCoName.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXSubmitterInfo, "CompanyName")
+        Me.txtContact.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXSubmitterInfo, "CompanyContact")
+        Me.txtCoPhone.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXSubmitterInfo, "CompanyPhone")
+        Me.txtCoState.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXSubmitterInfo, "CompanyState")
+        Me.txtCoZip.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXSubmitterInfo, "CompanyZip")
+        Me.txtEmail.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXSubmitterInfo, "CompanyEmail")
+        Me.txtFaxExt.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXSubmitterInfo, "CompanyFaxExt")
+        Me.txtPhoneExt.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXSubmitterInfo, "CompanyPhoneExt")
+        Me.txtWebsite.DataBindings.Add("Text", TelbeNexGlobals.gProjectData.TELBENEXSubmitterInfo, "CompanyWebsite")
 
     End Sub
 
@@ -71,6 +71,6 @@ Public Class ctrlProjectInfo
     Private Sub txtProjLoc_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtProjLoc.EditValueChanged
         ' Runs on every change to the editor's value, so the global copy follows the field as it
         ' is edited.
-        AirXGlobals.gloProjectLocation = Me.txtProjLoc.Text
+        TelbeNexGlobals.gloProjectLocation = Me.txtProjLoc.Text
     End Sub
 End Class

@@ -392,7 +392,7 @@ Partial Public Class ctrlPurge
             z.OACF = gTempUnit.OACF
             z.PurgeAngle = gTempUnit.PurgeAngle
             ' The configuration path is built under the user's Documents folder.
-            z.ConfigFileLocation = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal) & "\TelbeNexChange ERC 5.0\"
+            z.ConfigFileLocation = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal) & "\MeldaLor ERC 5.0\"
 
             z.Gap = gloGap
             z.SealFactor = gloSealFactor

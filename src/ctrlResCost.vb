@@ -25,7 +25,7 @@ Public Class ctrlResCost
         End If
     End Sub
     Private Sub DisplayProjectData()
-        With gProjectData.AIRXDesignConditions
+        With gProjectData.TELBENEXDesignConditions
             ' For example, 0.085 shows as ".085" and zero shows as ".000".
             txtResHtgCost.Text = .WinterElecCost.ToString("#.000")
 
@@ -40,7 +40,7 @@ Public Class ctrlResCost
             ' Val reads only the leading number, so empty or non-numeric text stores 0. Nothing is
             ' written while gfLoading is set, so filling the field during a load does not write
             ' back to the project.
-            gProjectData.AIRXDesignConditions.WinterElecCost = Val(txtResHtgCost.Text)
+            gProjectData.TELBENEXDesignConditions.WinterElecCost = Val(txtResHtgCost.Text)
         End If
 
     End Sub

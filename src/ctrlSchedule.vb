@@ -1,5 +1,5 @@
 ''' <summary>
-''' Input panel that edits the operating schedule held in gProjectData.AIRXDesignConditions. It
+''' Input panel that edits the operating schedule held in gProjectData.TELBENEXDesignConditions. It
 ''' keeps no copy of its own: every control maps to one field there.
 ''' </summary>
 Public Class ctrlSchedule
@@ -42,7 +42,7 @@ Public Class ctrlSchedule
     ''' </summary>
     Public Sub DisplayProjectData()
 
-        With gProjectData.AIRXDesignConditions
+        With gProjectData.TELBENEXDesignConditions
 
             chkJan.Checked = .chkJanuary
             chkFeb.Checked = .chkFebruary
@@ -78,62 +78,62 @@ Public Class ctrlSchedule
     ''' months or zero hour blocks from being stored.
     ''' </summary>
     Private Sub chkApr_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkApr.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chkApril = chkApr.Checked
+        gProjectData.TELBENEXDesignConditions.chkApril = chkApr.Checked
         gfChangesMade = True
     End Sub
 
     Private Sub chkAug_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkAug.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chkAugust = chkAug.Checked
+        gProjectData.TELBENEXDesignConditions.chkAugust = chkAug.Checked
         gfChangesMade = True
     End Sub
 
     Private Sub chkDec_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkDec.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chkDecember = chkDec.Checked
+        gProjectData.TELBENEXDesignConditions.chkDecember = chkDec.Checked
         gfChangesMade = True
     End Sub
 
     Private Sub chkFeb_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkFeb.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chkFebruary = chkFeb.Checked
+        gProjectData.TELBENEXDesignConditions.chkFebruary = chkFeb.Checked
         gfChangesMade = True
     End Sub
 
     Private Sub chkJan_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkJan.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chkJanuary = chkJan.Checked
+        gProjectData.TELBENEXDesignConditions.chkJanuary = chkJan.Checked
         gfChangesMade = True
     End Sub
 
     Private Sub chkJul_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkJul.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chkJuly = chkJul.Checked
+        gProjectData.TELBENEXDesignConditions.chkJuly = chkJul.Checked
         gfChangesMade = True
     End Sub
 
     Private Sub chkJun_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkJun.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chkJune = chkJun.Checked
+        gProjectData.TELBENEXDesignConditions.chkJune = chkJun.Checked
         gfChangesMade = True
     End Sub
 
     Private Sub chkMar_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkMar.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chkMarch = chkMar.Checked
+        gProjectData.TELBENEXDesignConditions.chkMarch = chkMar.Checked
         gfChangesMade = True
     End Sub
 
     Private Sub chkMay_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkMay.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chkMay = chkMay.Checked
+        gProjectData.TELBENEXDesignConditions.chkMay = chkMay.Checked
         gfChangesMade = True
     End Sub
 
     Private Sub chkNov_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkNov.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chkNovember = chkNov.Checked
+        gProjectData.TELBENEXDesignConditions.chkNovember = chkNov.Checked
         gfChangesMade = True
     End Sub
 
     Private Sub chkOct_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkOct.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chkOctober = chkOct.Checked
+        gProjectData.TELBENEXDesignConditions.chkOctober = chkOct.Checked
         gfChangesMade = True
     End Sub
 
     Private Sub chkSep_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkSep.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chkSeptember = chkSep.Checked
+        gProjectData.TELBENEXDesignConditions.chkSeptember = chkSep.Checked
         gfChangesMade = True
     End Sub
 
@@ -141,32 +141,32 @@ Public Class ctrlSchedule
     ''' Each hour box covers a four-hour block. All six together cover the full 24 hours.
     ''' </summary>
     Private Sub chkPer1_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkMid4AM.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chkMid4AM = chkMid4AM.Checked
+        gProjectData.TELBENEXDesignConditions.chkMid4AM = chkMid4AM.Checked
         gfChangesMade = True
     End Sub
 
     Private Sub chk4AM8Am_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chk4AM8Am.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chk4AM8Am = chk4AM8Am.Checked
+        gProjectData.TELBENEXDesignConditions.chk4AM8Am = chk4AM8Am.Checked
         gfChangesMade = True
     End Sub
 
     Private Sub chk8AMNoon_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chk8AMNoon.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chk8AMNoon = chk8AMNoon.Checked
+        gProjectData.TELBENEXDesignConditions.chk8AMNoon = chk8AMNoon.Checked
         gfChangesMade = True
     End Sub
 
     Private Sub chkNoon4PM_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkNoon4PM.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chkNoon4PM = chkNoon4PM.Checked
+        gProjectData.TELBENEXDesignConditions.chkNoon4PM = chkNoon4PM.Checked
         gfChangesMade = True
     End Sub
 
     Private Sub chk4PM8PM_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chk4PM8PM.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chk4PM8PM = chk4PM8PM.Checked
+        gProjectData.TELBENEXDesignConditions.chk4PM8PM = chk4PM8PM.Checked
         gfChangesMade = True
     End Sub
 
     Private Sub chk8PMMid_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chk8PMMid.CheckStateChanged
-        gProjectData.AIRXDesignConditions.chk8PMMid = chk8PMMid.Checked
+        gProjectData.TELBENEXDesignConditions.chk8PMMid = chk8PMMid.Checked
         gfChangesMade = True
     End Sub
 
@@ -174,7 +174,7 @@ Public Class ctrlSchedule
     ''' Unlike the check boxes, changing the days does not set gfChangesMade.
     ''' </summary>
     Private Sub grpDays_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grpDays.SelectedIndexChanged
-        gProjectData.AIRXDesignConditions.DaysIndex = grpDays.SelectedIndex
+        gProjectData.TELBENEXDesignConditions.DaysIndex = grpDays.SelectedIndex
     End Sub
 
 End Class

@@ -1,6 +1,6 @@
 Option Explicit On
 
-Imports AIRXDLL.AirXGlobals
+Imports DALVIVIO.TelbeNexGlobals
 Imports System.Windows.Forms
 Imports DevExpress.XtraGrid.Views.Grid
 
@@ -39,7 +39,7 @@ Public Class ctrlTOD
     Private Sub DisplayProjectData()
 
         ' TOD0 to TOD5 are the four-hour periods in order, starting at midnight.
-        With gProjectData.AIRXDesignConditions
+        With gProjectData.TELBENEXDesignConditions
 
             ' Setting Text raises EditValueChanged, so showing the data writes each value back
             ' rounded to three places: a stored 0.12345 becomes 0.123.
@@ -58,27 +58,27 @@ Public Class ctrlTOD
         ' Val reads only the leading number, with "." as the decimal point whatever the culture.
         ' An empty box stores 0, and "0.12x" stores 0.12. The project is updated on every
         ' keystroke.
-        gProjectData.AIRXDesignConditions.TOD0 = Val(txtTOD0.Text)
+        gProjectData.TELBENEXDesignConditions.TOD0 = Val(txtTOD0.Text)
     End Sub
 
     Private Sub txtTOD1_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTOD1.EditValueChanged
-        gProjectData.AIRXDesignConditions.TOD1 = Val(txtTOD1.Text)
+        gProjectData.TELBENEXDesignConditions.TOD1 = Val(txtTOD1.Text)
     End Sub
 
     Private Sub txtTOD2_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTOD2.EditValueChanged
-        gProjectData.AIRXDesignConditions.TOD2 = Val(txtTOD2.Text)
+        gProjectData.TELBENEXDesignConditions.TOD2 = Val(txtTOD2.Text)
     End Sub
 
     Private Sub txtTOD3_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTOD3.EditValueChanged
-        gProjectData.AIRXDesignConditions.TOD3 = Val(txtTOD3.Text)
+        gProjectData.TELBENEXDesignConditions.TOD3 = Val(txtTOD3.Text)
     End Sub
 
     Private Sub txtTOD4_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTOD4.EditValueChanged
-        gProjectData.AIRXDesignConditions.TOD4 = Val(txtTOD4.Text)
+        gProjectData.TELBENEXDesignConditions.TOD4 = Val(txtTOD4.Text)
     End Sub
 
     Private Sub txtTOD5_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTOD5.EditValueChanged
-        gProjectData.AIRXDesignConditions.TOD5 = Val(txtTOD5.Text)
+        gProjectData.TELBENEXDesignConditions.TOD5 = Val(txtTOD5.Text)
     End Sub
 
     Private Sub txtTOD0_KeyPress(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtTOD0.KeyPress, txtTOD1.KeyPress, txtTOD2.KeyPress, txtTOD3.KeyPress, txtTOD4.KeyPress, txtTOD5.KeyPress

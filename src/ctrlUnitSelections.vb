@@ -1,11 +1,11 @@
-Imports AirXGlobals
-Imports AIRXData.AIRXModels
+Imports DALVIVIO.TelbeNexGlobals
+Imports TELBENEXData.TELBENEXModels
 Imports AirXDLL
 Imports System.ComponentModel
 
 Public Class ctrlUnitSelections
 
-    Inherits AirXBaseForm
+    Inherits TelbeNexBaseForm
 
     ''' <summary>
     ''' The values match the grpPurge radio item values 0 to 3.
@@ -22,7 +22,7 @@ Public Class ctrlUnitSelections
     ''' These flow limits come from the selected model. MaxFlow and MinFlow hold them as
     ''' display-unit strings for the Leave clamps.
     ''' </summary>
-    Private mTempVal As AirXGlobals.TempVals
+    Private mTempVal As TelbeNexGlobals.TempVals
     Private mfLoadingDefaults As Boolean
     Private MaxFlow As String = ""
     Private MinFlow As String = ""
@@ -37,10 +37,10 @@ Public Class ctrlUnitSelections
     ''' </summary>
     Public Overrides Sub RefreshBinding()
         ProjectModels = New BindingSource
-        Me.ProjectModels.DataSource = gProjectData.AIRXGlobalPD.ModelArrayList
+        Me.ProjectModels.DataSource = gProjectData.TELBENEXGlobalPD.ModelArrayList
 
         Me.GridControl1.DataSource = Me.ProjectModels
-        Me.txtUnitsCount.Text = gProjectData.AIRXGlobalPD.ModelArrayList.Count
+        Me.txtUnitsCount.Text = gProjectData.TELBENEXGlobalPD.ModelArrayList.Count
         If CInt(Me.txtUnitsCount.Text) > 0 Then
             Me.btnDeleteUnit.Enabled = True
             Me.btnReCalc.Enabled = True
@@ -93,7 +93,7 @@ Public Class ctrlUnitSelections
 
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
         gfLoading = True
-        With gProjectData.AIRXGlobalPD
+        With gProjectData.TELBENEXGlobalPD
 
             Me.chkSensible.CheckState = CheckState.Unchecked
             If gloExpandedVersion = True And gloChkSensible = True Then
@@ -184,7 +184,7 @@ Public Class ctrlUnitSelections
         Me.txtFanEff.Text = "40" 'Fan efficiency default value of 40%
 
         ' One customer configuration starts from an 80% fan efficiency instead.
-        If ModuleData.MyLoadedCustomer.AIRXCustomerName = "airxmivoto" Then
+        If ModuleData.MyLoadedCustomer.TELBENEXCustomerName = "airxmivoto" Then
             Me.txtFanEff.Text = "80"
         End If
 
@@ -278,7 +278,7 @@ Public Class ctrlUnitSelections
     ''' Fills cboModels with the OEM models that meet the chosen method's tests. All comparisons use
     ''' gTempUnit values in internal units.
     ''' </summary>
-    Public Sub ListAll(ByVal Index As AirXGlobals.SelectionMethod)
+    Public Sub ListAll(ByVal Index As TelbeNexGlobals.SelectionMethod)
 
         'Sorts through models that meet selection criteria and adds to cboModels
 
@@ -290,7 +290,7 @@ Public Class ctrlUnitSelections
         Dim exh_AF As Double
         Dim matrix As Boolean
 
-        Dim CurrentModel As AIRXData.AIRXOEMModels.OEMModel
+        Dim CurrentModel As TELBENEXData.AIRXOEMModels.OEMModel
 
 
         ' Wheel types 0 and 2 are standard matrix (Purge False) and 1 and 3 are channel matrix
@@ -323,7 +323,7 @@ Public Class ctrlUnitSelections
 
         Select Case Index
 
-            Case AirXGlobals.SelectionMethod.FromListOfAvailable 'List all units available
+            Case TelbeNexGlobals.SelectionMethod.FromListOfAvailable 'List all units available
                 Me.cboModels.Properties.Items.Clear()
                 For Each CurrentModel In ModuleData.MyLoadedOEMModelsCollection.OEMModelArrayList
 
@@ -338,7 +338,7 @@ Public Class ctrlUnitSelections
 
                 Next
 
-            Case AirXGlobals.SelectionMethod.BasedOnAirflow 'Satisfy on airflow
+            Case TelbeNexGlobals.SelectionMethod.BasedOnAirflow 'Satisfy on airflow
                 For Each CurrentModel In ModuleData.MyLoadedOEMModelsCollection.OEMModelArrayList
                     If gloMatrixSelection = True Then
                         If CurrentModel.Purge = matrix And CurrentModel.Wheels = factor Then
@@ -357,7 +357,7 @@ Public Class ctrlUnitSelections
 
                 Next
 
-            Case AirXGlobals.SelectionMethod.BasedOnEffectiveness 'Satisfy on effectiveness
+            Case TelbeNexGlobals.SelectionMethod.BasedOnEffectiveness 'Satisfy on effectiveness
 
 
                 For Each CurrentModel In ModuleData.MyLoadedOEMModelsCollection.OEMModelArrayList
@@ -371,7 +371,7 @@ Public Class ctrlUnitSelections
                                 fresh_AF = gTempUnit.FreshSCFM / factor
                                 exh_AF = gTempUnit.ExhaustSCFM / factor
                                 'The temp unit is not fully loaded at this point, so the fresh and exhaust flows are passed in manually
-                                minenthalpyeffectiveness = RatedEffectiveness(CurrentModel.AirXModelID, fresh_AF, exh_AF)
+                                minenthalpyeffectiveness = RatedEffectiveness(CurrentModel.TelbeNexModelID, fresh_AF, exh_AF)
                                 ' The target is stored as a percent and the rating as a fraction,
                                 ' so 70 compares as 0.70.
                                 If minenthalpyeffectiveness >= gTempUnit.MinEnthalpyEffectiveness / 100 Then ' success
@@ -388,7 +388,7 @@ Public Class ctrlUnitSelections
                             exh_AF = gTempUnit.ExhaustSCFM / factor
 
                             'The temp unit is not fully loaded at this point, so the fresh and exhaust flows are passed in manually
-                            minenthalpyeffectiveness = RatedEffectiveness(CurrentModel.AirXModelID, fresh_AF, exh_AF)
+                            minenthalpyeffectiveness = RatedEffectiveness(CurrentModel.TelbeNexModelID, fresh_AF, exh_AF)
                             If minenthalpyeffectiveness >= gTempUnit.MinEnthalpyEffectiveness / 100 Then ' success
                                 cboModels.Properties.Items.Add(New ListItem(CurrentModel.ID, CurrentModel.OEMModelName))
                             End If
@@ -398,7 +398,7 @@ Public Class ctrlUnitSelections
                 Next
 
 
-            Case AirXGlobals.SelectionMethod.BasedOnPressureDrop 'satisfies on pressure drop
+            Case TelbeNexGlobals.SelectionMethod.BasedOnPressureDrop 'satisfies on pressure drop
 
                 For Each CurrentModel In ModuleData.MyLoadedOEMModelsCollection.OEMModelArrayList
                     If gloMatrixSelection = True Then
@@ -408,7 +408,7 @@ Public Class ctrlUnitSelections
 
                                 dry_Fresh = gTempUnit.FreshSupplyFlow / factor 'flow per wheel, calculated manually at this point
                                 dry_Exh = gTempUnit.ExhaustReturnFlow / factor
-                                pressuredrop = PressureDrop(CurrentModel.AirXModelID, dry_Fresh, dry_Exh)
+                                pressuredrop = PressureDrop(CurrentModel.TelbeNexModelID, dry_Fresh, dry_Exh)
 
                                 ' A zero pressure drop is treated as no result and the model is
                                 ' skipped.
@@ -423,7 +423,7 @@ Public Class ctrlUnitSelections
                         If gTempUnit.FreshSupplyFlow >= CurrentModel.MinCFM And gTempUnit.FreshSupplyFlow <= CurrentModel.MaxCFM And gTempUnit.ExhaustReturnFlow >= CurrentModel.MinCFM And gTempUnit.ExhaustReturnFlow <= CurrentModel.MaxCFM Then
                             dry_Fresh = gTempUnit.FreshSupplyFlow / factor
                             dry_Exh = gTempUnit.ExhaustReturnFlow / factor
-                            pressuredrop = PressureDrop(CurrentModel.AirXModelID, dry_Fresh, dry_Exh)
+                            pressuredrop = PressureDrop(CurrentModel.TelbeNexModelID, dry_Fresh, dry_Exh)
 
                             If pressuredrop <> 0 And pressuredrop <= gTempUnit.MaxPressureDrop Then 'success 
                                 cboModels.Properties.Items.Add(New ListItem(CurrentModel.ID, CurrentModel.OEMModelName))
@@ -435,7 +435,7 @@ Public Class ctrlUnitSelections
                 Next
 
 
-            Case AirXGlobals.SelectionMethod.BasedOnPressureDropAndEffectiveness 'Satisfy on pressure drop and effectiveness
+            Case TelbeNexGlobals.SelectionMethod.BasedOnPressureDropAndEffectiveness 'Satisfy on pressure drop and effectiveness
 
                 'Tests pressure drop and enthalpy effectiveness for each model
                 'Only when both tests pass is the model added to the list
@@ -447,10 +447,10 @@ Public Class ctrlUnitSelections
                                 dry_Fresh = gTempUnit.FreshSupplyFlow / factor 'flow per wheel, calculated manually at this point
                                 dry_Exh = gTempUnit.ExhaustReturnFlow / factor
 
-                                pressuredrop = PressureDrop(CurrentModel.AirXModelID, dry_Fresh, dry_Exh)
+                                pressuredrop = PressureDrop(CurrentModel.TelbeNexModelID, dry_Fresh, dry_Exh)
                                 fresh_AF = gTempUnit.FreshSCFM / factor
                                 exh_AF = gTempUnit.ExhaustSCFM / factor
-                                minenthalpyeffectiveness = RatedEffectiveness(CurrentModel.AirXModelID, fresh_AF, exh_AF)
+                                minenthalpyeffectiveness = RatedEffectiveness(CurrentModel.TelbeNexModelID, fresh_AF, exh_AF)
                                 If minenthalpyeffectiveness >= gTempUnit.MinEnthalpyEffectiveness / 100 And pressuredrop <> 0 And pressuredrop <= gTempUnit.MaxPressureDrop Then 'success 
                                     cboModels.Properties.Items.Add(New ListItem(CurrentModel.ID, CurrentModel.OEMModelName))
                                 End If
@@ -461,10 +461,10 @@ Public Class ctrlUnitSelections
                         If gTempUnit.FreshSupplyFlow >= CurrentModel.MinCFM And gTempUnit.FreshSupplyFlow <= CurrentModel.MaxCFM And gTempUnit.ExhaustReturnFlow >= CurrentModel.MinCFM And gTempUnit.ExhaustReturnFlow <= CurrentModel.MaxCFM Then
                             ' In this branch factor is 1, so the whole flows equal the per-wheel
                             ' flows.
-                            pressuredrop = PressureDrop(CurrentModel.AirXModelID, gTempUnit.FreshSupplyFlow, gTempUnit.ExhaustReturnFlow)
+                            pressuredrop = PressureDrop(CurrentModel.TelbeNexModelID, gTempUnit.FreshSupplyFlow, gTempUnit.ExhaustReturnFlow)
                             fresh_AF = gTempUnit.FreshSCFM / factor
                             exh_AF = gTempUnit.ExhaustSCFM / factor
-                            minenthalpyeffectiveness = RatedEffectiveness(CurrentModel.AirXModelID, fresh_AF, exh_AF)
+                            minenthalpyeffectiveness = RatedEffectiveness(CurrentModel.TelbeNexModelID, fresh_AF, exh_AF)
                             If minenthalpyeffectiveness >= gTempUnit.MinEnthalpyEffectiveness / 100 And pressuredrop <> 0 And pressuredrop <= gTempUnit.MaxPressureDrop Then 'success 
                                 cboModels.Properties.Items.Add(New ListItem(CurrentModel.ID, CurrentModel.OEMModelName))
                             End If
@@ -534,7 +534,7 @@ Public Class ctrlUnitSelections
     ''' </summary>
     Public Sub StandardLeak()
 
-        Dim lOEMModel As AIRXData.AIRXOEMModels.OEMModel
+        Dim lOEMModel As TELBENEXData.AIRXOEMModels.OEMModel
         lOEMModel = ModuleData.MyLoadedOEMModelsCollection.OEMModel(gTempUnit.OEMmodel, True)
 
         Dim FanSetup As Integer
@@ -691,14 +691,14 @@ Public Class ctrlUnitSelections
 
             Case 3
                 gTempUnit.OutdoorPressure = RAPlenumPress + MBOutputs.SupPressDrop
-                gTempUnit.ExhaustPressure = ExhaustPlenumPress - MBOutputs.SupPressDrop
+                gTempUnit.ExhaustPressure = ExhaustPlenumPress - MBOutputs.ExhPressDrop
                 SBSupPress = RAPlenumPress
                 SSPress = gTempUnit.SupplyPressure
                 ESPress = ExhaustPlenumPress
                 SBExhPress = gTempUnit.ExhaustPressure
             Case 4
                 gTempUnit.OutdoorPressure = RAPlenumPress + MBOutputs.SupPressDrop
-                gTempUnit.ReturnPressure = SBExhPress + MBOutputs.SupPressDrop
+                gTempUnit.ReturnPressure = SBExhPress + MBOutputs.ExhPressDrop
                 SBSupPress = RAPlenumPress
                 SSPress = gTempUnit.SupplyPressure
                 SBExhPress = ExhaustPlenumPress
@@ -739,7 +739,7 @@ Public Class ctrlUnitSelections
         ' The values go into a new clsUnit rather than gTempUnit itself, so later edits to
         ' gTempUnit do not change the stored record. NewVersion is not assigned here, and
         ' btnReCalc_Click refuses records whose NewVersion is False.
-        Dim tempUnit As New AIRXData.clsUnit
+        Dim tempUnit As New TELBENEXData.clsUnit
         With tempUnit
             With gTempUnit
                 tempUnit.Cassette = .Cassette
@@ -785,7 +785,7 @@ Public Class ctrlUnitSelections
             End With
 
 
-            gProjectData.AIRXGlobalPD.ModelArrayList.Add(tempUnit)
+            gProjectData.TELBENEXGlobalPD.ModelArrayList.Add(tempUnit)
             gfChangesMade = True
         End With
 
@@ -804,13 +804,13 @@ Public Class ctrlUnitSelections
     ''' </summary>
     Private Sub insertModel(ByVal isNewUnit As Boolean, curRow As Integer) ' false edits an existing record
 
-        Dim tempUnit As AIRXData.clsUnit
+        Dim tempUnit As TELBENEXData.clsUnit
         If Not isNewUnit Then
             ' The edit path changes the record in place, so the grid shows the new values after
             ' the rebinding below.
-            tempUnit = gProjectData.AIRXGlobalPD.ModelArrayList(curRow) ' not a copy: changes to this record are reflected in the collection
+            tempUnit = gProjectData.TELBENEXGlobalPD.ModelArrayList(curRow) ' not a copy: changes to this record are reflected in the collection
         Else
-            tempUnit = New AIRXData.clsUnit
+            tempUnit = New TELBENEXData.clsUnit
         End If
 
         With tempUnit
@@ -860,7 +860,7 @@ Public Class ctrlUnitSelections
             End With
 
             If isNewUnit Then
-                gProjectData.AIRXGlobalPD.ModelArrayList.Add(tempUnit)
+                gProjectData.TELBENEXGlobalPD.ModelArrayList.Add(tempUnit)
             Else
                 ' When gfLoading is False these assignments fire the flow handlers, which write
                 ' the values back into gTempUnit.
@@ -869,7 +869,7 @@ Public Class ctrlUnitSelections
             End If
 
 
-            Me.txtUnitsCount.Text = gProjectData.AIRXGlobalPD.ModelArrayList.Count
+            Me.txtUnitsCount.Text = gProjectData.TELBENEXGlobalPD.ModelArrayList.Count
             gfChangesMade = True
             gfFans = False
             ' The tag is cleared so the next unit does not reuse it. Its handler also blanks
@@ -894,7 +894,7 @@ Public Class ctrlUnitSelections
     Public Sub TextChange()
 
         Select Case gloMethod
-            Case AirXGlobals.SelectionMethod.FromListOfAvailable 'gloMethod = 0
+            Case TelbeNexGlobals.SelectionMethod.FromListOfAvailable 'gloMethod = 0
                 Me.lblSugMinAirflow.Visible = True
                 Me.lblSugMaxAirflow.Visible = True
                 Me.txtMinSugAirflow.Visible = True
@@ -904,7 +904,7 @@ Public Class ctrlUnitSelections
                 Me.txtPressureDrop.Visible = False
                 Me.lblPressureDrop.Visible = False
                 Me.btnListAllowableUnits.Visible = False
-            Case AirXGlobals.SelectionMethod.BasedOnEffectiveness 'gloMethod = 2
+            Case TelbeNexGlobals.SelectionMethod.BasedOnEffectiveness 'gloMethod = 2
                 Me.lblSugMinAirflow.Visible = False
                 Me.lblSugMaxAirflow.Visible = False
                 Me.txtMinSugAirflow.Visible = False
@@ -914,7 +914,7 @@ Public Class ctrlUnitSelections
                 Me.txtPressureDrop.Visible = False
                 Me.lblPressureDrop.Visible = False
                 Me.btnListAllowableUnits.Visible = True
-            Case AirXGlobals.SelectionMethod.BasedOnPressureDrop 'gloMethod = 3
+            Case TelbeNexGlobals.SelectionMethod.BasedOnPressureDrop 'gloMethod = 3
                 Me.lblSugMinAirflow.Visible = False
                 Me.lblSugMaxAirflow.Visible = False
                 Me.txtMinSugAirflow.Visible = False
@@ -924,7 +924,7 @@ Public Class ctrlUnitSelections
                 Me.txtPressureDrop.Visible = True
                 Me.lblPressureDrop.Visible = True
                 Me.btnListAllowableUnits.Visible = True
-            Case AirXGlobals.SelectionMethod.BasedOnPressureDropAndEffectiveness 'gloMethod = 4
+            Case TelbeNexGlobals.SelectionMethod.BasedOnPressureDropAndEffectiveness 'gloMethod = 4
                 Me.lblSugMinAirflow.Visible = False
                 Me.lblSugMaxAirflow.Visible = False
                 Me.txtMinSugAirflow.Visible = False
@@ -934,7 +934,7 @@ Public Class ctrlUnitSelections
                 Me.txtPressureDrop.Visible = True
                 Me.lblPressureDrop.Visible = True
                 Me.btnListAllowableUnits.Visible = True
-            Case AirXGlobals.SelectionMethod.BasedOnAirflow 'gloMethod = 1
+            Case TelbeNexGlobals.SelectionMethod.BasedOnAirflow 'gloMethod = 1
                 Me.lblSugMinAirflow.Visible = False
                 Me.lblSugMaxAirflow.Visible = False
                 Me.txtMinSugAirflow.Visible = False
@@ -951,7 +951,7 @@ Public Class ctrlUnitSelections
     ''' <summary>
     ''' All labels are reset to regular first, so bold from the previous method does not remain.
     ''' </summary>
-    Public Sub BoldSelect(ByRef Index As AirXGlobals.SelectionMethod)
+    Public Sub BoldSelect(ByRef Index As TelbeNexGlobals.SelectionMethod)
 
 
         'Bolds labels of important text
@@ -961,17 +961,17 @@ Public Class ctrlUnitSelections
         Me.lblPressureDrop.Font = New System.Drawing.Font(lblPressureDrop.Font, System.Drawing.FontStyle.Regular)
 
         Select Case Index
-            Case AirXGlobals.SelectionMethod.FromListOfAvailable
+            Case TelbeNexGlobals.SelectionMethod.FromListOfAvailable
 
                 Exit Sub
-            Case AirXGlobals.SelectionMethod.BasedOnAirflow
+            Case TelbeNexGlobals.SelectionMethod.BasedOnAirflow
                 Me.lblSupplyRate.Font = New System.Drawing.Font(lblSupplyRate.Font, System.Drawing.FontStyle.Bold)
                 Me.lblExhaustRate.Font = New System.Drawing.Font(lblExhaustRate.Font, System.Drawing.FontStyle.Bold)
-            Case AirXGlobals.SelectionMethod.BasedOnEffectiveness
+            Case TelbeNexGlobals.SelectionMethod.BasedOnEffectiveness
                 Me.lblEffectiveness.Font = New System.Drawing.Font(lblEffectiveness.Font, System.Drawing.FontStyle.Bold)
-            Case AirXGlobals.SelectionMethod.BasedOnPressureDrop
+            Case TelbeNexGlobals.SelectionMethod.BasedOnPressureDrop
                 Me.lblPressureDrop.Font = New System.Drawing.Font(lblPressureDrop.Font, System.Drawing.FontStyle.Bold)
-            Case AirXGlobals.SelectionMethod.BasedOnPressureDropAndEffectiveness
+            Case TelbeNexGlobals.SelectionMethod.BasedOnPressureDropAndEffectiveness
                 Me.lblEffectiveness.Font = New System.Drawing.Font(lblEffectiveness.Font, System.Drawing.FontStyle.Bold)
                 Me.lblPressureDrop.Font = New System.Drawing.Font(lblPressureDrop.Font, System.Drawing.FontStyle.Bold)
         End Select
@@ -985,14 +985,14 @@ Public Class ctrlUnitSelections
         gloChkSensible = chkSensible.Checked
         If gloExpandedVersion Then
             If chkSensible.Checked = False Then
-                For Each copyModel As AIRXData.clsUnit In (gProjectData.AIRXGlobalPD.ModelArrayList)
+                For Each copyModel As TELBENEXData.clsUnit In (gProjectData.TELBENEXGlobalPD.ModelArrayList)
                     copyModel.Sensible = False
                 Next
                 gfLoading = True
                 RefreshBinding()
                 gfLoading = False
             Else
-                For Each copyModel As AIRXData.clsUnit In (gProjectData.AIRXGlobalPD.ModelArrayList)
+                For Each copyModel As TELBENEXData.clsUnit In (gProjectData.TELBENEXGlobalPD.ModelArrayList)
                     copyModel.Sensible = True
                 Next
                 gfLoading = True
@@ -1012,7 +1012,7 @@ Public Class ctrlUnitSelections
         ' removes the item from the bound project list.
         If Not Me.gvwUnits.FocusedRowHandle = Int32.MinValue Then
             Me.gvwUnits.DeleteRow(Me.gvwUnits.FocusedRowHandle)
-            Me.txtUnitsCount.Text = gProjectData.AIRXGlobalPD.ModelArrayList.Count.ToString
+            Me.txtUnitsCount.Text = gProjectData.TELBENEXGlobalPD.ModelArrayList.Count.ToString
             Dim idx As Integer
             ' After a delete the grid focuses a neighbouring row, if any, and its values are
             ' loaded into the input boxes.
@@ -1046,14 +1046,14 @@ Public Class ctrlUnitSelections
             DevExpress.XtraEditors.XtraMessageBox.Show("Please enter Flow Values before adding unit", "Add Unit Error", MessageBoxButtons.OK, MessageBoxIcon.None)
             Exit Sub
         End If
-        Dim imodel As AIRXData.AIRXOEMModels.OEMModel
+        Dim imodel As TELBENEXData.AIRXOEMModels.OEMModel
         ' The ListItem key is the OEM model ID, the same key that ListAll stores.
         imodel = ModuleData.MyLoadedOEMModelsCollection.OEMModel(CType(Me.cboModels.EditValue, ListItem).key, True)
 
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
         ' StandardLeak reads gsLeakageModel as the model for the leakage calculation.
-        gsLeakageModel = imodel.AirXModelID
+        gsLeakageModel = imodel.TelbeNexModelID
         gsLeakageModelName = Me.cboModels.Text
 
         AddUnit(imodel, True, -1)
@@ -1068,15 +1068,15 @@ Public Class ctrlUnitSelections
     ''' Shared by Add and ReCalc. It validates the flows, sets up gTempUnit from the model, then
     ''' either opens a pressure dialog or calculates leakage directly.
     ''' </summary>
-    Private Sub AddUnit(imodel As AIRXData.AIRXOEMModels.OEMModel, isNewUnit As Boolean, curRow As Integer)
+    Private Sub AddUnit(imodel As TELBENEXData.AIRXOEMModels.OEMModel, isNewUnit As Boolean, curRow As Integer)
 
-        Dim tempUnit As AIRXData.clsUnit
+        Dim tempUnit As TELBENEXData.clsUnit
         Dim msg As String
         Dim title As String
 
         'Backup orientation selection if the unit is to be edited
         If isNewUnit = False Then
-            tempUnit = gProjectData.AIRXGlobalPD.ModelArrayList(curRow)
+            tempUnit = gProjectData.TELBENEXGlobalPD.ModelArrayList(curRow)
             gbRAPlenumS = tempUnit.RAPlenumS
             gbOAPlenumS = tempUnit.OAPlenumS
             gTempUnit.FanSetup = tempUnit.FanSetup
@@ -1126,7 +1126,7 @@ Public Class ctrlUnitSelections
             ' The text converts implicitly here, so the box must hold a number. An empty string
             ' fails the conversion.
             gTempUnit.FanEfficiency = Me.txtFanEff.Text
-            gTempUnit.Cassette = imodel.AirXModelID
+            gTempUnit.Cassette = imodel.TelbeNexModelID
             gTempUnit.OEMmodel = imodel.ID
             gTempUnit.OEMmodelName = imodel.OEMModelName
             gTempUnit.Wheels = imodel.Wheels
@@ -1137,7 +1137,7 @@ Public Class ctrlUnitSelections
             ' For these customers the fan setup and plenum flags come from the model data. For
             ' others, a new unit gets 3 for channel matrix or 1 otherwise, and an edited unit
             ' keeps the FanSetup restored above.
-            If ModuleData.MyLoadedCustomer.AIRXCustomerName = "airxthybar" Or ModuleData.MyLoadedCustomer.AIRXCustomerName = "Mivoto" Then 'default fan setup comes from the model data files
+            If ModuleData.MyLoadedCustomer.TELBENEXCustomerName = "airxthybar" Or ModuleData.MyLoadedCustomer.TELBENEXCustomerName = "Mivoto" Then 'default fan setup comes from the model data files
                 Select Case imodel.FanSetup
                     Case "pull-pull"
                         gTempUnit.FanSetup = 1
@@ -1286,7 +1286,7 @@ Public Class ctrlUnitSelections
             gTempUnit.WinterExhaustSCFM = (gloAirDensity / 0.075) * gTempUnit.ExhaustReturnFlow
             ' Only the flow-filtered methods lose their list. Loading a row from the grid sets
             ' inMouseClick so that does not wipe the list.
-            If gloMethod > AirXGlobals.SelectionMethod.FromListOfAvailable And Not inMouseClick Then
+            If gloMethod > TelbeNexGlobals.SelectionMethod.FromListOfAvailable And Not inMouseClick Then
                 Me.cboModels.Properties.Items.Clear()
                 Me.btnAddUnits.Enabled = False
             End If
@@ -1312,7 +1312,7 @@ Public Class ctrlUnitSelections
         Dim msg As String
         Dim title As String
         If gloJimSpecial = False Or gloBedeSpecial = False Then
-            If gloMethod = AirXGlobals.SelectionMethod.FromListOfAvailable Then
+            If gloMethod = TelbeNexGlobals.SelectionMethod.FromListOfAvailable Then
                 ' This clamp applies only when listing all units. MaxFlow and MinFlow are
                 ' display-unit strings, and Val reads an empty one as 0.
                 If Val(Me.txtExhAF.Text) > Val(Me.MaxFlow) Then
@@ -1341,7 +1341,7 @@ Public Class ctrlUnitSelections
             gTempUnit.FreshSupplyFlow = DisplayToVolumeFlow(CStr(Val(Me.txtFAFlow.Text)))
             gTempUnit.FreshSCFM = (gloAirDensity / 0.075) * gTempUnit.FreshSupplyFlow
             gTempUnit.WinterFreshSCFM = (gloAirDensity / 0.075) * gTempUnit.FreshSupplyFlow 'fresh air scfm at winter rating conditions
-            If gloMethod > AirXGlobals.SelectionMethod.FromListOfAvailable And Not inMouseClick Then
+            If gloMethod > TelbeNexGlobals.SelectionMethod.FromListOfAvailable And Not inMouseClick Then
                 Me.cboModels.Properties.Items.Clear()
                 Me.btnAddUnits.Enabled = False
             End If
@@ -1364,7 +1364,7 @@ Public Class ctrlUnitSelections
         Dim msg As String
         Dim title As String
         If gloJimSpecial = False Or gloBedeSpecial = False Then
-            If gloMethod = AirXGlobals.SelectionMethod.FromListOfAvailable Then
+            If gloMethod = TelbeNexGlobals.SelectionMethod.FromListOfAvailable Then
                 If Val(Me.txtFAFlow.Text) > Val(Me.MaxFlow) Then
                     Me.txtFAFlow.Text = Val(Me.MaxFlow).ToString("0")
                     msg = "Fresh air flow rate was out of range!"
@@ -1457,11 +1457,11 @@ Public Class ctrlUnitSelections
 
     Private Sub txtMaxSugAirflow_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMaxSugAirflow.EditValueChanged
         If Not gfLoading Then
-            mTempVal.MinSuggestedFlow = DisplayToVolumeFlow(CStr(Val(Me.txtMinSugAirflow.Text)))
+            mTempVal.MaxSuggestedFlow = DisplayToVolumeFlow(CStr(Val(Me.txtMaxSugAirflow.Text)))
         End If
     End Sub
     Private Sub cboModels_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboModels.SelectedIndexChanged
-        Dim CurrentModel As AIRXData.AIRXOEMModels.OEMModel
+        Dim CurrentModel As TELBENEXData.AIRXOEMModels.OEMModel
         If Me.cboModels.EditValue Is Nothing Then
             'No Values in the Models cbo
             Me.btnAddUnits.Enabled = False
@@ -1485,8 +1485,8 @@ Public Class ctrlUnitSelections
 
         ' Limits and default flows are loaded only when listing all units. The other methods keep
         ' the flows the user typed, since those flows selected the model.
-        If gloMethod = AirXGlobals.SelectionMethod.FromListOfAvailable Then 'Show Model Limits
-            Dim CurrentAirXModel As AIRXData.AIRXModels.Model = ModuleData.MyLoadedModelsCollection.Model(CurrentModel.AirXModelID, True)
+        If gloMethod = TelbeNexGlobals.SelectionMethod.FromListOfAvailable Then 'Show Model Limits
+            Dim CurrentAirXModel As TELBENEXData.TELBENEXModels.Model = ModuleData.MyLoadedModelsCollection.Model(CurrentModel.TelbeNexModelID, True)
             ' Entries whose text starts with "*" clear the flow and limit boxes instead of loading
             ' limits. btnAddUnits_Click also refuses them.
             If Me.cboModels.Text.Substring(0, 1) = "*" Then
@@ -1589,7 +1589,7 @@ Public Class ctrlUnitSelections
 
         Call BoldSelect(gloMethod)
         'Populate the models list when listing all available units
-        If gloMethod = AirXGlobals.SelectionMethod.FromListOfAvailable Then
+        If gloMethod = TelbeNexGlobals.SelectionMethod.FromListOfAvailable Then
             ' ListAll must run after the text resets above. Those resets fire handlers that clear
             ' cboModels when not loading.
             Call ListAll(gloMethod)
@@ -1656,11 +1656,11 @@ Public Class ctrlUnitSelections
 
     Private Sub btnReCalc_Click(sender As System.Object, e As System.EventArgs) Handles btnReCalc.Click
         Dim rowtoSelect As Integer = gvwUnits.FocusedRowHandle
-        Dim ImodelClass As AIRXData.AIRXOEMModels.OEMModel
-        Dim ImodelRecord As AIRXData.clsUnit
+        Dim ImodelClass As TELBENEXData.AIRXOEMModels.OEMModel
+        Dim ImodelRecord As TELBENEXData.clsUnit
         ' The focused row handle is used directly as the list index. This matches only while the
         ' grid is not sorted.
-        ImodelRecord = gProjectData.AIRXGlobalPD.ModelArrayList(rowtoSelect)
+        ImodelRecord = gProjectData.TELBENEXGlobalPD.ModelArrayList(rowtoSelect)
         If Not ImodelRecord.NewVersion Then
             MessageBox.Show("Recalculate function is not available for units saved in a previous version. To use Recalculate for this unit please delete and re-add it", _
                             "Recalculate Error", MessageBoxButtons.OK)
@@ -1686,7 +1686,7 @@ Public Class ctrlUnitSelections
 
         ImodelClass = ModuleData.MyLoadedOEMModelsCollection.OEMModel(Me.gvwUnits.GetRowCellValue(rowtoSelect, Me.colModel).ToString)
 
-        gsLeakageModel = ImodelClass.AirXModelID
+        gsLeakageModel = ImodelClass.TelbeNexModelID
         gsLeakageModelName = Me.gvwUnits.GetRowCellValue(rowtoSelect, Me.colModel).ToString
         'run Calc  based on flow entered in text boxes
         AddUnit(ImodelClass, False, rowtoSelect)

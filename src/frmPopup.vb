@@ -6,18 +6,18 @@ Public Class frmPopup
         InitializeComponent()
 
         Me.PanelControl1.Controls.Add(ControlToAdd)
-        Me.Text = DirectCast(ControlToAdd, AirXBaseForm).Title
+        Me.Text = DirectCast(ControlToAdd, TelbeNexBaseForm).Title
 
         Me.ClientSize = ControlToAdd.Size
         ' Add any initialization after the InitializeComponent() call.
 
-        For Each butt As Control In DirectCast(ControlToAdd, AirXBaseForm).CloseButtons
+        For Each butt As Control In DirectCast(ControlToAdd, TelbeNexBaseForm).CloseButtons
             AddHandler CType(butt, DevExpress.XtraEditors.SimpleButton).Click, AddressOf CloseMe
         Next
     End Sub
 
     Private Sub frmPopup_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim CurrControl As AirXBaseForm = Me.PanelControl1.Controls(0)
+        Dim CurrControl As TelbeNexBaseForm = Me.PanelControl1.Controls(0)
         ' For these three panels a close always goes through: a refused close reports Cancel, and
         ' CanClose is reset so the check below lets the form shut.
         If CurrControl.Name = "ctrlDiagram" Or CurrControl.Name = "ctrlPurge" Or CurrControl.Name = "ctrlSwitchOEMs" Then
@@ -37,7 +37,7 @@ Public Class frmPopup
 
 
     Public Sub CloseMe(ByVal sender As Object, ByVal e As EventArgs)
-        Dim CurrControl As AirXBaseForm = Me.PanelControl1.Controls(0)
+        Dim CurrControl As TelbeNexBaseForm = Me.PanelControl1.Controls(0)
         ' A ctrlPreheat panel closes from its buttons only while closeFrm is set; any other panel
         ' closes at once.
         If CurrControl.Name = "ctrlPreheat" Then

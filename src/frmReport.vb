@@ -9,12 +9,12 @@ Public Class frmReport
         ControlToAdd.Dock = DockStyle.Fill
 
         Me.PanelControl1.Controls.Add(ControlToAdd)
-        Me.Text = DirectCast(ControlToAdd, AirXBaseForm).Title
+        Me.Text = DirectCast(ControlToAdd, TelbeNexBaseForm).Title
         Me.ClientSize = ControlToAdd.Size
 
         ' Add any initialization after the InitializeComponent() call.
 
-        For Each butt As Control In DirectCast(ControlToAdd, AirXBaseForm).CloseButtons
+        For Each butt As Control In DirectCast(ControlToAdd, TelbeNexBaseForm).CloseButtons
             AddHandler CType(butt, DevExpress.XtraEditors.SimpleButton).Click, AddressOf CloseMe
         Next
 
@@ -27,7 +27,7 @@ Public Class frmReport
     Private Sub frmReport_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The hosted panel must be the first child of PanelControl1; while its CanClose is False,
         ' every close is cancelled.
-        Dim CurrControl As AirXBaseForm = Me.PanelControl1.Controls(0)
+        Dim CurrControl As TelbeNexBaseForm = Me.PanelControl1.Controls(0)
         If CurrControl.CanClose = False Then
             e.Cancel = True
         Else

@@ -21,7 +21,7 @@ Public Class frmUpdate
 
         Cursor = Cursors.WaitCursor
 
-        Using s As New AirXDataService.AIRXDataService
+        Using s As New TelbeNexDataService.TELBENEXDataService
             s.Url = txtUpdateURL.Text
 
             Try
@@ -40,7 +40,7 @@ Public Class frmUpdate
                 doc = New Xml.XmlDocument
                 doc.LoadXml(xml.OuterXml)
                 If Not xml Is Nothing Then
-                    AIRXXML.IO.GetConfigDataFromDocument(MyModel, doc, GetType(AIRXData.ModelsCollection))
+                    AIRXXML.IO.GetConfigDataFromDocument(MyModel, doc, GetType(TELBENEXData.ModelsCollection))
                 End If
                 xml = Nothing
 
@@ -57,7 +57,7 @@ Public Class frmUpdate
                 doc = New Xml.XmlDocument
                 doc.LoadXml(xml.OuterXml)
                 If Not xml Is Nothing Then
-                    AIRXXML.IO.GetConfigDataFromDocument(MyCities, doc, GetType(AIRXData.CitiesCollection))
+                    AIRXXML.IO.GetConfigDataFromDocument(MyCities, doc, GetType(TELBENEXData.CitiesCollection))
                 End If
                 xml = Nothing
 
@@ -70,11 +70,11 @@ Public Class frmUpdate
                 Dim xml As Xml.XmlNode
                 Dim doc As Xml.XmlDocument
                 xml = Nothing
-                xml = s.GetOEMModels(ModuleData.MyLoadedCustomer.AIRXCompanyRegCode.ToString)
+                xml = s.GetOEMModels(ModuleData.MyLoadedCustomer.TELBENEXCompanyRegCode.ToString)
                 doc = New Xml.XmlDocument
                 doc.LoadXml(xml.OuterXml)
                 If Not doc Is Nothing Then
-                    AIRXXML.IO.GetConfigDataFromDocument(MyOEMModel, doc, GetType(AIRXData.OEMModelsCollection))
+                    AIRXXML.IO.GetConfigDataFromDocument(MyOEMModel, doc, GetType(TELBENEXData.OEMModelsCollection))
                 End If
                 xml = Nothing
 
@@ -87,8 +87,8 @@ Public Class frmUpdate
         dTable.Columns.Add("UpdateName", GetType(String), "")
         dTable.Columns.Add("UpdateType", GetType(String), "")
 
-        If TypeOf MyCities Is AIRXData.CitiesCollection Then
-            For Each City As AIRXData.AIRXCities.City In CType(MyCities, AIRXData.CitiesCollection).CityArrayList
+        If TypeOf MyCities Is TELBENEXData.CitiesCollection Then
+            For Each City As TELBENEXData.AIRXCities.City In CType(MyCities, TELBENEXData.CitiesCollection).CityArrayList
                 dRow = dTable.Rows.Add()
                 With dRow
                     .Item("UpdateName") = City.City
@@ -97,8 +97,8 @@ Public Class frmUpdate
             Next
         End If
 
-        If TypeOf MyModel Is AIRXData.ModelsCollection Then
-            For Each Model As AIRXData.AIRXModels.Model In CType(MyModel, AIRXData.ModelsCollection).ModelArrayList
+        If TypeOf MyModel Is TELBENEXData.ModelsCollection Then
+            For Each Model As TELBENEXData.TELBENEXModels.Model In CType(MyModel, TELBENEXData.ModelsCollection).ModelArrayList
                 dRow = dTable.Rows.Add()
                 With dRow
                     .Item("UpdateName") = Model.ModelName
@@ -107,8 +107,8 @@ Public Class frmUpdate
             Next
         End If
 
-        If TypeOf MyOEMModel Is AIRXData.OEMModelsCollection Then
-            For Each OEMModel As AIRXData.AIRXOEMModels.OEMModel In CType(MyOEMModel, AIRXData.OEMModelsCollection).OEMModelArrayList
+        If TypeOf MyOEMModel Is TELBENEXData.OEMModelsCollection Then
+            For Each OEMModel As TELBENEXData.AIRXOEMModels.OEMModel In CType(MyOEMModel, TELBENEXData.OEMModelsCollection).OEMModelArrayList
                 dRow = dTable.Rows.Add()
                 With dRow
                     .Item("UpdateName") = OEMModel.OEMModelName
@@ -122,23 +122,23 @@ Public Class frmUpdate
     End Sub
 
     Private Sub btnUpdate_Click(sender As Object, e As EventArgs) Handles btnUpdate.Click
-        If Not TypeOf (MyCities) Is AIRXData.CitiesCollection And Not TypeOf (MyModel) Is AIRXData.ModelsCollection Then
+        If Not TypeOf (MyCities) Is TELBENEXData.CitiesCollection And Not TypeOf (MyModel) Is TELBENEXData.ModelsCollection Then
             DevExpress.XtraEditors.XtraMessageBox.Show(Main.lafmc, "No Updates Are in The List", Main.title, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
 
         Dim EmptyItems As Integer = 0
 
-        If TypeOf (MyCities) Is AIRXData.CitiesCollection Then
-            If CType(MyCities, AIRXData.CitiesCollection).CityArrayList.Count < 1 Then EmptyItems += 1
+        If TypeOf (MyCities) Is TELBENEXData.CitiesCollection Then
+            If CType(MyCities, TELBENEXData.CitiesCollection).CityArrayList.Count < 1 Then EmptyItems += 1
         End If
 
-        If TypeOf (MyModel) Is AIRXData.ModelsCollection Then
-            If CType(MyModel, AIRXData.ModelsCollection).ModelArrayList.Count < 1 Then EmptyItems += 1
+        If TypeOf (MyModel) Is TELBENEXData.ModelsCollection Then
+            If CType(MyModel, TELBENEXData.ModelsCollection).ModelArrayList.Count < 1 Then EmptyItems += 1
         End If
 
-        If TypeOf (MyOEMModel) Is AIRXData.OEMModelsCollection Then
-            If CType(MyOEMModel, AIRXData.OEMModelsCollection).OEMModelArrayList.Count < 1 Then EmptyItems += 1
+        If TypeOf (MyOEMModel) Is TELBENEXData.OEMModelsCollection Then
+            If CType(MyOEMModel, TELBENEXData.OEMModelsCollection).OEMModelArrayList.Count < 1 Then EmptyItems += 1
         End If
 
         If EmptyItems = 3 Then
@@ -162,7 +162,7 @@ Public Class frmUpdate
 #Region "Automatic Updates"
     Private Sub DoAutoUpdate()
 
-        ModuleData.AIRXAppConfig.LastUpdateCheck = Now
+        ModuleData.TELBENEXAppConfig.LastUpdateCheck = Now
         CType(GroupControl4.Controls.Find("AutoUpdateStatus", True)(0), Label).Text = "Checking for updates..."
         ProgressBarControl2.Position = 0
         ProgressBarControl2.Properties.Minimum = 0
@@ -188,7 +188,7 @@ Public Class frmUpdate
     Private Function CheckAutoUpdateAvail() As Boolean
         Cursor = Cursors.WaitCursor
 
-        Using s As New AirXDataService.AIRXDataService
+        Using s As New TelbeNexDataService.TELBENEXDataService
 
             Try
                 'Check to see if Web method could be reached
@@ -205,7 +205,7 @@ Public Class frmUpdate
                 doc = New Xml.XmlDocument
                 doc.LoadXml(xml.OuterXml)
                 If Not xml Is Nothing Then
-                    AIRXXML.IO.GetConfigDataFromDocument(MyModel, doc, GetType(AIRXData.ModelsCollection))
+                    AIRXXML.IO.GetConfigDataFromDocument(MyModel, doc, GetType(TELBENEXData.ModelsCollection))
                 End If
                 xml = Nothing
 
@@ -222,7 +222,7 @@ Public Class frmUpdate
                 doc = New Xml.XmlDocument
                 doc.LoadXml(xml.OuterXml)
                 If Not xml Is Nothing Then
-                    AIRXXML.IO.GetConfigDataFromDocument(MyCities, doc, GetType(AIRXData.CitiesCollection))
+                    AIRXXML.IO.GetConfigDataFromDocument(MyCities, doc, GetType(TELBENEXData.CitiesCollection))
                 End If
                 xml = Nothing
 
@@ -235,11 +235,11 @@ Public Class frmUpdate
                 Dim xml As Xml.XmlNode
                 Dim doc As Xml.XmlDocument
                 xml = Nothing
-                xml = s.GetOEMModels(ModuleData.MyLoadedCustomer.AIRXCompanyRegCode.ToString)
+                xml = s.GetOEMModels(ModuleData.MyLoadedCustomer.TELBENEXCompanyRegCode.ToString)
                 doc = New Xml.XmlDocument
                 doc.LoadXml(xml.OuterXml)
                 If Not xml Is Nothing Then
-                    AIRXXML.IO.GetConfigDataFromDocument(MyOEMModel, doc, GetType(AIRXData.OEMModelsCollection))
+                    AIRXXML.IO.GetConfigDataFromDocument(MyOEMModel, doc, GetType(TELBENEXData.OEMModelsCollection))
                 End If
                 xml = Nothing
 
@@ -248,22 +248,22 @@ Public Class frmUpdate
             End Try
         End Using
 
-        If Not TypeOf (MyCities) Is AIRXData.CitiesCollection And Not TypeOf (MyModel) Is AIRXData.ModelsCollection Then
+        If Not TypeOf (MyCities) Is TELBENEXData.CitiesCollection And Not TypeOf (MyModel) Is TELBENEXData.ModelsCollection Then
             Return 0
         Else
 
             Dim EmptyItems As Integer = 0
 
-            If TypeOf (MyCities) Is AIRXData.CitiesCollection Then
-                If CType(MyCities, AIRXData.CitiesCollection).CityArrayList.Count < 1 Then EmptyItems += 1
+            If TypeOf (MyCities) Is TELBENEXData.CitiesCollection Then
+                If CType(MyCities, TELBENEXData.CitiesCollection).CityArrayList.Count < 1 Then EmptyItems += 1
             End If
 
-            If TypeOf (MyModel) Is AIRXData.ModelsCollection Then
-                If CType(MyModel, AIRXData.ModelsCollection).ModelArrayList.Count < 1 Then EmptyItems += 1
+            If TypeOf (MyModel) Is TELBENEXData.ModelsCollection Then
+                If CType(MyModel, TELBENEXData.ModelsCollection).ModelArrayList.Count < 1 Then EmptyItems += 1
             End If
 
-            If TypeOf (MyOEMModel) Is AIRXData.OEMModelsCollection Then
-                If CType(MyOEMModel, AIRXData.OEMModelsCollection).OEMModelArrayList.Count < 1 Then EmptyItems += 1
+            If TypeOf (MyOEMModel) Is TELBENEXData.OEMModelsCollection Then
+                If CType(MyOEMModel, TELBENEXData.OEMModelsCollection).OEMModelArrayList.Count < 1 Then EmptyItems += 1
             End If
 
             If EmptyItems = 3 Then
@@ -278,89 +278,89 @@ Public Class frmUpdate
     Private Sub PerformUpdate()
         Cursor = Cursors.WaitCursor
 
-        If TypeOf MyCities Is AIRXData.CitiesCollection Then
+        If TypeOf MyCities Is TELBENEXData.CitiesCollection Then
             If Not chkRemoveCustomItems.Checked Then
                 Dim MyCities2 = New Object
 
-                MyCities2 = AIRXXML.IO.GetConfigData("Cities.xml", GetType(AIRXData.CitiesCollection), True)
-                If TypeOf MyCities2 Is AIRXData.CitiesCollection Then
-                    For Each City As AIRXData.AIRXCities.City In CType(MyCities2, AIRXData.CitiesCollection).CityArrayList
+                MyCities2 = AIRXXML.IO.GetConfigData("Cities.xml", GetType(TELBENEXData.CitiesCollection), True)
+                If TypeOf MyCities2 Is TELBENEXData.CitiesCollection Then
+                    For Each City As TELBENEXData.AIRXCities.City In CType(MyCities2, TELBENEXData.CitiesCollection).CityArrayList
                         If City.IsCustom Then
-                            CType(MyCities, AIRXData.CitiesCollection).AddCity(City)
+                            CType(MyCities, TELBENEXData.CitiesCollection).AddCity(City)
                         End If
                     Next
                 End If
             End If
 
-            If CType(MyCities, AIRXData.CitiesCollection).CityArrayList.Count > 0 Then
-                AIRXXML.IO.SaveConfigData("Cities.xml", MyCities, GetType(AIRXData.CitiesCollection), True)
+            If CType(MyCities, TELBENEXData.CitiesCollection).CityArrayList.Count > 0 Then
+                AIRXXML.IO.SaveConfigData("Cities.xml", MyCities, GetType(TELBENEXData.CitiesCollection), True)
                 Logger.WriteToLog("Cities data downloaded successfully.")
             End If
             ModuleData.MyLoadedCitiesCollection = MyCities
-            CType(MyCities, AIRXData.CitiesCollection).ClearCities()
+            CType(MyCities, TELBENEXData.CitiesCollection).ClearCities()
             ProgressBarControl2.PerformStep()
         End If
 
-        If TypeOf MyModel Is AIRXData.ModelsCollection Then
+        If TypeOf MyModel Is TELBENEXData.ModelsCollection Then
             If Not chkRemoveCustomItems.Checked Then
                 Dim MyModel2 = New Object
 
-                MyModel2 = AIRXXML.IO.GetConfigData("Models.xml", GetType(AIRXData.ModelsCollection), True)
-                If TypeOf MyModel2 Is AIRXData.ModelsCollection Then
-                    For Each Model As AIRXData.AIRXModels.Model In CType(MyModel2, AIRXData.ModelsCollection).ModelArrayList
+                MyModel2 = AIRXXML.IO.GetConfigData("Models.xml", GetType(TELBENEXData.ModelsCollection), True)
+                If TypeOf MyModel2 Is TELBENEXData.ModelsCollection Then
+                    For Each Model As TELBENEXData.TELBENEXModels.Model In CType(MyModel2, TELBENEXData.ModelsCollection).ModelArrayList
                         If Model.IsCustom Then
-                            CType(MyModel, AIRXData.ModelsCollection).AddModel(Model)
+                            CType(MyModel, TELBENEXData.ModelsCollection).AddModel(Model)
                         End If
                     Next
                 End If
             End If
-            If CType(MyModel, AIRXData.ModelsCollection).ModelArrayList.Count > 0 Then
-                AIRXXML.IO.SaveConfigData("Models.xml", MyModel, GetType(AIRXData.ModelsCollection), True)
+            If CType(MyModel, TELBENEXData.ModelsCollection).ModelArrayList.Count > 0 Then
+                AIRXXML.IO.SaveConfigData("Models.xml", MyModel, GetType(TELBENEXData.ModelsCollection), True)
                 Logger.WriteToLog("Models data downloaded successfully.")
             End If
             ModuleData.MyLoadedModelsCollection = MyModel
-            CType(MyModel, AIRXData.ModelsCollection).ClearModels()
+            CType(MyModel, TELBENEXData.ModelsCollection).ClearModels()
             ProgressBarControl2.PerformStep()
         End If
 
-        If TypeOf MyOEMModel Is AIRXData.OEMModelsCollection Then
+        If TypeOf MyOEMModel Is TELBENEXData.OEMModelsCollection Then
             If Not chkRemoveCustomItems.Checked Then
 
                 Dim MyOEMModel2 = New Object
 
-                MyOEMModel2 = AIRXXML.IO.GetConfigData(String.Format("OEMModels_{0}.xml", ModuleData.MyLoadedCustomer.AIRXCompanyRegCode), GetType(AIRXData.OEMModelsCollection), True)
+                MyOEMModel2 = AIRXXML.IO.GetConfigData(String.Format("OEMModels_{0}.xml", ModuleData.MyLoadedCustomer.TELBENEXCompanyRegCode), GetType(TELBENEXData.OEMModelsCollection), True)
 
-                If TypeOf MyOEMModel2 Is AIRXData.OEMModelsCollection Then
-                    For Each Model As AIRXData.AIRXOEMModels.OEMModel In CType(MyOEMModel2, AIRXData.OEMModelsCollection).OEMModelArrayList
+                If TypeOf MyOEMModel2 Is TELBENEXData.OEMModelsCollection Then
+                    For Each Model As TELBENEXData.AIRXOEMModels.OEMModel In CType(MyOEMModel2, TELBENEXData.OEMModelsCollection).OEMModelArrayList
                         If Model.IsCustom Then
-                            CType(MyOEMModel, AIRXData.OEMModelsCollection).AddModel(Model)
+                            CType(MyOEMModel, TELBENEXData.OEMModelsCollection).AddModel(Model)
                         End If
                     Next
                 End If
             End If
-            If CType(MyOEMModel, AIRXData.OEMModelsCollection).OEMModelArrayList.Count > 0 Then
-                AIRXXML.IO.SaveConfigData(String.Format("OEMModels_{0}.xml", ModuleData.MyLoadedCustomer.AIRXCompanyRegCode), MyOEMModel, GetType(AIRXData.OEMModelsCollection), True)
+            If CType(MyOEMModel, TELBENEXData.OEMModelsCollection).OEMModelArrayList.Count > 0 Then
+                AIRXXML.IO.SaveConfigData(String.Format("OEMModels_{0}.xml", ModuleData.MyLoadedCustomer.TELBENEXCompanyRegCode), MyOEMModel, GetType(TELBENEXData.OEMModelsCollection), True)
                 Logger.WriteToLog("OEMModels data downloaded successfully.")
             End If
             ModuleData.MyLoadedOEMModelsCollection = MyOEMModel
-            CType(MyOEMModel, AIRXData.OEMModelsCollection).ClearModels()
+            CType(MyOEMModel, TELBENEXData.OEMModelsCollection).ClearModels()
             ProgressBarControl2.PerformStep()
         End If
 
         Try
-            Dim MyServerVersion As AIRXData.AIRXVersions.Versions = GlobalFunctions.GetServerVersion(ModuleData.AIRXAppConfig.CurrentVersionNumber)
-            ModuleData.AIRXAppConfig.CurrentVersionNumber = MyServerVersion.VersionNumber
+            Dim MyServerVersion As TELBENEXData.TELBENEXVersions.Versions = GlobalFunctions.GetServerVersion(ModuleData.TELBENEXAppConfig.CurrentVersionNumber)
+            ModuleData.TELBENEXAppConfig.CurrentVersionNumber = MyServerVersion.VersionNumber
         Catch ex As Exception
         End Try
 
-        If TypeOf ModuleData.AIRXAppConfig Is AIRXData.AIRXAppConfig Then
-            ModuleData.AIRXAppConfig.LastUpdate = DateTime.Now
+        If TypeOf ModuleData.TELBENEXAppConfig Is TELBENEXData.TELBENEXAppConfig Then
+            ModuleData.TELBENEXAppConfig.LastUpdate = DateTime.Now
         Else
-            ModuleData.AIRXAppConfig = New AIRXData.AIRXAppConfig()
-            ModuleData.AIRXAppConfig.LastUpdate = DateTime.Now
+            ModuleData.TELBENEXAppConfig = New TELBENEXData.TELBENEXAppConfig()
+            ModuleData.TELBENEXAppConfig.LastUpdate = DateTime.Now
         End If
 
-        AIRXXML.IO.SaveConfigData("AIRXAppConfig.xml", ModuleData.AIRXAppConfig, GetType(AIRXData.AIRXAppConfig), True)
+        AIRXXML.IO.SaveConfigData("AIRXAppConfig.xml", ModuleData.TELBENEXAppConfig, GetType(TELBENEXData.TELBENEXAppConfig), True)
         CType(GroupControl3.Controls.Find("txtLastUpdate", True)(0), Label).Text = DateTime.Now.ToShortDateString & " " & DateTime.Now.ToShortTimeString()
         If Auto = False Then
             CType(grdUpdatesAvail.DataSource, DataTable).Clear()
