@@ -528,7 +528,7 @@ Public Class GlobalFunctions
         ' Get newest Models where CustomerID = 1
         ' Exclude Models where Model.Id like '%CustomerID%customer.id%'
         ' Download all custom Models for Customer
-        ' Download AIRXAppConfig.xml file and set RegCode
+        ' Download TELBENEXAppConfig.xml file and set RegCode
         ' Download AIRXVersions & set Version  in AIRXApp Config
         ' Load Customer Files from file
 
@@ -609,7 +609,6 @@ Public Class GlobalFunctions
                 End If
                 ' Sync the loaded models data and the downloaded models data
                 MyLoadedOEMModelsCollection = lOEMModels
-                DirectCast(lOEMModels, TELBENEXData.OEMModelsCollection).ClearModels()
             End If
 
             ' Models are fetched only when the server version reports a Model or ModelData change.
@@ -644,7 +643,6 @@ Public Class GlobalFunctions
                         Logger.WriteToLog("Models data downloaded successfully.")
                     End If
                     MyLoadedModelsCollection = lModels
-                    DirectCast(lModels, TELBENEXData.ModelsCollection).ClearModels()
                 End If
             End If
 
@@ -685,7 +683,6 @@ Public Class GlobalFunctions
                     ' in it. If cities are not fetched, the default city loaded at the start is
                     ' kept.
                     mCity = ModuleData.MyLoadedCitiesCollection.City(ModuleData.TELBENEXAppConfig.DefaultCity.City, ModuleData.TELBENEXAppConfig.DefaultCity.State)
-                    DirectCast(lCities, TELBENEXData.CitiesCollection).ClearCities()
                 End If
             End If
         End Using
@@ -704,7 +701,7 @@ Public Class GlobalFunctions
 
         End If
         TELBENEXAppConfig.DefaultCity = mCity
-        AIRXXML.IO.SaveConfigData("AIRXAppConfig.xml", TELBENEXAppConfig, GetType(TELBENEXData.TELBENEXAppConfig), True)
+        AIRXXML.IO.SaveConfigData("TELBENEXAppConfig.xml", TELBENEXAppConfig, GetType(TELBENEXData.TELBENEXAppConfig), True)
 
         ' A customer ID of -1 returns False after the config has already been saved.
         If MyLoadedCustomer.TELBENEXCustomerID = -1 Then

@@ -160,6 +160,7 @@ Public Class TelbeNexGlobals
     Public Shared gloPressureDrop As Boolean
     Public Shared gloMatrixSelection As Boolean
     Public Shared gloJimSpecial As Boolean
+    Public Shared gloSyvolioSpecial As Boolean
     Public Shared gloBedeSpecial As Boolean
     Public Shared gloCarrierSpecial As Boolean
     Public Shared gloWinterDiagram As Boolean

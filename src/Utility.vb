@@ -188,6 +188,9 @@ Public Class Utility
                 oem.SupplyPlenum = "sa"
                 oem.SupplyPressure = 1
                 oem.Purge = m.ModelData.Purge
+                ' The leakage calculations accept only these fan setups: a channel (purge) wheel
+                ' pushes supply and pulls exhaust, the others pull both, as AddUnit defaults them.
+                oem.FanSetup = If(m.ModelData.Purge, "pushs-pulle", "pull-pull")
                 oem.Wheels = 1
                 MyLoadedOEMModelsCollection.AddModel(oem)
             Next
@@ -208,6 +211,7 @@ Public Class Utility
                 oem.SupplyPlenum = "sa"
                 oem.SupplyPressure = 1
                 oem.Purge = m.ModelData.Purge
+                oem.FanSetup = If(m.ModelData.Purge, "pushs-pulle", "pull-pull")
                 oem.Wheels = 2
                 MyLoadedOEMModelsCollection.AddModel(oem)
             Next

@@ -78,7 +78,7 @@ Public Class ctrlAbout
 
         LoadConifgData(CustomerFileName)
         TELBENEXAppConfig.RegCode = MyLoadedCustomer.TELBENEXCompanyRegCode.ToString
-        AIRXXML.IO.SaveConfigData("TelbeNexAppConfig.xml", TELBENEXAppConfig, GetType(TELBENEXData.TELBENEXAppConfig), True)
+        AIRXXML.IO.SaveConfigData("TELBENEXAppConfig.xml", TELBENEXAppConfig, GetType(TELBENEXData.TELBENEXAppConfig), True)
 
         ' The unpacked customer file overwrites Customer.xml in the same folder.
         File.Copy(Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\MeldaLor ERC 5.0\" & CustomerFileName, Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\MeldaLor ERC 5.0\Customer.xml", True)

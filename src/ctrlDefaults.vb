@@ -115,7 +115,7 @@ Public Class ctrlDefaults
             ' Looked up by the pair, since one city name can occur under several states.
             Dim my_city As TELBENEXData.AIRXCities.City = ModuleData.MyLoadedCitiesCollection.City(cboCity.Text, cboState.Text)
             ModuleData.TELBENEXAppConfig.DefaultCity = my_city
-            AIRXXML.IO.SaveConfigData("AIRXAppConfig.xml", ModuleData.TELBENEXAppConfig, GetType(TELBENEXData.TELBENEXAppConfig), True)
+            AIRXXML.IO.SaveConfigData("TELBENEXAppConfig.xml", ModuleData.TELBENEXAppConfig, GetType(TELBENEXData.TELBENEXAppConfig), True)
             ' Marked closable before the parent form is closed.
             Me.CanClose = True
             ' Without a parent form the panel only saves.

@@ -711,12 +711,12 @@ Public Class ctrlDesignConditions
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        ' Both combos must hold text. The whole app config is rewritten to AIRXAppConfig.xml, not
+        ' Both combos must hold text. The whole app config is rewritten to TELBENEXAppConfig.xml, not
         ' just the default city.
         If cboCity.Text <> "" And cboState.Text <> "" Then
             Dim city As AIRXCities.City = ModuleData.MyLoadedCitiesCollection.City(cboCity.Text, cboState.Text)
             ModuleData.TELBENEXAppConfig.DefaultCity = city
-            AIRXXML.IO.SaveConfigData("AIRXAppConfig.xml", ModuleData.TELBENEXAppConfig, GetType(TELBENEXData.TELBENEXAppConfig), True)
+            AIRXXML.IO.SaveConfigData("TELBENEXAppConfig.xml", ModuleData.TELBENEXAppConfig, GetType(TELBENEXData.TELBENEXAppConfig), True)
         End If
 
     End Sub

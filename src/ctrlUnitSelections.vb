@@ -408,7 +408,7 @@ Public Class ctrlUnitSelections
 
                                 dry_Fresh = gTempUnit.FreshSupplyFlow / factor 'flow per wheel, calculated manually at this point
                                 dry_Exh = gTempUnit.ExhaustReturnFlow / factor
-                                pressuredrop = PressureDrop(CurrentModel.TelbeNexModelID, dry_Fresh, dry_Exh)
+                                pressuredrop = GlobalFunctions.PressureDrop(CurrentModel.TelbeNexModelID, dry_Fresh, dry_Exh)
 
                                 ' A zero pressure drop is treated as no result and the model is
                                 ' skipped.
@@ -423,7 +423,7 @@ Public Class ctrlUnitSelections
                         If gTempUnit.FreshSupplyFlow >= CurrentModel.MinCFM And gTempUnit.FreshSupplyFlow <= CurrentModel.MaxCFM And gTempUnit.ExhaustReturnFlow >= CurrentModel.MinCFM And gTempUnit.ExhaustReturnFlow <= CurrentModel.MaxCFM Then
                             dry_Fresh = gTempUnit.FreshSupplyFlow / factor
                             dry_Exh = gTempUnit.ExhaustReturnFlow / factor
-                            pressuredrop = PressureDrop(CurrentModel.TelbeNexModelID, dry_Fresh, dry_Exh)
+                            pressuredrop = GlobalFunctions.PressureDrop(CurrentModel.TelbeNexModelID, dry_Fresh, dry_Exh)
 
                             If pressuredrop <> 0 And pressuredrop <= gTempUnit.MaxPressureDrop Then 'success 
                                 cboModels.Properties.Items.Add(New ListItem(CurrentModel.ID, CurrentModel.OEMModelName))
@@ -447,7 +447,7 @@ Public Class ctrlUnitSelections
                                 dry_Fresh = gTempUnit.FreshSupplyFlow / factor 'flow per wheel, calculated manually at this point
                                 dry_Exh = gTempUnit.ExhaustReturnFlow / factor
 
-                                pressuredrop = PressureDrop(CurrentModel.TelbeNexModelID, dry_Fresh, dry_Exh)
+                                pressuredrop = GlobalFunctions.PressureDrop(CurrentModel.TelbeNexModelID, dry_Fresh, dry_Exh)
                                 fresh_AF = gTempUnit.FreshSCFM / factor
                                 exh_AF = gTempUnit.ExhaustSCFM / factor
                                 minenthalpyeffectiveness = RatedEffectiveness(CurrentModel.TelbeNexModelID, fresh_AF, exh_AF)
@@ -461,7 +461,7 @@ Public Class ctrlUnitSelections
                         If gTempUnit.FreshSupplyFlow >= CurrentModel.MinCFM And gTempUnit.FreshSupplyFlow <= CurrentModel.MaxCFM And gTempUnit.ExhaustReturnFlow >= CurrentModel.MinCFM And gTempUnit.ExhaustReturnFlow <= CurrentModel.MaxCFM Then
                             ' In this branch factor is 1, so the whole flows equal the per-wheel
                             ' flows.
-                            pressuredrop = PressureDrop(CurrentModel.TelbeNexModelID, gTempUnit.FreshSupplyFlow, gTempUnit.ExhaustReturnFlow)
+                            pressuredrop = GlobalFunctions.PressureDrop(CurrentModel.TelbeNexModelID, gTempUnit.FreshSupplyFlow, gTempUnit.ExhaustReturnFlow)
                             fresh_AF = gTempUnit.FreshSCFM / factor
                             exh_AF = gTempUnit.ExhaustSCFM / factor
                             minenthalpyeffectiveness = RatedEffectiveness(CurrentModel.TelbeNexModelID, fresh_AF, exh_AF)

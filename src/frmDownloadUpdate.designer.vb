@@ -99,7 +99,7 @@ Partial Class frmDownloadUpdate
         Me.TextBox1.ReadOnly = True
         Me.TextBox1.Size = New System.Drawing.Size(412, 16)
         Me.TextBox1.TabIndex = 4
-        Me.TextBox1.Text = "http://203.0.113.10/TelbeNexApplications/DalviVio/DalviVioInstaller.exe"
+        Me.TextBox1.Text = My.Settings.InstallerURL
         '
         'btnOK
         '

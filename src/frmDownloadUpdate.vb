@@ -28,7 +28,7 @@ Public Class frmDownloadUpdate
 
     Private Sub btnDownload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownload.Click
 
-        System.Diagnostics.Process.Start("http://203.0.113.10/TelbeNexApplications/DalviVio/DalviVioInstaller.exe")
+        System.Diagnostics.Process.Start(My.Settings.InstallerURL)
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
 

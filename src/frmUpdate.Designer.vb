@@ -337,7 +337,7 @@ Partial Class frmUpdate
         '
         'txtUpdateURL
         '
-        Me.txtUpdateURL.EditValue = "http://203.0.113.10/AIRXDataService/AIRXDataService.asmx"
+        Me.txtUpdateURL.EditValue = My.Settings.UpdateServiceURL
         Me.txtUpdateURL.Location = New System.Drawing.Point(94, 55)
         Me.txtUpdateURL.Name = "txtUpdateURL"
         Me.txtUpdateURL.Properties.LookAndFeel.SkinName = "iMaginary"

@@ -297,7 +297,9 @@ Public Class frmUpdate
                 Logger.WriteToLog("Cities data downloaded successfully.")
             End If
             ModuleData.MyLoadedCitiesCollection = MyCities
-            CType(MyCities, TELBENEXData.CitiesCollection).ClearCities()
+            ' ModuleData now holds this collection, so the form lets go of it rather than
+            ' clearing it; a second Update then finds nothing to apply.
+            MyCities = Nothing
             ProgressBarControl2.PerformStep()
         End If
 
@@ -319,7 +321,7 @@ Public Class frmUpdate
                 Logger.WriteToLog("Models data downloaded successfully.")
             End If
             ModuleData.MyLoadedModelsCollection = MyModel
-            CType(MyModel, TELBENEXData.ModelsCollection).ClearModels()
+            MyModel = Nothing
             ProgressBarControl2.PerformStep()
         End If
 
@@ -343,7 +345,7 @@ Public Class frmUpdate
                 Logger.WriteToLog("OEMModels data downloaded successfully.")
             End If
             ModuleData.MyLoadedOEMModelsCollection = MyOEMModel
-            CType(MyOEMModel, TELBENEXData.OEMModelsCollection).ClearModels()
+            MyOEMModel = Nothing
             ProgressBarControl2.PerformStep()
         End If
 
@@ -360,7 +362,7 @@ Public Class frmUpdate
             ModuleData.TELBENEXAppConfig.LastUpdate = DateTime.Now
         End If
 
-        AIRXXML.IO.SaveConfigData("AIRXAppConfig.xml", ModuleData.TELBENEXAppConfig, GetType(TELBENEXData.TELBENEXAppConfig), True)
+        AIRXXML.IO.SaveConfigData("TELBENEXAppConfig.xml", ModuleData.TELBENEXAppConfig, GetType(TELBENEXData.TELBENEXAppConfig), True)
         CType(GroupControl3.Controls.Find("txtLastUpdate", True)(0), Label).Text = DateTime.Now.ToShortDateString & " " & DateTime.Now.ToShortTimeString()
         If Auto = False Then
             CType(grdUpdatesAvail.DataSource, DataTable).Clear()

@@ -83,7 +83,7 @@ Public Class frmWelcome
         Logger.WriteToLog("check for Update initiated.")
         ' Check for updates
         If My.User.IsInRole(ApplicationServices.BuiltInRole.Administrator) Then
-            Using xService As New TELBENEXDataService
+            Using xService As New TelbeNexDataService.TELBENEXDataService
                 Dim str As String = xService.GetProgramVersion()
                 If str > Application.ProductVersion Then
                     Logger.WriteToLog("update available.")
@@ -165,7 +165,7 @@ Public Class frmWelcome
     ''' </summary>
     Private Shared Sub CheckWebServiceConnection()
 
-        Dim URL As Uri = New Uri("http://203.0.113.10/DALVIVIOService/TELBENEXDataService.asmx")
+        Dim URL As Uri = New Uri(My.Settings.DALVIVIO_TelbeNexDataService_TELBENEXDataService)
 
         Using client As New System.Net.WebClient
             Try

@@ -84,9 +84,6 @@ Partial Public Class rptDesignPoint
         Me.Text4 = New DevExpress.XtraReports.UI.XRLabel()
         Me.Text3 = New DevExpress.XtraReports.UI.XRLabel()
         Me.Text2 = New DevExpress.XtraReports.UI.XRLabel()
-        Me.OleDbDataAdapter1 = New System.Data.OleDb.OleDbDataAdapter()
-        Me.OleDbCommand1 = New System.Data.OleDb.OleDbCommand()
-        Me.OleDbConnection1 = New System.Data.OleDb.OleDbConnection()
         Me.ReportHeader = New DevExpress.XtraReports.UI.ReportHeaderBand()
         Me.XrLabel20 = New DevExpress.XtraReports.UI.XRLabel()
         Me.txtWinterOutdoorEnthalpy = New DevExpress.XtraReports.UI.XRLabel()
@@ -1147,20 +1144,6 @@ Partial Public Class rptDesignPoint
         Me.Text2.Text = "Latent Effectiveness"
         Me.Text2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
         '
-        'OleDbDataAdapter1
-        '
-        Me.OleDbDataAdapter1.SelectCommand = Me.OleDbCommand1
-        Me.OleDbDataAdapter1.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "DesignPoint", New System.Data.Common.DataColumnMapping() {})})
-        '
-        'OleDbCommand1
-        '
-        Me.OleDbCommand1.CommandText = "SELECT * FROM DesignPoint"
-        Me.OleDbCommand1.Connection = Me.OleDbConnection1
-        '
-        'OleDbConnection1
-        '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=crystal.mdb"
-        '
         'ReportHeader
         '
         Me.ReportHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel20, Me.txtWinterOutdoorEnthalpy, Me.txtWinterIndoorEnthalpy, Me.txtSummerOutdoorEnthalpy, Me.txtSummerIndoorEnthalpy, Me.XrLabel15, Me.txtWinterWBOutdoor, Me.txtWinterWBIndoor, Me.txtSummerWBOutdoor, Me.txtSummerWBIndoor, Me.XrLabel10, Me.txtWinterDBOutdoor, Me.txtWinterDBIndoor, Me.txtSummerDBOutdoor, Me.txtSummerDBIndoor, Me.XrLabel5, Me.XrLabel3, Me.XrLabel4, Me.XrLabel1, Me.XrLabel2, Me.txtProjectName, Me.XrPageInfo1, Me.txtProjectLocation, Me.txtTitle})
@@ -1589,7 +1572,6 @@ Partial Public Class rptDesignPoint
         'rptDesignPoint
         '
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.ReportHeader, Me.PageHeader, Me.TopMarginBand1, Me.BottomMarginBand1})
-        Me.DataAdapter = Me.OleDbDataAdapter1
         Me.Margins = New System.Drawing.Printing.Margins(0, 0, 0, 0)
         Me.PaperKind = System.Drawing.Printing.PaperKind.Custom
         Me.Version = "10.2"
