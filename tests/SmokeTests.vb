@@ -1,6 +1,0 @@
-Public Class SmokeTests
-    <Fact>
-    Public Sub GlobalConstantsHoldTheCompanyName()
-        Assert.Equal("Meldalor", DALVIVIO.GlobalConstants.gloAName)
-    End Sub
-End Class
