@@ -142,7 +142,6 @@ Public Class ChannelSubs
 
         ' Makes the application folder the current directory, so relative paths used afterwards
         ' resolve there.
-        ChDrive(Left(My.Application.Info.DirectoryPath, 1))
         ChDir(My.Application.Info.DirectoryPath)
 
         ModelData = ModuleData.MyLoadedModelsCollection. _

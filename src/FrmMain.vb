@@ -123,6 +123,8 @@ Public Class FrmMain
     End Function
 
     Friend Sub SaveProject(ByVal path As String)
+        ' The editor being typed in writes to the project only when validated.
+        Me.Validate()
         AIRXXML.IO.SaveConfigData(path, gProjectData, GetType(TELBENEXProject), False)
         GlobalConstants.gloAFileName = path
         gfChangesMade = False

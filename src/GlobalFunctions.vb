@@ -395,12 +395,14 @@ Public Class GlobalFunctions
             ' The popup is shown and refreshed before capture so the control has been painted.
             fPopup.Show()
             fPopup.Refresh()
+            Application.DoEvents()
             GenerateFormImage = PrintFormStuff.GetFormImage(fPopup, False)
         Else
             tempFrame = New ctrlOutput(J, isWinter)
             fPopup = New frmPopup(tempFrame)
             fPopup.Show()
             fPopup.Refresh()
+            Application.DoEvents()
             GenerateFormImage = PrintFormStuff.GetFormImage(fPopup, False)
         End If
         fPopup.Close()

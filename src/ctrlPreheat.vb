@@ -83,7 +83,6 @@ Public Class ctrlPreheat
             ' okClicked is left unset.
             If which = Windows.Forms.DialogResult.No Then
                 closeFrm = False
-                cancelClicked = True
                 Exit Sub
             End If
             closeFrm = True

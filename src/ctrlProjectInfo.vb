@@ -73,4 +73,14 @@ Public Class ctrlProjectInfo
         ' is edited.
         TelbeNexGlobals.gloProjectLocation = Me.txtProjLoc.Text
     End Sub
+
+    ''' <summary>
+    ''' An edit by the user is a change to the project, so closing the project offers to save it.
+    ''' </summary>
+    Private Sub Field_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtProjName.EditValueChanged, txtProjID.EditValueChanged, _
+        txtProjLoc.EditValueChanged, txtEngineer.EditValueChanged, txtContractor.EditValueChanged, dteProjectDate.DateTimeChanged, txtCoAddr.EditValueChanged, _
+        txtCoCity.EditValueChanged, txtCoFax.EditValueChanged, txtCoName.EditValueChanged, txtContact.EditValueChanged, txtCoPhone.EditValueChanged, _
+        txtCoState.EditValueChanged, txtCoZip.EditValueChanged, txtEmail.EditValueChanged, txtFaxExt.EditValueChanged, txtPhoneExt.EditValueChanged, txtWebsite.EditValueChanged
+        If Not TelbeNexGlobals.gfLoading Then TelbeNexGlobals.gfChangesMade = True
+    End Sub
 End Class

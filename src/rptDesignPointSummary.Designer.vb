@@ -85,6 +85,7 @@ Partial Public Class rptDesignPointSummary
         Me.lblTitle.ForeColor = System.Drawing.Color.Navy
         Me.lblTitle.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 10.0!)
         Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblTitle.SizeF = New System.Drawing.SizeF(750.0!, 20.0!)
         Me.lblTitle.Text = "Title"
         Me.lblTitle.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
@@ -93,6 +94,7 @@ Partial Public Class rptDesignPointSummary
         '
         Me.lblProjectName.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 40.0!)
         Me.lblProjectName.Name = "lblProjectName"
+        Me.lblProjectName.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblProjectName.SizeF = New System.Drawing.SizeF(750.0!, 17.0!)
         Me.lblProjectName.Text = "Project Name"
         '
@@ -104,17 +106,18 @@ Partial Public Class rptDesignPointSummary
         Me.lblModelUnit.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
         Me.lblModelUnit.Multiline = True
         Me.lblModelUnit.Name = "lblModelUnit"
+        Me.lblModelUnit.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblModelUnit.SizeF = New System.Drawing.SizeF(110.0!, 45.0!)
         Me.lblModelUnit.Text = "Model / Unit"
         Me.lblModelUnit.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celModelUnit
         '
-        Me.celModelUnit.CanGrow = False
         Me.celModelUnit.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DesignPointSummary.ModelUnit")})
         Me.celModelUnit.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celModelUnit.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
         Me.celModelUnit.Name = "celModelUnit"
+        Me.celModelUnit.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celModelUnit.SizeF = New System.Drawing.SizeF(110.0!, 17.0!)
         Me.celModelUnit.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         '
@@ -126,17 +129,18 @@ Partial Public Class rptDesignPointSummary
         Me.lblSupply.LocationFloat = New DevExpress.Utils.PointFloat(110.0!, 0.0!)
         Me.lblSupply.Multiline = True
         Me.lblSupply.Name = "lblSupply"
+        Me.lblSupply.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblSupply.SizeF = New System.Drawing.SizeF(64.0!, 45.0!)
         Me.lblSupply.Text = "Supply, cfm"
         Me.lblSupply.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celSupply
         '
-        Me.celSupply.CanGrow = False
         Me.celSupply.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DesignPointSummary.Supply")})
         Me.celSupply.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celSupply.LocationFloat = New DevExpress.Utils.PointFloat(110.0!, 0.0!)
         Me.celSupply.Name = "celSupply"
+        Me.celSupply.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celSupply.SizeF = New System.Drawing.SizeF(64.0!, 17.0!)
         Me.celSupply.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -148,17 +152,18 @@ Partial Public Class rptDesignPointSummary
         Me.lblExhaust.LocationFloat = New DevExpress.Utils.PointFloat(174.0!, 0.0!)
         Me.lblExhaust.Multiline = True
         Me.lblExhaust.Name = "lblExhaust"
+        Me.lblExhaust.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblExhaust.SizeF = New System.Drawing.SizeF(64.0!, 45.0!)
         Me.lblExhaust.Text = "Exhaust, cfm"
         Me.lblExhaust.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celExhaust
         '
-        Me.celExhaust.CanGrow = False
         Me.celExhaust.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DesignPointSummary.Exhaust")})
         Me.celExhaust.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celExhaust.LocationFloat = New DevExpress.Utils.PointFloat(174.0!, 0.0!)
         Me.celExhaust.Name = "celExhaust"
+        Me.celExhaust.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celExhaust.SizeF = New System.Drawing.SizeF(64.0!, 17.0!)
         Me.celExhaust.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -170,17 +175,18 @@ Partial Public Class rptDesignPointSummary
         Me.lblCH.LocationFloat = New DevExpress.Utils.PointFloat(238.0!, 0.0!)
         Me.lblCH.Multiline = True
         Me.lblCH.Name = "lblCH"
+        Me.lblCH.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblCH.SizeF = New System.Drawing.SizeF(64.0!, 45.0!)
         Me.lblCH.Text = "Clg / Htg"
         Me.lblCH.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celCH
         '
-        Me.celCH.CanGrow = False
         Me.celCH.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DesignPointSummary.CH")})
         Me.celCH.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celCH.LocationFloat = New DevExpress.Utils.PointFloat(238.0!, 0.0!)
         Me.celCH.Name = "celCH"
+        Me.celCH.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celCH.SizeF = New System.Drawing.SizeF(64.0!, 17.0!)
         Me.celCH.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -192,17 +198,18 @@ Partial Public Class rptDesignPointSummary
         Me.lblSupplyDB.LocationFloat = New DevExpress.Utils.PointFloat(302.0!, 0.0!)
         Me.lblSupplyDB.Multiline = True
         Me.lblSupplyDB.Name = "lblSupplyDB"
+        Me.lblSupplyDB.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblSupplyDB.SizeF = New System.Drawing.SizeF(64.0!, 45.0!)
         Me.lblSupplyDB.Text = "Supply DB, F"
         Me.lblSupplyDB.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celSupplyDB
         '
-        Me.celSupplyDB.CanGrow = False
         Me.celSupplyDB.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DesignPointSummary.SupplyDB")})
         Me.celSupplyDB.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celSupplyDB.LocationFloat = New DevExpress.Utils.PointFloat(302.0!, 0.0!)
         Me.celSupplyDB.Name = "celSupplyDB"
+        Me.celSupplyDB.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celSupplyDB.SizeF = New System.Drawing.SizeF(64.0!, 17.0!)
         Me.celSupplyDB.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -214,17 +221,18 @@ Partial Public Class rptDesignPointSummary
         Me.lblSupplyWB.LocationFloat = New DevExpress.Utils.PointFloat(366.0!, 0.0!)
         Me.lblSupplyWB.Multiline = True
         Me.lblSupplyWB.Name = "lblSupplyWB"
+        Me.lblSupplyWB.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblSupplyWB.SizeF = New System.Drawing.SizeF(64.0!, 45.0!)
         Me.lblSupplyWB.Text = "Supply WB, F"
         Me.lblSupplyWB.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celSupplyWB
         '
-        Me.celSupplyWB.CanGrow = False
         Me.celSupplyWB.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DesignPointSummary.SupplyWB")})
         Me.celSupplyWB.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celSupplyWB.LocationFloat = New DevExpress.Utils.PointFloat(366.0!, 0.0!)
         Me.celSupplyWB.Name = "celSupplyWB"
+        Me.celSupplyWB.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celSupplyWB.SizeF = New System.Drawing.SizeF(64.0!, 17.0!)
         Me.celSupplyWB.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -236,17 +244,18 @@ Partial Public Class rptDesignPointSummary
         Me.lblOALoad.LocationFloat = New DevExpress.Utils.PointFloat(430.0!, 0.0!)
         Me.lblOALoad.Multiline = True
         Me.lblOALoad.Name = "lblOALoad"
+        Me.lblOALoad.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblOALoad.SizeF = New System.Drawing.SizeF(64.0!, 45.0!)
         Me.lblOALoad.Text = "OA Load, Btu/h"
         Me.lblOALoad.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celOALoad
         '
-        Me.celOALoad.CanGrow = False
         Me.celOALoad.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DesignPointSummary.OALoad")})
         Me.celOALoad.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celOALoad.LocationFloat = New DevExpress.Utils.PointFloat(430.0!, 0.0!)
         Me.celOALoad.Name = "celOALoad"
+        Me.celOALoad.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celOALoad.SizeF = New System.Drawing.SizeF(64.0!, 17.0!)
         Me.celOALoad.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -258,17 +267,18 @@ Partial Public Class rptDesignPointSummary
         Me.lblRecoveredLoad.LocationFloat = New DevExpress.Utils.PointFloat(494.0!, 0.0!)
         Me.lblRecoveredLoad.Multiline = True
         Me.lblRecoveredLoad.Name = "lblRecoveredLoad"
+        Me.lblRecoveredLoad.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblRecoveredLoad.SizeF = New System.Drawing.SizeF(64.0!, 45.0!)
         Me.lblRecoveredLoad.Text = "Recovered Load, Btu/h"
         Me.lblRecoveredLoad.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celRecoveredLoad
         '
-        Me.celRecoveredLoad.CanGrow = False
         Me.celRecoveredLoad.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DesignPointSummary.RecoveredLoad")})
         Me.celRecoveredLoad.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celRecoveredLoad.LocationFloat = New DevExpress.Utils.PointFloat(494.0!, 0.0!)
         Me.celRecoveredLoad.Name = "celRecoveredLoad"
+        Me.celRecoveredLoad.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celRecoveredLoad.SizeF = New System.Drawing.SizeF(64.0!, 17.0!)
         Me.celRecoveredLoad.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -280,17 +290,18 @@ Partial Public Class rptDesignPointSummary
         Me.lblNetLoad.LocationFloat = New DevExpress.Utils.PointFloat(558.0!, 0.0!)
         Me.lblNetLoad.Multiline = True
         Me.lblNetLoad.Name = "lblNetLoad"
+        Me.lblNetLoad.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblNetLoad.SizeF = New System.Drawing.SizeF(64.0!, 45.0!)
         Me.lblNetLoad.Text = "Net OA Load, Btu/h"
         Me.lblNetLoad.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celNetLoad
         '
-        Me.celNetLoad.CanGrow = False
         Me.celNetLoad.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DesignPointSummary.NetLoad")})
         Me.celNetLoad.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celNetLoad.LocationFloat = New DevExpress.Utils.PointFloat(558.0!, 0.0!)
         Me.celNetLoad.Name = "celNetLoad"
+        Me.celNetLoad.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celNetLoad.SizeF = New System.Drawing.SizeF(64.0!, 17.0!)
         Me.celNetLoad.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -302,17 +313,18 @@ Partial Public Class rptDesignPointSummary
         Me.lblACRed.LocationFloat = New DevExpress.Utils.PointFloat(622.0!, 0.0!)
         Me.lblACRed.Multiline = True
         Me.lblACRed.Name = "lblACRed"
+        Me.lblACRed.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblACRed.SizeF = New System.Drawing.SizeF(64.0!, 45.0!)
         Me.lblACRed.Text = "Cooling Saved, tons"
         Me.lblACRed.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celACRed
         '
-        Me.celACRed.CanGrow = False
         Me.celACRed.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DesignPointSummary.ACRed")})
         Me.celACRed.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celACRed.LocationFloat = New DevExpress.Utils.PointFloat(622.0!, 0.0!)
         Me.celACRed.Name = "celACRed"
+        Me.celACRed.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celACRed.SizeF = New System.Drawing.SizeF(64.0!, 17.0!)
         Me.celACRed.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -324,17 +336,18 @@ Partial Public Class rptDesignPointSummary
         Me.lblHTGRed.LocationFloat = New DevExpress.Utils.PointFloat(686.0!, 0.0!)
         Me.lblHTGRed.Multiline = True
         Me.lblHTGRed.Name = "lblHTGRed"
+        Me.lblHTGRed.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblHTGRed.SizeF = New System.Drawing.SizeF(64.0!, 45.0!)
         Me.lblHTGRed.Text = "Heating Saved, Btu/h"
         Me.lblHTGRed.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celHTGRed
         '
-        Me.celHTGRed.CanGrow = False
         Me.celHTGRed.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DesignPointSummary.HTGRed")})
         Me.celHTGRed.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celHTGRed.LocationFloat = New DevExpress.Utils.PointFloat(686.0!, 0.0!)
         Me.celHTGRed.Name = "celHTGRed"
+        Me.celHTGRed.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celHTGRed.SizeF = New System.Drawing.SizeF(64.0!, 17.0!)
         Me.celHTGRed.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '

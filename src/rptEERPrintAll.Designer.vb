@@ -79,6 +79,7 @@ Partial Public Class rptEERPrintAll
         Me.lblTitle.ForeColor = System.Drawing.Color.Navy
         Me.lblTitle.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 10.0!)
         Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblTitle.SizeF = New System.Drawing.SizeF(750.0!, 20.0!)
         Me.lblTitle.Text = "Title"
         Me.lblTitle.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
@@ -87,6 +88,7 @@ Partial Public Class rptEERPrintAll
         '
         Me.lblProjectName.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 40.0!)
         Me.lblProjectName.Name = "lblProjectName"
+        Me.lblProjectName.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblProjectName.SizeF = New System.Drawing.SizeF(750.0!, 17.0!)
         Me.lblProjectName.Text = "Project Name"
         '
@@ -98,17 +100,18 @@ Partial Public Class rptEERPrintAll
         Me.lblUnit.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
         Me.lblUnit.Multiline = True
         Me.lblUnit.Name = "lblUnit"
+        Me.lblUnit.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblUnit.SizeF = New System.Drawing.SizeF(70.0!, 45.0!)
         Me.lblUnit.Text = "Unit"
         Me.lblUnit.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celUnit
         '
-        Me.celUnit.CanGrow = False
         Me.celUnit.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EER.Unit")})
         Me.celUnit.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celUnit.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
         Me.celUnit.Name = "celUnit"
+        Me.celUnit.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celUnit.SizeF = New System.Drawing.SizeF(70.0!, 17.0!)
         Me.celUnit.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         '
@@ -120,19 +123,20 @@ Partial Public Class rptEERPrintAll
         Me.lblModel.LocationFloat = New DevExpress.Utils.PointFloat(70.0!, 0.0!)
         Me.lblModel.Multiline = True
         Me.lblModel.Name = "lblModel"
+        Me.lblModel.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblModel.SizeF = New System.Drawing.SizeF(110.0!, 45.0!)
         Me.lblModel.Text = "Model"
         Me.lblModel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celModel
         '
-        Me.celModel.CanGrow = False
         Me.celModel.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EER.Model")})
         Me.celModel.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celModel.LocationFloat = New DevExpress.Utils.PointFloat(70.0!, 0.0!)
         Me.celModel.Name = "celModel"
+        Me.celModel.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celModel.SizeF = New System.Drawing.SizeF(110.0!, 17.0!)
-        Me.celModel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        Me.celModel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         '
         'lblERVRER
         '
@@ -142,17 +146,18 @@ Partial Public Class rptEERPrintAll
         Me.lblERVRER.LocationFloat = New DevExpress.Utils.PointFloat(180.0!, 0.0!)
         Me.lblERVRER.Multiline = True
         Me.lblERVRER.Name = "lblERVRER"
+        Me.lblERVRER.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblERVRER.SizeF = New System.Drawing.SizeF(92.0!, 45.0!)
         Me.lblERVRER.Text = "ERV RER"
         Me.lblERVRER.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celERVRER
         '
-        Me.celERVRER.CanGrow = False
         Me.celERVRER.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EER.ERVRER")})
         Me.celERVRER.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celERVRER.LocationFloat = New DevExpress.Utils.PointFloat(180.0!, 0.0!)
         Me.celERVRER.Name = "celERVRER"
+        Me.celERVRER.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celERVRER.SizeF = New System.Drawing.SizeF(92.0!, 17.0!)
         Me.celERVRER.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -164,19 +169,20 @@ Partial Public Class rptEERPrintAll
         Me.lblUnitaryModel.LocationFloat = New DevExpress.Utils.PointFloat(272.0!, 0.0!)
         Me.lblUnitaryModel.Multiline = True
         Me.lblUnitaryModel.Name = "lblUnitaryModel"
+        Me.lblUnitaryModel.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblUnitaryModel.SizeF = New System.Drawing.SizeF(110.0!, 45.0!)
         Me.lblUnitaryModel.Text = "Unitary Model"
         Me.lblUnitaryModel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celUnitaryModel
         '
-        Me.celUnitaryModel.CanGrow = False
         Me.celUnitaryModel.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EER.UnitaryModel")})
         Me.celUnitaryModel.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celUnitaryModel.LocationFloat = New DevExpress.Utils.PointFloat(272.0!, 0.0!)
         Me.celUnitaryModel.Name = "celUnitaryModel"
+        Me.celUnitaryModel.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celUnitaryModel.SizeF = New System.Drawing.SizeF(110.0!, 17.0!)
-        Me.celUnitaryModel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        Me.celUnitaryModel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         '
         'lblUnitaryCap
         '
@@ -186,17 +192,18 @@ Partial Public Class rptEERPrintAll
         Me.lblUnitaryCap.LocationFloat = New DevExpress.Utils.PointFloat(382.0!, 0.0!)
         Me.lblUnitaryCap.Multiline = True
         Me.lblUnitaryCap.Name = "lblUnitaryCap"
+        Me.lblUnitaryCap.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblUnitaryCap.SizeF = New System.Drawing.SizeF(92.0!, 45.0!)
         Me.lblUnitaryCap.Text = "Unitary Cap., Btu/h"
         Me.lblUnitaryCap.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celUnitaryCap
         '
-        Me.celUnitaryCap.CanGrow = False
         Me.celUnitaryCap.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EER.UnitaryCap")})
         Me.celUnitaryCap.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celUnitaryCap.LocationFloat = New DevExpress.Utils.PointFloat(382.0!, 0.0!)
         Me.celUnitaryCap.Name = "celUnitaryCap"
+        Me.celUnitaryCap.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celUnitaryCap.SizeF = New System.Drawing.SizeF(92.0!, 17.0!)
         Me.celUnitaryCap.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -208,17 +215,18 @@ Partial Public Class rptEERPrintAll
         Me.lblUnitaryEER.LocationFloat = New DevExpress.Utils.PointFloat(474.0!, 0.0!)
         Me.lblUnitaryEER.Multiline = True
         Me.lblUnitaryEER.Name = "lblUnitaryEER"
+        Me.lblUnitaryEER.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblUnitaryEER.SizeF = New System.Drawing.SizeF(92.0!, 45.0!)
         Me.lblUnitaryEER.Text = "Unitary EER"
         Me.lblUnitaryEER.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celUnitaryEER
         '
-        Me.celUnitaryEER.CanGrow = False
         Me.celUnitaryEER.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EER.UnitaryEER")})
         Me.celUnitaryEER.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celUnitaryEER.LocationFloat = New DevExpress.Utils.PointFloat(474.0!, 0.0!)
         Me.celUnitaryEER.Name = "celUnitaryEER"
+        Me.celUnitaryEER.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celUnitaryEER.SizeF = New System.Drawing.SizeF(92.0!, 17.0!)
         Me.celUnitaryEER.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -230,17 +238,18 @@ Partial Public Class rptEERPrintAll
         Me.lblERVCap.LocationFloat = New DevExpress.Utils.PointFloat(566.0!, 0.0!)
         Me.lblERVCap.Multiline = True
         Me.lblERVCap.Name = "lblERVCap"
+        Me.lblERVCap.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblERVCap.SizeF = New System.Drawing.SizeF(92.0!, 45.0!)
         Me.lblERVCap.Text = "ERV Cap.(Y), %"
         Me.lblERVCap.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celERVCap
         '
-        Me.celERVCap.CanGrow = False
         Me.celERVCap.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EER.ERVCap")})
         Me.celERVCap.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celERVCap.LocationFloat = New DevExpress.Utils.PointFloat(566.0!, 0.0!)
         Me.celERVCap.Name = "celERVCap"
+        Me.celERVCap.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celERVCap.SizeF = New System.Drawing.SizeF(92.0!, 17.0!)
         Me.celERVCap.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -252,17 +261,18 @@ Partial Public Class rptEERPrintAll
         Me.lblCEF.LocationFloat = New DevExpress.Utils.PointFloat(658.0!, 0.0!)
         Me.lblCEF.Multiline = True
         Me.lblCEF.Name = "lblCEF"
+        Me.lblCEF.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblCEF.SizeF = New System.Drawing.SizeF(92.0!, 45.0!)
         Me.lblCEF.Text = "CEF"
         Me.lblCEF.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celCEF
         '
-        Me.celCEF.CanGrow = False
         Me.celCEF.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EER.CEF")})
         Me.celCEF.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celCEF.LocationFloat = New DevExpress.Utils.PointFloat(658.0!, 0.0!)
         Me.celCEF.Name = "celCEF"
+        Me.celCEF.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celCEF.SizeF = New System.Drawing.SizeF(92.0!, 17.0!)
         Me.celCEF.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '

@@ -85,6 +85,7 @@ Partial Public Class rptEconomics
         Me.lblTitle.ForeColor = System.Drawing.Color.Navy
         Me.lblTitle.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 10.0!)
         Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblTitle.SizeF = New System.Drawing.SizeF(750.0!, 20.0!)
         Me.lblTitle.Text = "Title"
         Me.lblTitle.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
@@ -93,6 +94,7 @@ Partial Public Class rptEconomics
         '
         Me.lblProjectName.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 40.0!)
         Me.lblProjectName.Name = "lblProjectName"
+        Me.lblProjectName.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblProjectName.SizeF = New System.Drawing.SizeF(750.0!, 17.0!)
         Me.lblProjectName.Text = "Project Name"
         '
@@ -104,18 +106,19 @@ Partial Public Class rptEconomics
         Me.lblUnitNo.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
         Me.lblUnitNo.Multiline = True
         Me.lblUnitNo.Name = "lblUnitNo"
-        Me.lblUnitNo.SizeF = New System.Drawing.SizeF(60.0!, 45.0!)
+        Me.lblUnitNo.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.lblUnitNo.SizeF = New System.Drawing.SizeF(75.0!, 45.0!)
         Me.lblUnitNo.Text = "Unit No."
         Me.lblUnitNo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celUnitNo
         '
-        Me.celUnitNo.CanGrow = False
         Me.celUnitNo.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ES.UnitNo")})
         Me.celUnitNo.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celUnitNo.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
         Me.celUnitNo.Name = "celUnitNo"
-        Me.celUnitNo.SizeF = New System.Drawing.SizeF(60.0!, 17.0!)
+        Me.celUnitNo.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.celUnitNo.SizeF = New System.Drawing.SizeF(75.0!, 17.0!)
         Me.celUnitNo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         '
         'lblOEMmodelName
@@ -123,22 +126,23 @@ Partial Public Class rptEconomics
         Me.lblOEMmodelName.BackColor = System.Drawing.Color.Gainsboro
         Me.lblOEMmodelName.CanGrow = False
         Me.lblOEMmodelName.Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.lblOEMmodelName.LocationFloat = New DevExpress.Utils.PointFloat(60.0!, 0.0!)
+        Me.lblOEMmodelName.LocationFloat = New DevExpress.Utils.PointFloat(75.0!, 0.0!)
         Me.lblOEMmodelName.Multiline = True
         Me.lblOEMmodelName.Name = "lblOEMmodelName"
-        Me.lblOEMmodelName.SizeF = New System.Drawing.SizeF(110.0!, 45.0!)
+        Me.lblOEMmodelName.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.lblOEMmodelName.SizeF = New System.Drawing.SizeF(95.0!, 45.0!)
         Me.lblOEMmodelName.Text = "Model"
         Me.lblOEMmodelName.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celOEMmodelName
         '
-        Me.celOEMmodelName.CanGrow = False
         Me.celOEMmodelName.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ES.OEMmodelName")})
         Me.celOEMmodelName.Font = New System.Drawing.Font("Times New Roman", 8.25!)
-        Me.celOEMmodelName.LocationFloat = New DevExpress.Utils.PointFloat(60.0!, 0.0!)
+        Me.celOEMmodelName.LocationFloat = New DevExpress.Utils.PointFloat(75.0!, 0.0!)
         Me.celOEMmodelName.Name = "celOEMmodelName"
-        Me.celOEMmodelName.SizeF = New System.Drawing.SizeF(110.0!, 17.0!)
-        Me.celOEMmodelName.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        Me.celOEMmodelName.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.celOEMmodelName.SizeF = New System.Drawing.SizeF(95.0!, 17.0!)
+        Me.celOEMmodelName.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         '
         'lblSup
         '
@@ -148,17 +152,18 @@ Partial Public Class rptEconomics
         Me.lblSup.LocationFloat = New DevExpress.Utils.PointFloat(170.0!, 0.0!)
         Me.lblSup.Multiline = True
         Me.lblSup.Name = "lblSup"
+        Me.lblSup.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblSup.SizeF = New System.Drawing.SizeF(65.0!, 45.0!)
         Me.lblSup.Text = "Supply cfm"
         Me.lblSup.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celSup
         '
-        Me.celSup.CanGrow = False
         Me.celSup.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ES.Sup")})
         Me.celSup.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celSup.LocationFloat = New DevExpress.Utils.PointFloat(170.0!, 0.0!)
         Me.celSup.Name = "celSup"
+        Me.celSup.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celSup.SizeF = New System.Drawing.SizeF(65.0!, 17.0!)
         Me.celSup.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -170,17 +175,18 @@ Partial Public Class rptEconomics
         Me.lblExh.LocationFloat = New DevExpress.Utils.PointFloat(235.0!, 0.0!)
         Me.lblExh.Multiline = True
         Me.lblExh.Name = "lblExh"
+        Me.lblExh.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblExh.SizeF = New System.Drawing.SizeF(65.0!, 45.0!)
         Me.lblExh.Text = "Exhaust cfm"
         Me.lblExh.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celExh
         '
-        Me.celExh.CanGrow = False
         Me.celExh.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ES.Exh")})
         Me.celExh.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celExh.LocationFloat = New DevExpress.Utils.PointFloat(235.0!, 0.0!)
         Me.celExh.Name = "celExh"
+        Me.celExh.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celExh.SizeF = New System.Drawing.SizeF(65.0!, 17.0!)
         Me.celExh.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -192,17 +198,18 @@ Partial Public Class rptEconomics
         Me.lblCoolgSaved.LocationFloat = New DevExpress.Utils.PointFloat(300.0!, 0.0!)
         Me.lblCoolgSaved.Multiline = True
         Me.lblCoolgSaved.Name = "lblCoolgSaved"
+        Me.lblCoolgSaved.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblCoolgSaved.SizeF = New System.Drawing.SizeF(65.0!, 45.0!)
         Me.lblCoolgSaved.Text = "Coolg Saved, MBtu"
         Me.lblCoolgSaved.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celCoolgSaved
         '
-        Me.celCoolgSaved.CanGrow = False
         Me.celCoolgSaved.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ES.CoolgSaved")})
         Me.celCoolgSaved.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celCoolgSaved.LocationFloat = New DevExpress.Utils.PointFloat(300.0!, 0.0!)
         Me.celCoolgSaved.Name = "celCoolgSaved"
+        Me.celCoolgSaved.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celCoolgSaved.SizeF = New System.Drawing.SizeF(65.0!, 17.0!)
         Me.celCoolgSaved.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -214,17 +221,18 @@ Partial Public Class rptEconomics
         Me.lblCoolingSSaved.LocationFloat = New DevExpress.Utils.PointFloat(365.0!, 0.0!)
         Me.lblCoolingSSaved.Multiline = True
         Me.lblCoolingSSaved.Name = "lblCoolingSSaved"
+        Me.lblCoolingSSaved.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblCoolingSSaved.SizeF = New System.Drawing.SizeF(64.0!, 45.0!)
         Me.lblCoolingSSaved.Text = "Cooling $ Saved"
         Me.lblCoolingSSaved.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celCoolingSSaved
         '
-        Me.celCoolingSSaved.CanGrow = False
         Me.celCoolingSSaved.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ES.CoolingSSaved")})
         Me.celCoolingSSaved.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celCoolingSSaved.LocationFloat = New DevExpress.Utils.PointFloat(365.0!, 0.0!)
         Me.celCoolingSSaved.Name = "celCoolingSSaved"
+        Me.celCoolingSSaved.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celCoolingSSaved.SizeF = New System.Drawing.SizeF(64.0!, 17.0!)
         Me.celCoolingSSaved.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -236,17 +244,18 @@ Partial Public Class rptEconomics
         Me.lblHeatgSaved.LocationFloat = New DevExpress.Utils.PointFloat(429.0!, 0.0!)
         Me.lblHeatgSaved.Multiline = True
         Me.lblHeatgSaved.Name = "lblHeatgSaved"
+        Me.lblHeatgSaved.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblHeatgSaved.SizeF = New System.Drawing.SizeF(65.0!, 45.0!)
         Me.lblHeatgSaved.Text = "Heatg Saved, MBtu"
         Me.lblHeatgSaved.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celHeatgSaved
         '
-        Me.celHeatgSaved.CanGrow = False
         Me.celHeatgSaved.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ES.HeatgSaved")})
         Me.celHeatgSaved.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celHeatgSaved.LocationFloat = New DevExpress.Utils.PointFloat(429.0!, 0.0!)
         Me.celHeatgSaved.Name = "celHeatgSaved"
+        Me.celHeatgSaved.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celHeatgSaved.SizeF = New System.Drawing.SizeF(65.0!, 17.0!)
         Me.celHeatgSaved.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -258,17 +267,18 @@ Partial Public Class rptEconomics
         Me.lblHeatingSSaved.LocationFloat = New DevExpress.Utils.PointFloat(494.0!, 0.0!)
         Me.lblHeatingSSaved.Multiline = True
         Me.lblHeatingSSaved.Name = "lblHeatingSSaved"
+        Me.lblHeatingSSaved.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblHeatingSSaved.SizeF = New System.Drawing.SizeF(64.0!, 45.0!)
         Me.lblHeatingSSaved.Text = "Heating $ Saved"
         Me.lblHeatingSSaved.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celHeatingSSaved
         '
-        Me.celHeatingSSaved.CanGrow = False
         Me.celHeatingSSaved.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ES.HeatingSSaved")})
         Me.celHeatingSSaved.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celHeatingSSaved.LocationFloat = New DevExpress.Utils.PointFloat(494.0!, 0.0!)
         Me.celHeatingSSaved.Name = "celHeatingSSaved"
+        Me.celHeatingSSaved.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celHeatingSSaved.SizeF = New System.Drawing.SizeF(64.0!, 17.0!)
         Me.celHeatingSSaved.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -280,17 +290,18 @@ Partial Public Class rptEconomics
         Me.lblFankWhUsed.LocationFloat = New DevExpress.Utils.PointFloat(558.0!, 0.0!)
         Me.lblFankWhUsed.Multiline = True
         Me.lblFankWhUsed.Name = "lblFankWhUsed"
+        Me.lblFankWhUsed.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblFankWhUsed.SizeF = New System.Drawing.SizeF(64.0!, 45.0!)
         Me.lblFankWhUsed.Text = "Fan kWh Used"
         Me.lblFankWhUsed.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celFankWhUsed
         '
-        Me.celFankWhUsed.CanGrow = False
         Me.celFankWhUsed.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ES.FankWhUsed")})
         Me.celFankWhUsed.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celFankWhUsed.LocationFloat = New DevExpress.Utils.PointFloat(558.0!, 0.0!)
         Me.celFankWhUsed.Name = "celFankWhUsed"
+        Me.celFankWhUsed.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celFankWhUsed.SizeF = New System.Drawing.SizeF(64.0!, 17.0!)
         Me.celFankWhUsed.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -302,17 +313,18 @@ Partial Public Class rptEconomics
         Me.lblFanSSpent.LocationFloat = New DevExpress.Utils.PointFloat(622.0!, 0.0!)
         Me.lblFanSSpent.Multiline = True
         Me.lblFanSSpent.Name = "lblFanSSpent"
+        Me.lblFanSSpent.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblFanSSpent.SizeF = New System.Drawing.SizeF(64.0!, 45.0!)
         Me.lblFanSSpent.Text = "Fan $ Spent"
         Me.lblFanSSpent.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celFanSSpent
         '
-        Me.celFanSSpent.CanGrow = False
         Me.celFanSSpent.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ES.FanSSpent")})
         Me.celFanSSpent.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celFanSSpent.LocationFloat = New DevExpress.Utils.PointFloat(622.0!, 0.0!)
         Me.celFanSSpent.Name = "celFanSSpent"
+        Me.celFanSSpent.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celFanSSpent.SizeF = New System.Drawing.SizeF(64.0!, 17.0!)
         Me.celFanSSpent.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -324,17 +336,18 @@ Partial Public Class rptEconomics
         Me.lblNetSSavings.LocationFloat = New DevExpress.Utils.PointFloat(686.0!, 0.0!)
         Me.lblNetSSavings.Multiline = True
         Me.lblNetSSavings.Name = "lblNetSSavings"
+        Me.lblNetSSavings.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblNetSSavings.SizeF = New System.Drawing.SizeF(64.0!, 45.0!)
         Me.lblNetSSavings.Text = "Net $ Savings"
         Me.lblNetSSavings.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celNetSSavings
         '
-        Me.celNetSSavings.CanGrow = False
         Me.celNetSSavings.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ES.NetSSavings")})
         Me.celNetSSavings.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celNetSSavings.LocationFloat = New DevExpress.Utils.PointFloat(686.0!, 0.0!)
         Me.celNetSSavings.Name = "celNetSSavings"
+        Me.celNetSSavings.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celNetSSavings.SizeF = New System.Drawing.SizeF(64.0!, 17.0!)
         Me.celNetSSavings.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '

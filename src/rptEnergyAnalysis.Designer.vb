@@ -80,6 +80,7 @@ Partial Public Class rptEnergyAnalysis
         Me.lblTitle.ForeColor = System.Drawing.Color.Navy
         Me.lblTitle.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 10.0!)
         Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblTitle.SizeF = New System.Drawing.SizeF(750.0!, 20.0!)
         Me.lblTitle.Text = "Title"
         Me.lblTitle.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
@@ -88,6 +89,7 @@ Partial Public Class rptEnergyAnalysis
         '
         Me.lblProjectName.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 40.0!)
         Me.lblProjectName.Name = "lblProjectName"
+        Me.lblProjectName.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblProjectName.SizeF = New System.Drawing.SizeF(750.0!, 17.0!)
         Me.lblProjectName.Text = "Project Name"
         '
@@ -95,6 +97,7 @@ Partial Public Class rptEnergyAnalysis
         '
         Me.lblUnit.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 57.0!)
         Me.lblUnit.Name = "lblUnit"
+        Me.lblUnit.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblUnit.SizeF = New System.Drawing.SizeF(750.0!, 17.0!)
         Me.lblUnit.Text = "Unit"
         '
@@ -106,17 +109,18 @@ Partial Public Class rptEnergyAnalysis
         Me.lblDryBulb.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
         Me.lblDryBulb.Multiline = True
         Me.lblDryBulb.Name = "lblDryBulb"
+        Me.lblDryBulb.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblDryBulb.SizeF = New System.Drawing.SizeF(93.75!, 45.0!)
         Me.lblDryBulb.Text = "Dry Bulb, F"
         Me.lblDryBulb.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celDryBulb
         '
-        Me.celDryBulb.CanGrow = False
         Me.celDryBulb.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EnergyAnalysis.DryBulb")})
         Me.celDryBulb.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celDryBulb.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
         Me.celDryBulb.Name = "celDryBulb"
+        Me.celDryBulb.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celDryBulb.SizeF = New System.Drawing.SizeF(93.75!, 17.0!)
         Me.celDryBulb.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         '
@@ -128,17 +132,18 @@ Partial Public Class rptEnergyAnalysis
         Me.lblMCWB.LocationFloat = New DevExpress.Utils.PointFloat(93.75!, 0.0!)
         Me.lblMCWB.Multiline = True
         Me.lblMCWB.Name = "lblMCWB"
+        Me.lblMCWB.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblMCWB.SizeF = New System.Drawing.SizeF(93.75!, 45.0!)
         Me.lblMCWB.Text = "MCWB, F"
         Me.lblMCWB.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celMCWB
         '
-        Me.celMCWB.CanGrow = False
         Me.celMCWB.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EnergyAnalysis.MCWB")})
         Me.celMCWB.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celMCWB.LocationFloat = New DevExpress.Utils.PointFloat(93.75!, 0.0!)
         Me.celMCWB.Name = "celMCWB"
+        Me.celMCWB.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celMCWB.SizeF = New System.Drawing.SizeF(93.75!, 17.0!)
         Me.celMCWB.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -150,17 +155,18 @@ Partial Public Class rptEnergyAnalysis
         Me.lblAnnual.LocationFloat = New DevExpress.Utils.PointFloat(187.5!, 0.0!)
         Me.lblAnnual.Multiline = True
         Me.lblAnnual.Name = "lblAnnual"
+        Me.lblAnnual.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblAnnual.SizeF = New System.Drawing.SizeF(93.75!, 45.0!)
         Me.lblAnnual.Text = "Annual Hours"
         Me.lblAnnual.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celAnnual
         '
-        Me.celAnnual.CanGrow = False
         Me.celAnnual.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EnergyAnalysis.Annual")})
         Me.celAnnual.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celAnnual.LocationFloat = New DevExpress.Utils.PointFloat(187.5!, 0.0!)
         Me.celAnnual.Name = "celAnnual"
+        Me.celAnnual.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celAnnual.SizeF = New System.Drawing.SizeF(93.75!, 17.0!)
         Me.celAnnual.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -172,17 +178,18 @@ Partial Public Class rptEnergyAnalysis
         Me.lblEnthalpy.LocationFloat = New DevExpress.Utils.PointFloat(281.25!, 0.0!)
         Me.lblEnthalpy.Multiline = True
         Me.lblEnthalpy.Name = "lblEnthalpy"
+        Me.lblEnthalpy.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblEnthalpy.SizeF = New System.Drawing.SizeF(93.75!, 45.0!)
         Me.lblEnthalpy.Text = "Enthalpy, Btu/lb"
         Me.lblEnthalpy.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celEnthalpy
         '
-        Me.celEnthalpy.CanGrow = False
         Me.celEnthalpy.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EnergyAnalysis.Enthalpy")})
         Me.celEnthalpy.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celEnthalpy.LocationFloat = New DevExpress.Utils.PointFloat(281.25!, 0.0!)
         Me.celEnthalpy.Name = "celEnthalpy"
+        Me.celEnthalpy.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celEnthalpy.SizeF = New System.Drawing.SizeF(93.75!, 17.0!)
         Me.celEnthalpy.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -194,17 +201,18 @@ Partial Public Class rptEnergyAnalysis
         Me.lblVentilation.LocationFloat = New DevExpress.Utils.PointFloat(375.0!, 0.0!)
         Me.lblVentilation.Multiline = True
         Me.lblVentilation.Name = "lblVentilation"
+        Me.lblVentilation.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblVentilation.SizeF = New System.Drawing.SizeF(93.75!, 45.0!)
         Me.lblVentilation.Text = "Ventilation Load, MBtu"
         Me.lblVentilation.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celVentilation
         '
-        Me.celVentilation.CanGrow = False
         Me.celVentilation.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EnergyAnalysis.Ventilation")})
         Me.celVentilation.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celVentilation.LocationFloat = New DevExpress.Utils.PointFloat(375.0!, 0.0!)
         Me.celVentilation.Name = "celVentilation"
+        Me.celVentilation.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celVentilation.SizeF = New System.Drawing.SizeF(93.75!, 17.0!)
         Me.celVentilation.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -216,17 +224,18 @@ Partial Public Class rptEnergyAnalysis
         Me.lblRecovered.LocationFloat = New DevExpress.Utils.PointFloat(468.75!, 0.0!)
         Me.lblRecovered.Multiline = True
         Me.lblRecovered.Name = "lblRecovered"
+        Me.lblRecovered.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblRecovered.SizeF = New System.Drawing.SizeF(93.75!, 45.0!)
         Me.lblRecovered.Text = "Recovered Load, MBtu"
         Me.lblRecovered.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celRecovered
         '
-        Me.celRecovered.CanGrow = False
         Me.celRecovered.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EnergyAnalysis.Recovered")})
         Me.celRecovered.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celRecovered.LocationFloat = New DevExpress.Utils.PointFloat(468.75!, 0.0!)
         Me.celRecovered.Name = "celRecovered"
+        Me.celRecovered.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celRecovered.SizeF = New System.Drawing.SizeF(93.75!, 17.0!)
         Me.celRecovered.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -238,17 +247,18 @@ Partial Public Class rptEnergyAnalysis
         Me.lblNetVent.LocationFloat = New DevExpress.Utils.PointFloat(562.5!, 0.0!)
         Me.lblNetVent.Multiline = True
         Me.lblNetVent.Name = "lblNetVent"
+        Me.lblNetVent.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblNetVent.SizeF = New System.Drawing.SizeF(93.75!, 45.0!)
         Me.lblNetVent.Text = "Net Vent. Load, MBtu"
         Me.lblNetVent.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celNetVent
         '
-        Me.celNetVent.CanGrow = False
         Me.celNetVent.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EnergyAnalysis.NetVent")})
         Me.celNetVent.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celNetVent.LocationFloat = New DevExpress.Utils.PointFloat(562.5!, 0.0!)
         Me.celNetVent.Name = "celNetVent"
+        Me.celNetVent.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celNetVent.SizeF = New System.Drawing.SizeF(93.75!, 17.0!)
         Me.celNetVent.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '
@@ -260,17 +270,18 @@ Partial Public Class rptEnergyAnalysis
         Me.lblPreheater.LocationFloat = New DevExpress.Utils.PointFloat(656.25!, 0.0!)
         Me.lblPreheater.Multiline = True
         Me.lblPreheater.Name = "lblPreheater"
+        Me.lblPreheater.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblPreheater.SizeF = New System.Drawing.SizeF(93.75!, 45.0!)
         Me.lblPreheater.Text = "Preheater Load, MBtu"
         Me.lblPreheater.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'celPreheater
         '
-        Me.celPreheater.CanGrow = False
         Me.celPreheater.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EnergyAnalysis.Preheater")})
         Me.celPreheater.Font = New System.Drawing.Font("Times New Roman", 8.25!)
         Me.celPreheater.LocationFloat = New DevExpress.Utils.PointFloat(656.25!, 0.0!)
         Me.celPreheater.Name = "celPreheater"
+        Me.celPreheater.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.celPreheater.SizeF = New System.Drawing.SizeF(93.75!, 17.0!)
         Me.celPreheater.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
         '

@@ -54,7 +54,7 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("http://203.0.113.10/DALVIVIOService/")>  _
         Public Property ImageURL() As String
@@ -66,7 +66,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("http://203.0.113.10/DALVIVIOService/TELBENEXDataService.asmx")>  _
         Public Property DALVIVIO_TelbeNexDataService_TELBENEXDataService() As String
@@ -78,7 +78,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("http://203.0.113.10/AIRXDataService/AIRXDataService.asmx")>  _
         Public Property UpdateServiceURL() As String
@@ -90,7 +90,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("http://203.0.113.10/TelbeNexApplications/DalviVio/DalviVioInstaller.exe")>  _
         Public Property InstallerURL() As String

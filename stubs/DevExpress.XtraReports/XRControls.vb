@@ -82,10 +82,6 @@ Namespace DevExpress.XtraReports.UI
         Public Property Multiline As Boolean
         Public Property WordWrap As Boolean = True
 
-        Public Sub New()
-            Padding = New PaddingInfo(2, 2, 0, 0, 100.0F)
-        End Sub
-
         Protected Overridable Function DisplayText(ByVal row As DataRow) As String
             Dim s As String = Text
             For Each b As XRBinding In DataBindings
