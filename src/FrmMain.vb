@@ -124,7 +124,7 @@ Public Class FrmMain
 
     Friend Sub SaveProject(ByVal path As String)
         ' The editor being typed in writes to the project only when validated.
-        Me.Validate()
+        Me.ValidateChildren()
         AIRXXML.IO.SaveConfigData(path, gProjectData, GetType(TELBENEXProject), False)
         GlobalConstants.gloAFileName = path
         gfChangesMade = False
@@ -239,11 +239,13 @@ Public Class FrmMain
     End Function
 
     ''' <summary>
-    ''' A new panel binds itself to the project in its Load; a panel shown before is refreshed.
+    ''' A new panel sets itself up in its Load, then an input panel is bound to the project as it is
+    ''' whenever the project changes; a panel shown before is refreshed.
     ''' </summary>
     Private Sub SwitchTo(ByVal i As Integer)
         Display(Sub()
-                    If mPanels(i) Is Nothing Then
+                    Dim isNew As Boolean = mPanels(i) Is Nothing
+                    If isNew Then
                         mPanels(i) = DirectCast(Activator.CreateInstance(PanelTypes(i)), TelbeNexBaseForm)
                         mPanels(i).Title = PanelTitles(i)
                         AddHandler mPanels(i).Load, AddressOf Panel_Load
@@ -253,6 +255,7 @@ Public Class FrmMain
                     End If
                     mPanels(i).Visible = True
                     mPanels(i).CreateControl()
+                    If isNew AndAlso Not mPanels(i).IsOutput Then mPanels(i).RefreshBinding()
                 End Sub)
         mCurrent = mPanels(i)
         lblTitle.Text = mCurrent.Title

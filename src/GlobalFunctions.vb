@@ -206,8 +206,9 @@ Public Class GlobalFunctions
             .Wheels = gTempUnit.Wheels
             ' This is the same Documents subfolder that holds the downloaded logo files.
             .ConfigFileLocation = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\MeldaLor ERC 5.0\"
-            .EATR = gTempUnit.EATR
-            .OACF = gTempUnit.OACF
+            .OptFrost = myProject.TELBENEXDesignConditions.optFrost
+            .ControlTemp = myProject.TELBENEXDesignConditions.ControlTemperature
+            .Capacity = myProject.TELBENEXDesignConditions.ControlCapacity
         End With
         Dim myAirXDLL As New AirXDLL.Calculate
         ' One error list collects flags from every unit; it is not cleared between units.
@@ -222,6 +223,9 @@ Public Class GlobalFunctions
                 tempInputs.FreshFlow = .FreshSupplyFlow
                 tempInputs.OutFlow = .ExhaustReturnFlow
                 tempInputs.Wheels = .Wheels
+                tempInputs.EATR = .EATR
+                tempInputs.OACF = .OACF
+                tempInputs.Sensible = .Sensible
 
                 myAirXDLL.CalculateOutputs(tempInputs, tempOutputs, ErrorList, False)
                 .Preheater = tempOutputs.PreHeater

@@ -61,7 +61,7 @@ Public Module Psychrometrics
 
     ''' <summary>
     ''' Humidity ratio from dry bulb and thermodynamic wet bulb; the ice form applies below 32 F. 95 F
-    ''' dry bulb and 75 F wet bulb at sea level give 98.9 grains/lb. A wet bulb too low for the dry
+    ''' dry bulb and 75 F wet bulb at sea level give 98.5 grains/lb. A wet bulb too low for the dry
     ''' bulb gives a negative value.
     ''' </summary>
     Public Function WetBulbHR(ByVal Tdb As Double, ByVal Twb As Double, Optional ByVal P As Double = 0) As Double
@@ -81,7 +81,7 @@ Public Module Psychrometrics
     End Function
 
     ''' <summary>
-    ''' Enthalpy of moist air. 95 F with 98.9 grains/lb gives 38.4 Btu/lb.
+    ''' Enthalpy of moist air. 95 F with 98.5 grains/lb gives 38.3 Btu/lb.
     ''' </summary>
     Public Function Enthalpy(ByVal Tdb As Double, ByVal HR As Double) As Double
         Return 0.24 * Tdb + HR / Grains * (1061 + 0.444 * Tdb)

@@ -146,7 +146,7 @@ Partial Class ctrlAnnualEnergyAnalysis
         '
         'colEnthalpy
         '
-        Me.colEnthalpy.Caption = "Psychrometrics.Enthalpy"
+        Me.colEnthalpy.Caption = "Enthalpy"
         Me.colEnthalpy.FieldName = "Enthalpy"
         Me.colEnthalpy.Name = "colEnthalpy"
         Me.colEnthalpy.Visible = True

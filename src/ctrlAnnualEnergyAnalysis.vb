@@ -73,7 +73,7 @@ Public Class ctrlAnnualEnergyAnalysis
         Me.colDryBulb.Caption = "Dry Bulb" & vbCrLf & IIf(TelbeNexGlobals.gloMetric, "  C", "  F").ToString
         Me.colMCWB.Caption = "MCWB" & vbCrLf & IIf(TelbeNexGlobals.gloMetric, "  C", "  F").ToString
         Me.colAnnual.Caption = "Annual" & vbCrLf & " Hours"
-        Me.colEnthalpy.Caption = "Psychrometrics.Enthalpy" & vbCrLf & IIf(TelbeNexGlobals.gloMetric, "  kJ/kg", " Btu/lb").ToString
+        Me.colEnthalpy.Caption = "Enthalpy" & vbCrLf & IIf(TelbeNexGlobals.gloMetric, "  kJ/kg", " Btu/lb").ToString
         Me.colVentilation.Caption = "Ventilation " & vbCrLf & IIf(TelbeNexGlobals.gloMetric, "Load, kWh", "Load, MBtu").ToString
         Me.colRecovered.Caption = "Recovered " & vbCrLf & IIf(TelbeNexGlobals.gloMetric, "Load, kWh", "Load, MBtu").ToString
         Me.colNetVent.Caption = "Net Vent." & vbCrLf & IIf(TelbeNexGlobals.gloMetric, "Load, kWh", "Load, MBtu").ToString
@@ -595,14 +595,14 @@ Public Class ctrlAnnualEnergyAnalysis
             Next
 
             m_row = dtEnergyAnalysis.Rows.Item(AXOutputs.mNumRows + 1)
-            ' For example, HRSTotC = 1500.4 with Factor 1 shows "1500".
-            Hours = AXOutputs.Factor * AXOutputs.HRSTotC
+            ' The hour totals already carry the days-per-week Factor: 1500.4 shows "1500".
+            Hours = AXOutputs.HRSTotC
             m_row("Annual") = Hours.ToString("#")
             m_row("Ventilation") = (AXConversions.EnergyToDisplay(AXOutputs.VENTTotC) / 1000.0).ToString("#,###")
             m_row("Recovered") = (AXConversions.EnergyToDisplay(AXOutputs.RECTotC) / 1000.0).ToString("#,###")
             m_row("NetVent") = (AXConversions.EnergyToDisplay(AXOutputs.NETTotC) / 1000.0).ToString("#,###")
             m_row = dtEnergyAnalysis.Rows.Item(AXOutputs.mNumRows + 2)
-            Hours = AXOutputs.Factor * AXOutputs.HRSTotH
+            Hours = AXOutputs.HRSTotH
             m_row("Annual") = Hours.ToString("#")
             m_row("Ventilation") = (AXConversions.EnergyToDisplay(Math.Abs(AXOutputs.VENTTotH)) / 1000.0).ToString("#,###")
             m_row("Recovered") = (AXConversions.EnergyToDisplay(Math.Abs(AXOutputs.RECTotH)) / 1000.0).ToString("#,###")

@@ -104,6 +104,7 @@ Partial Public Class ctrlDesignPointPerformance
             Inputs.OutWBWin = glP.TELBENEXDesignConditions.WinterWBOutdoor
             Inputs.OutDBWin = glP.TELBENEXDesignConditions.WinterDBOutdoor
             Inputs.Wheels = glP.TELBENEXGlobalPD.ModelArrayList.Item(iLoop).Wheels
+            Inputs.Sensible = glP.TELBENEXGlobalPD.ModelArrayList.Item(iLoop).Sensible
             Inputs.ConfigFileLocation = System.Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\MeldaLor ERC 5.0\"
             Inputs.EATR = glP.TELBENEXGlobalPD.ModelArrayList.Item(iLoop).EATR
             Inputs.OACF = glP.TELBENEXGlobalPD.ModelArrayList.Item(iLoop).OACF
@@ -281,9 +282,7 @@ Partial Public Class ctrlDesignPointPerformance
         Inputs.ExpandedVersion = gloExpandedVersion
         Inputs.FreshSupplyFlow = glP.TELBENEXGlobalPD.ModelArrayList.Item(J).FreshSupplyFlow
         Inputs.ExhaustReturnFlow = glP.TELBENEXGlobalPD.ModelArrayList.Item(J).ExhaustReturnFlow
-        ' Sensible is set only in the single-unit path; AllDesign leaves it as it is on the Inputs
-        ' object.
-        Inputs.Sensible = gloChkSensible
+        Inputs.Sensible = glP.TELBENEXGlobalPD.ModelArrayList.Item(J).Sensible
 
         Dim Outputs As New AirXDLL.Outputs
         lOut = New AirXDLL.Calculate

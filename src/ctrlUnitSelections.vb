@@ -864,8 +864,8 @@ Public Class ctrlUnitSelections
             Else
                 ' When gfLoading is False these assignments fire the flow handlers, which write
                 ' the values back into gTempUnit.
-                Me.txtFAFlow.Text = tempUnit.FreshSupplyFlow.ToString
-                Me.txtExhAF.Text = tempUnit.ExhaustReturnFlow.ToString
+                Me.txtFAFlow.Text = AXConversions.VolumeFlowToDisplay(tempUnit.FreshSupplyFlow).ToString("0")
+                Me.txtExhAF.Text = AXConversions.VolumeFlowToDisplay(tempUnit.ExhaustReturnFlow).ToString("0")
             End If
 
 
@@ -1019,8 +1019,8 @@ Public Class ctrlUnitSelections
             idx = Me.gvwUnits.FocusedRowHandle
 
             If idx >= 0 Then
-                Me.txtFAFlow.Text = gvwUnits.GetRowCellValue(idx, Me.colSup).ToString
-                Me.txtExhAF.Text = gvwUnits.GetRowCellValue(idx, Me.colExh).ToString
+                Me.txtFAFlow.Text = AXConversions.VolumeFlowToDisplay(gvwUnits.GetRowCellValue(idx, Me.colSup)).ToString("0")
+                Me.txtExhAF.Text = AXConversions.VolumeFlowToDisplay(gvwUnits.GetRowCellValue(idx, Me.colExh)).ToString("0")
                 Me.txtFanEff.Text = gvwUnits.GetRowCellValue(idx, Me.colFanMotEff).ToString
 
             Else
@@ -1644,8 +1644,8 @@ Public Class ctrlUnitSelections
                 ' inMouseClick keeps the flow handlers from clearing the model list while a row's
                 ' values are loaded.
                 inMouseClick = True
-                Me.txtFAFlow.Text = Me.gvwUnits.GetRowCellValue(rowtoSelect, Me.colSup).ToString
-                Me.txtExhAF.Text = Me.gvwUnits.GetRowCellValue(rowtoSelect, Me.colExh).ToString
+                Me.txtFAFlow.Text = AXConversions.VolumeFlowToDisplay(Me.gvwUnits.GetRowCellValue(rowtoSelect, Me.colSup)).ToString("0")
+                Me.txtExhAF.Text = AXConversions.VolumeFlowToDisplay(Me.gvwUnits.GetRowCellValue(rowtoSelect, Me.colExh)).ToString("0")
                 Me.txtFanEff.Text = Me.gvwUnits.GetRowCellValue(rowtoSelect, Me.colFanMotEff).ToString
 
 
@@ -1666,15 +1666,15 @@ Public Class ctrlUnitSelections
                             "Recalculate Error", MessageBoxButtons.OK)
             Exit Sub
         End If
-        ' An empty box takes the grid's stored value, not its converted display text.
+        ' An empty box takes the grid's stored value, converted to display units.
         If Me.txtFAFlow.Text = "" Then 'the unit may have been run before default values were used, so no flows exist
             'take the flow from the grid
-            Me.txtFAFlow.Text = Me.gvwUnits.GetRowCellValue(rowtoSelect, Me.colSup).ToString
+            Me.txtFAFlow.Text = AXConversions.VolumeFlowToDisplay(Me.gvwUnits.GetRowCellValue(rowtoSelect, Me.colSup)).ToString("0")
         End If
 
         If Me.txtExhAF.Text = "" Then
             'take the flow from the grid
-            Me.txtExhAF.Text = Me.gvwUnits.GetRowCellValue(rowtoSelect, Me.colExh).ToString
+            Me.txtExhAF.Text = AXConversions.VolumeFlowToDisplay(Me.gvwUnits.GetRowCellValue(rowtoSelect, Me.colExh)).ToString("0")
         End If
 
         If Me.txtFanEff.Text = "" Then

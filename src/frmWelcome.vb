@@ -85,7 +85,7 @@ Public Class frmWelcome
         If My.User.IsInRole(ApplicationServices.BuiltInRole.Administrator) Then
             Using xService As New TelbeNexDataService.TELBENEXDataService
                 Dim str As String = xService.GetProgramVersion()
-                If str > Application.ProductVersion Then
+                If New Version(str) > New Version(Application.ProductVersion) Then
                     Logger.WriteToLog("update available.")
                     Dim frm As New frmDownloadUpdate
                     Dim Result As DialogResult = frm.ShowDialog()

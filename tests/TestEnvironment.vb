@@ -15,6 +15,7 @@ Friend Module TestEnvironment
         DALVIVIO.TelbeNexGlobals.gfLoading = False
         DALVIVIO.TelbeNexGlobals.gfLoadingSavedData = False
         DALVIVIO.TelbeNexGlobals.gfChangesMade = False
+        DALVIVIO.GlobalConstants.gloAFileName = ""
     End Sub
 
     ''' <summary>A main window on a new project in the shipped default city, shown so the panels load.</summary>

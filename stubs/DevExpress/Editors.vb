@@ -290,6 +290,17 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ''' <summary>Setting -1 clears the value and the text as well as the selection.</summary>
+        Public Overrides Property SelectedIndex As Integer
+            Get
+                Return MyBase.SelectedIndex
+            End Get
+            Set(ByVal value As Integer)
+                MyBase.SelectedIndex = value
+                If value < 0 AndAlso Not mSetting Then EditValue = Nothing
+            End Set
+        End Property
+
         Private Sub ChangeValue(ByVal value As Object)
             If Object.Equals(value, mEditValue) Then Return
             mEditValue = value

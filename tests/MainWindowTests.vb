@@ -1,0 +1,200 @@
+Imports DALVIVIO
+Imports DALVIVIO.TelbeNexGlobals
+Imports TELBENEXData.TELBENEXProjects
+
+''' <summary>
+''' The welcome screen and the main window as a user drives them: the project file menu, units,
+''' the tools popups, About and registration, and the move to an output panel.
+''' </summary>
+Public Class MainWindowTests
+
+    ''' <summary>
+    ''' Runs action, closing each message box it shows as the user would with the box's close button;
+    ''' returns the boxes' captions.
+    ''' </summary>
+    Friend Shared Function CloseMessageBoxes(ByVal action As Action) As List(Of String)
+        Dim captions As New List(Of String)
+        Using closer As New Timer With {.Interval = 50}
+            AddHandler closer.Tick, Sub()
+                                        For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Name.Contains("MessageBox")).ToList
+                                            captions.Add(box.Text)
+                                            box.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            action()
+        End Using
+        Return captions
+    End Function
+
+    Private Shared Function ProjectPath(ByVal name As String) As String
+        Return Path.Combine(BaseFolder, name & ".axp")
+    End Function
+
+    <Theory>
+    <InlineData(29, False)>
+    <InlineData(30, True)>
+    Public Sub WelcomeShowsTheUpdateNoticeAfter30DaysAndStartsANewProject(ByVal daysSinceCheck As Integer, ByVal notice As Boolean)
+        LoadShippedData()
+        File.WriteAllText(Path.Combine(BaseFolder, "ProjectUpdateData.txt"), Today.AddDays(-daysSinceCheck).ToString)
+        Using welcome As New frmWelcome
+            welcome.Show()
+            Assert.Equal(notice, welcome.txtUpdateInfo.Visible)
+            Assert.NotNull(welcome.imgLogo.Image)
+            welcome.btnStartANewProject.PerformClick()
+            Assert.False(welcome.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ProjectPickedOnTheWelcomeScreenOpensInTheMainWindow()
+        LoadShippedData()
+        Dim picked As New TELBENEXProject
+        picked.TELBENEXProjectInfo.Name = "Picked"
+        picked.TELBENEXGlobalPD.ModelArrayList.Add(New TELBENEXData.clsUnit With {.Cassette = 1, .OEMmodel = 1, .OEMmodelName = "ERW-24", .FreshSupplyFlow = 1500, .ExhaustReturnFlow = 1500})
+        AIRXXML.IO.SaveConfigData(ProjectPath("picked"), picked, GetType(TELBENEXProject), False)
+        GlobalConstants.gloAFileName = ProjectPath("picked")
+        Dim main As New FrmMain
+        Try
+            main.Show()
+            Assert.Equal("Picked", DirectCast(main.CurrentPanel, ctrlProjectInfo).txtProjName.Text)
+            Assert.False(gfChangesMade)
+            main.ShowPanel(GetType(ctrlUnitSelections))
+            Assert.Equal("1", DirectCast(main.CurrentPanel, ctrlUnitSelections).txtUnitsCount.Text)
+        Finally
+            CloseMainWindow(main)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NewProjectWithAUnitIsSavedAndOpenedAgain()
+        Dim main As FrmMain = OpenMainWindow()
+        Try
+            main.ShowPanel(GetType(ctrlUnitSelections))
+            Dim units As ctrlUnitSelections = DirectCast(main.CurrentPanel, ctrlUnitSelections)
+            units.txtFAFlow.Text = "1200"
+            units.txtExhAF.Text = "1200"
+            units.btnAddUnits.PerformClick()
+            Assert.True(gfChangesMade)
+            main.SaveProject(ProjectPath("oneunit"))
+            Assert.False(gfChangesMade)
+            main.mnuNew.PerformClick()
+            Assert.Equal("0", units.txtUnitsCount.Text)
+            Assert.True(main.OpenProject(ProjectPath("oneunit")))
+            Assert.Equal(1200.0, gProjectData.TELBENEXGlobalPD.ModelArrayList.Single.FreshSupplyFlow)
+            Assert.Equal("1", units.txtUnitsCount.Text)
+        Finally
+            CloseMainWindow(main)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AFileHoldingNoProjectIsRefusedAndTheProjectStays()
+        Dim main As FrmMain = OpenMainWindow()
+        Try
+            File.WriteAllText(ProjectPath("notaproject"), "not a project")
+            Dim project As TELBENEXProject = gProjectData
+            Dim opened As Boolean = True
+            Assert.Single(CloseMessageBoxes(Sub() opened = main.OpenProject(ProjectPath("notaproject"))))
+            Assert.False(opened)
+            Assert.Same(project, gProjectData)
+            Assert.Equal("", GlobalConstants.gloAFileName)
+        Finally
+            CloseMainWindow(main)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ProjectInfoTypedInIsSavedAndAnUnsavedEditMakesClosingOfferToSave()
+        Dim main As FrmMain = OpenMainWindow()
+        Try
+            Dim info As ctrlProjectInfo = DirectCast(main.CurrentPanel, ctrlProjectInfo)
+            info.txtProjName.Text = "Tower One"
+            main.SaveProject(ProjectPath("typed"))
+            Dim saved As TELBENEXProject = AIRXXML.IO.GetConfigData(ProjectPath("typed"), GetType(TELBENEXProject), False)
+            Assert.Equal("Tower One", saved.TELBENEXProjectInfo.Name)
+            info.txtCoName.Text = "Acme Air"
+            Assert.Single(CloseMessageBoxes(Sub() main.Close()))
+            Assert.True(main.Visible)
+        Finally
+            CloseMainWindow(main)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SwitchingToSIRedisplaysEveryLoadedPanel()
+        Dim main As FrmMain = OpenMainWindow()
+        Try
+            main.ShowPanel(GetType(ctrlUtilities))
+            Dim utilities As ctrlUtilities = DirectCast(main.CurrentPanel, ctrlUtilities)
+            main.ShowPanel(GetType(ctrlDesignConditions))
+            Dim conditions As ctrlDesignConditions = DirectCast(main.CurrentPanel, ctrlDesignConditions)
+            main.mnuSI.PerformClick()
+            Assert.True(gProjectData.TELBENEXGlobalPD.Metric)
+            Assert.Equal("23.9", conditions.txtDbsumi.Text)
+            Assert.Equal("Nominal COP", utilities.lblClgEER.Text)
+            main.mnuIP.PerformClick()
+            Assert.Equal("75.0", conditions.txtDbsumi.Text)
+        Finally
+            CloseMainWindow(main)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SwitchingOEMReloadsWithThatCustomerFileAndShowsItsLogo()
+        Dim main As FrmMain = OpenMainWindow()
+        Try
+            Dim customer As TELBENEXData.TELBENEXCustomers.TELBENEXCustomer = ModuleData.MyLoadedCustomer
+            customer.Tagline = "Second OEM"
+            Using logo As New Drawing.Bitmap(4, 3), stream As New MemoryStream
+                logo.Save(stream, Drawing.Imaging.ImageFormat.Png)
+                customer.Logo = stream.ToArray
+            End Using
+            AIRXXML.IO.SaveConfigData("Customer-Second.xml", customer, customer.GetType, True)
+            Dim switcher As New ctrlSwitchOEMs
+            Using popup As New frmPopup(switcher)
+                popup.Show()
+                Assert.Contains("Second", switcher.lstOEMs.Items.Cast(Of String))
+                switcher.lstOEMs.SelectedItem = "Second"
+                switcher.btnSwitch.PerformClick()
+                Assert.Equal(DialogResult.OK, popup.DialogResult)
+            End Using
+            main.SwitchOEM(gloSwitchOEM)
+            Assert.Equal("Second OEM", ModuleData.MyLoadedCustomer.Tagline)
+            Assert.Equal(New Drawing.Size(4, 3), main.pnlHeader.Controls.OfType(Of ctrlLogo).Single.imgLogo.Image.Size)
+        Finally
+            CloseMainWindow(main)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheVersionAndRefusesARegistrationCode()
+        LoadShippedData()
+        Dim about As New ctrlAbout
+        Using popup As New frmPopup(about)
+            popup.Show()
+            Assert.Equal("Unregistered", about.txtRegistered.Text)
+            Assert.Contains(GetType(FrmMain).Assembly.GetName.Version.ToString, about.lblVersion.Text)
+            about.txtCustomerRegCode.Text = "12345"
+            Assert.NotEmpty(CloseMessageBoxes(Sub() about.btnRegister.PerformClick()))
+            Assert.Equal("Unregistered", about.txtRegistered.Text)
+        End Using
+        Assert.Equal(-1, ModuleData.MyLoadedCustomer.TELBENEXCustomerID)
+        Assert.False(File.Exists(Path.Combine(BaseFolder, "ProjectData.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub OutputPanelIsRefusedWhenSummerOutdoorIsCoolerThanIndoor()
+        Dim main As FrmMain = OpenMainWindow()
+        Try
+            gProjectData.TELBENEXDesignConditions.SummerDBOutdoor = 60
+            Dim boxes As List(Of String) = CloseMessageBoxes(Sub() main.lstPanels.SelectedIndex = 5)
+            Assert.Equal({" Invalid input"}, boxes)
+            Assert.IsType(Of ctrlProjectInfo)(main.CurrentPanel)
+            Assert.Equal(0, main.lstPanels.SelectedIndex)
+        Finally
+            CloseMainWindow(main)
+        End Try
+    End Sub
+
+End Class
