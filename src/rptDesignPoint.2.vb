@@ -26,6 +26,9 @@ Partial Public Class rptDesignPoint
         txtWinterWBIndoor.Text = Format(TemperatureToDisplay(glP.TELBENEXDesignConditions.WinterWBIndoor), "#.00")
         txtWinterDBOutdoor.Text = Format(TemperatureToDisplay(glP.TELBENEXDesignConditions.WinterDBOutdoor), "#.00")
         txtWinterWBOutdoor.Text = Format(TemperatureToDisplay(glP.TELBENEXDesignConditions.WinterWBOutdoor), "#.00")
+        XrLabel10.Text = "Dry Bulb, " & IIf(gloMetric, "C", "F").ToString
+        XrLabel15.Text = "Wet Bulb, " & IIf(gloMetric, "C", "F").ToString
+        XrLabel20.Text = "Enthalpy, " & IIf(gloMetric, "kJ/kg", "Btu/lb").ToString
         ' Enthalpy is computed from the design dry-bulb and HR values before any display
         ' conversion. Only the result is converted to the selected units.
         txtSummerOutdoorEnthalpy.Text = Format(EnthalpyToDisplay(Psychrometrics.Enthalpy(glP.TELBENEXDesignConditions.SummerDBOutdoor, glP.TELBENEXDesignConditions.SummerHROutdoor)), "#.00")
@@ -49,7 +52,7 @@ Partial Public Class rptDesignPoint
         ' digits.
         txtSupplyFlow1.Text = txtSupplyFlow.Text
         ExhaustRateLabel.Text = "EXHAUST AIR FLOW RATE, " & IIf(gloMetric, "cu. m/h", "cfm").ToString
-        txtExhaustFlow.Text = VolumeFlowToDisplay(u.ExhaustReturnFlow).ToString
+        txtExhaustFlow.Text = VolumeFlowToDisplay(u.ExhaustReturnFlow).ToString("#0")
         txtExhaustFlow1.Text = txtExhaustFlow.Text
         ' The "%" specifier multiplies by 100 itself, so a fraction of 0.725 prints as "72.50%". A
         ' value below 0.01 loses its leading zero, e.g. ".50%".
