@@ -125,20 +125,12 @@ Public Class DataServiceTests
     ''' Runs action and answers each dialog it opens as a user would (Install Later on the download
     ''' prompt, OK on a message box); returns the dialogs' type names.
     ''' </summary>
-    Private Function AnswerDialogs(ByVal action As Action) As List(Of String)
+    Private Shared Function AnswerDialogs(ByVal action As Action) As List(Of String)
         Dim shown As New List(Of String)
-        Dim answered As New List(Of Form)
-        Using timer As New Windows.Forms.Timer With {.Interval = 100}
-            AddHandler timer.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Modal AndAlso Not answered.Contains(o)).ToList
-                                           answered.Add(f)
-                                           shown.Add(f.GetType.Name)
-                                           If TypeOf f Is DALVIVIO.frmDownloadUpdate Then DirectCast(f, DALVIVIO.frmDownloadUpdate).btnOK.PerformClick() Else f.Close()
-                                       Next
-                                   End Sub
-            timer.Start()
-            action()
-        End Using
+        Answer(action, Sub(f)
+                           shown.Add(f.GetType.Name)
+                           If TypeOf f Is DALVIVIO.frmDownloadUpdate Then DirectCast(f, DALVIVIO.frmDownloadUpdate).btnOK.PerformClick()
+                       End Sub)
         Return shown
     End Function
 

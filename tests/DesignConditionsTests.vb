@@ -8,40 +8,19 @@ Imports DALVIVIO.Psychrometrics
 ''' </summary>
 Public Class DesignConditionsTests
 
-    Private Shared Function Conditions() As TELBENEXData.TELBENEXProjects.DesignConditions
-        Return gProjectData.TELBENEXDesignConditions
-    End Function
-
     ''' <summary>
     ''' Types text into box and moves on to the next box; returns the captions of the message boxes
     ''' that leaving box shows (those of boxes left earlier, checked again on the way in, are closed).
     ''' </summary>
     Private Shared Function Enter(ByVal box As Control, ByVal text As String, ByVal [next] As Control) As List(Of String)
-        MainWindowTests.CloseMessageBoxes(Sub() box.Focus())
+        Answer(Sub() box.Focus())
         box.Text = text
-        Return MainWindowTests.CloseMessageBoxes(Sub() [next].Focus())
-    End Function
-
-    ''' <summary>Runs action, answering the message boxes it shows in turn; returns their captions.</summary>
-    Private Shared Function Reply(ByVal answers As DialogResult(), ByVal action As Action) As List(Of String)
-        Dim boxes As New List(Of Form)
-        Using t As New Timer With {.Interval = 50}
-            AddHandler t.Tick, Sub()
-                                   For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Name.Contains("MessageBox") AndAlso Not boxes.Contains(f)).ToList
-                                       boxes.Add(box)
-                                       box.DialogResult = answers(boxes.Count - 1)
-                                   Next
-                               End Sub
-            t.Start()
-            action()
-        End Using
-        Return boxes.Select(Function(f) f.Text).ToList
+        Return Answer(Sub() [next].Focus())
     End Function
 
     <Fact>
     Public Sub PickingAStateAndCityFillsTheDesignConditionsAndSavesTheDefault()
-        Dim main As FrmMain = OpenMainWindow()
-        Try
+        WithMainWindow(OpenMainWindow(), Sub(main)
             Dim dc As ctrlDesignConditions = Panel(Of ctrlDesignConditions)(main)
             dc.cboState.SelectedIndex = dc.cboState.Properties.Items.IndexOf("Colorado")
             Dim city As TELBENEXData.AIRXCities.City = ModuleData.MyLoadedCitiesCollection.City("Denver", "Colorado")
@@ -59,9 +38,7 @@ Public Class DesignConditionsTests
             dc.btnSave.PerformClick()
             Dim saved As TELBENEXData.TELBENEXAppConfig = AIRXXML.IO.GetConfigData("TELBENEXAppConfig.xml", GetType(TELBENEXData.TELBENEXAppConfig), True)
             Assert.Equal({"Denver", "Colorado"}, {saved.DefaultCity.City, saved.DefaultCity.State})
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -71,8 +48,7 @@ Public Class DesignConditionsTests
     ''' </summary>
     <Fact>
     Public Sub TemperatureEditsAreRangeCheckedAndCorrected()
-        Dim main As FrmMain = OpenMainWindow()
-        Try
+        WithMainWindow(OpenMainWindow(), Sub(main)
             Dim dc As ctrlDesignConditions = Panel(Of ctrlDesignConditions)(main)
             Assert.Equal({" Message"}, Enter(dc.txtDbsumo, "130", dc.txtWbsumo))
             Assert.Empty(Enter(dc.txtDbsumo, "95", dc.txtWbsumo))
@@ -89,9 +65,7 @@ Public Class DesignConditionsTests
             Assert.Empty(Enter(dc.txtDbsumo, "95", dc.txtWbsumo))
             Assert.Equal({" Stop!"}, Enter(dc.txtDbwini, "80", dc.txtWbwini))
             Assert.Equal(80, Conditions.SummerDBIndoor)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -100,17 +74,16 @@ Public Class DesignConditionsTests
     ''' </summary>
     <Fact>
     Public Sub PreheatFrostControlOffersTheEstimatedThreshold()
-        Dim main As FrmMain = OpenMainWindow()
-        Try
+        WithMainWindow(OpenMainWindow(), Sub(main)
             Dim dc As ctrlDesignConditions = Panel(Of ctrlDesignConditions)(main)
             dc.txtWbwini.Text = "60"
             Dim offered As String() = Nothing
-            WithPopup(Sub() dc.grpFrostControl.SelectedIndex = 1,
-                      Sub(c)
-                          Dim popup As ctrlPreheat = DirectCast(c, ctrlPreheat)
-                          offered = {popup.txtControlTemp.Text, popup.txtControlCap.Text}
-                          popup.btnOK.PerformClick()
-                      End Sub)
+            Answer(Sub() dc.grpFrostControl.SelectedIndex = 1,
+                   Sub(f)
+                       Dim popup As ctrlPreheat = Hosted(Of ctrlPreheat)(f)
+                       offered = {popup.txtControlTemp.Text, popup.txtControlCap.Text}
+                       popup.btnOK.PerformClick()
+                   End Sub)
             With Conditions()
                 Assert.Equal(1, .optFrost)
                 Assert.Equal({.ControlTemperature.ToString("#0.00"), .ControlCapacity.ToString("#0.00")}, offered)
@@ -118,9 +91,7 @@ Public Class DesignConditionsTests
                 Assert.Equal(.ControlTemperature - .WinterDBOutdoor, .ControlCapacity, 6)
             End With
             Assert.Equal(offered, {dc.txtSetTempValue.Text, dc.txtCapacityValue.Text})
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -129,25 +100,22 @@ Public Class DesignConditionsTests
     ''' </summary>
     <Fact>
     Public Sub NoFrostControlNeededYetAManualPreheatIsKept()
-        Dim main As FrmMain = OpenMainWindow()
-        Try
+        WithMainWindow(OpenMainWindow(), Sub(main)
             Dim dc As ctrlDesignConditions = Panel(Of ctrlDesignConditions)(main)
-            Dim boxes As List(Of String) = Reply({DialogResult.OK, DialogResult.No},
-                Sub() WithPopup(Sub() dc.grpFrostControl.SelectedIndex = 1,
-                                Sub(c)
-                                    Dim popup As ctrlPreheat = DirectCast(c, ctrlPreheat)
-                                    Assert.Equal("0.00", popup.txtControlCap.Text)
-                                    popup.btnOK.PerformClick()
-                                    Assert.True(c.FindForm.Visible)
-                                    popup.txtControlTemp.Text = "20"
-                                    popup.txtControlCap.Text = "15"
-                                    popup.btnOK.PerformClick()
-                                End Sub))
-            Assert.Equal({"Estimate of Preheater Parameters", "confirm"}, boxes)
+            Assert.Equal({"Estimate of Preheater Parameters", "Preheat Settings", "confirm"}, Answer(Sub() dc.grpFrostControl.SelectedIndex = 1,
+                Sub(f)
+                    If f.Text = "confirm" Then f.DialogResult = DialogResult.No
+                    If TypeOf f IsNot frmPopup Then Exit Sub
+                    Dim popup As ctrlPreheat = Hosted(Of ctrlPreheat)(f)
+                    Assert.Equal("0.00", popup.txtControlCap.Text)
+                    popup.btnOK.PerformClick()
+                    Assert.True(f.Visible)
+                    popup.txtControlTemp.Text = "20"
+                    popup.txtControlCap.Text = "15"
+                    popup.btnOK.PerformClick()
+                End Sub))
             Assert.Equal({1.0, 20, 15}, {Conditions.optFrost, Conditions.ControlTemperature, Conditions.ControlCapacity})
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -156,8 +124,7 @@ Public Class DesignConditionsTests
     ''' </summary>
     <Fact>
     Public Sub ScheduleChoicesReachTheEnergyAnalysis()
-        Dim main As FrmMain = WindowWithUnits(1)
-        Try
+        WithMainWindow(WindowWithUnits(1), Sub(main)
             Dim schedule As ctrlSchedule = Panel(Of ctrlSchedule)(main)
             schedule.chkJan.Checked = False
             schedule.chkMid4AM.Checked = False
@@ -172,9 +139,7 @@ Public Class DesignConditionsTests
                 Sum(Function(r) r.HR2 + r.HR3 + r.HR4 + r.HR5 + r.HR6))
             Assert.Equal(1, AXOutputs.Factor)
             Assert.Equal(hours, AXOutputs.Hours.Sum(), 3)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
 End Class

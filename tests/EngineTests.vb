@@ -9,18 +9,9 @@ Imports DALVIVIO.Psychrometrics
 ''' </summary>
 Public Class EngineTests
 
-    Private Shared Function Conditions() As TELBENEXData.TELBENEXProjects.DesignConditions
-        Return gProjectData.TELBENEXDesignConditions
-    End Function
-
-    Private Shared Function Units() As List(Of TELBENEXData.clsUnit)
-        Return gProjectData.TELBENEXGlobalPD.ModelArrayList
-    End Function
-
     <Fact>
     Public Sub DesignPointOfOneUnitLiesBetweenOutdoorAndIndoorAndItsLoadsAddUp()
-        Dim main As FrmMain = WindowWithUnits(1)
-        Try
+        WithMainWindow(WindowWithUnits(1), Sub(main)
             CalculatedDesignPoint(main, 0)
             With Conditions()
                 Assert.InRange(gDbsupsNet, .SummerDBIndoor, .SummerDBOutdoor)
@@ -35,9 +26,7 @@ Public Class EngineTests
             Assert.Equal(Units(0).FreshSupplyFlow * gloAirDensity / 0.075, Units(0).FreshSCFM, 6)
             Assert.Equal(4.5 * Units(0).FreshSCFM * (gdEnthsumo - gEnthsupsNet), gRECsum, 3)
             Assert.Equal(gRECsum / 12000, gCLGSav, 6)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -47,8 +36,7 @@ Public Class EngineTests
     ''' </summary>
     <Fact>
     Public Sub RecalculationUsesEachUnitsOwnSettingsAndTheFrostControl()
-        Dim main As FrmMain = WindowWithUnits(1)
-        Try
+        WithMainWindow(WindowWithUnits(1), Sub(main)
             Dim unitInfo As ctrlUnitSelections = Panel(Of ctrlUnitSelections)(main)
             unitInfo.chkSensible.Checked = True
             unitInfo.btnAddUnits.PerformClick()
@@ -66,10 +54,7 @@ Public Class EngineTests
             Next
             Assert.Empty(Answer(Sub() CalculatedDesignPoint(main, 1)))
             Assert.Equal(0, Units(1).ELSN)
-        Finally
-            GlobalConstants.gloAFileName = ""
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -78,8 +63,7 @@ Public Class EngineTests
     ''' </summary>
     <Fact>
     Public Sub LeakageOfAnAddedUnitBalancesItsFlows()
-        Dim main As FrmMain = WindowWithUnits(1)
-        Try
+        WithMainWindow(WindowWithUnits(1), Sub(main)
             Dim u As TELBENEXData.clsUnit = Units(0)
             Assert.InRange(u.EATR, 0.5, 10)
             Assert.Equal(u.FreshSupplyFlow / (1 - u.EATR / 100), u.TotalSupplyFlow, 6)
@@ -88,9 +72,7 @@ Public Class EngineTests
             Assert.InRange(u.SupplyPressureDrop / u.FreshSupplyFlow, 0.0006, 0.0006 * 1.2)
             Dim hydraulic As Double = 0.0001176104 * (u.FreshSupplyFlow * u.SupplyPressureDrop + u.ExhaustReturnFlow * u.ExhaustPressureDrop) / (u.FanEfficiency / 100)
             Assert.InRange(u.FanPower, hydraulic, 1.2 * hydraulic)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -100,8 +82,7 @@ Public Class EngineTests
     ''' </summary>
     <Fact>
     Public Sub LeakageIsTheSameWhicheverPlenumPressuresAreGiven()
-        Dim main As FrmMain = WindowWithUnits(1)
-        Try
+        WithMainWindow(WindowWithUnits(1), Sub(main)
             Dim engine As New AirXDLL.Calculate
             Dim given As New AirXDLL.Inputs With {.ModelID = 1, .FreshFlow = 1000, .OutFlow = 900, .Wheels = 1, .FanEff = 40,
                                                   .SSPress = 1, .SSPresT = "oa", .ESPress = -0.5, .ESPresT = "ra"}
@@ -115,9 +96,7 @@ Public Class EngineTests
             Dim b As Double() = {second.OutdoorPressure, second.ReturnPressure, second.EATR, second.OACF, second.FanPower}
             Assert.Equal(a.Select(Function(x) Math.Round(x, 4)), b.Select(Function(x) Math.Round(x, 4)))
             Assert.Equal(first.SupPressDrop, first.OutdoorPressure - first.SupplyPressure, 6)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -126,8 +105,7 @@ Public Class EngineTests
     ''' </summary>
     <Fact>
     Public Sub PurgeAngleIsFoundForTheAllowedTransfer()
-        Dim main As FrmMain = WindowWithUnits(1)
-        Try
+        WithMainWindow(WindowWithUnits(1), Sub(main)
             Dim engine As New AirXDLL.Calculate
             Dim given As New AirXDLL.Inputs With {.ModelID = 4, .FreshSupplyFlow = 2000, .ExhaustReturnFlow = 2000, .Wheels = 1,
                                                   .FanEff = 40, .SSPress = 1, .SSPresT = "oa", .ESPress = -1, .ESPresT = "ra"}
@@ -143,9 +121,7 @@ Public Class EngineTests
             Dim again As New AirXDLL.Outputs
             engine.CalculateLeakageP(given, again, New List(Of AirXDLL.ErrFlags))
             Assert.Equal(found.EATR, again.EATR, 6)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -155,8 +131,7 @@ Public Class EngineTests
     ''' </summary>
     <Fact>
     Public Sub AnnualEnergyOverAShippedCityAddsUpItsBins()
-        Dim main As FrmMain = WindowWithUnits(1)
-        Try
+        WithMainWindow(WindowWithUnits(1), Sub(main)
             Dim energy As ctrlAnnualEnergyAnalysis = Panel(Of ctrlAnnualEnergyAnalysis)(main)
             energy.cmdCalcEn.PerformClick()
             Assert.Equal(45 / 63, AXOutputs.Factor, 6)
@@ -171,9 +146,7 @@ Public Class EngineTests
             Assert.True(AXOutputs.RECTotC > 0 AndAlso AXOutputs.RECTotH < 0)
             Assert.InRange(AXOutputs.RECTotH / AXOutputs.VENTTotH, 0.5, 0.9)
             Assert.Equal(AXOutputs.HRSTotC.ToString("#"), energy.dtEnergyAnalysis.Rows(AXOutputs.mNumRows + 1)("Annual"))
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -183,8 +156,7 @@ Public Class EngineTests
     ''' </summary>
     <Fact>
     Public Sub CombinedEfficiencyJoinsTheRecoveredLoadWithTheUnitary()
-        Dim main As FrmMain = WindowWithUnits(1)
-        Try
+        WithMainWindow(WindowWithUnits(1), Sub(main)
             CalculatedDesignPoint(main, 0)
             Dim cea As ctrlCombinedEfficiencyAnalysis = Panel(Of ctrlCombinedEfficiencyAnalysis)(main)
             Dim u As TELBENEXData.clsUnit = Units(0)
@@ -196,9 +168,7 @@ Public Class EngineTests
             cea.cmdCalcEER.PerformClick()
             Assert.Equal((u.RECSum + 60000) / (1000 * u.FanPower + 6000), u.CombinedEER, 6)
             Assert.Equal(100 * u.RECSum / (u.RECSum + 60000), u.PercentOALoad, 6)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -207,8 +177,7 @@ Public Class EngineTests
     ''' </summary>
     <Fact>
     Public Sub IcingStopsTheDesignPointUntilTheEstimatedPreheatIsUsed()
-        Dim main As FrmMain = WindowWithUnits(1)
-        Try
+        WithMainWindow(WindowWithUnits(1), Sub(main)
             With Conditions()
                 .WinterDBOutdoor = -20 : .WinterWBOutdoor = -21 : .WinterWBIndoor = 62
                 .WinterHROutdoor = WetBulbHR(-20, -21) : .WinterHRIndoor = WetBulbHR(70, 62)
@@ -220,9 +189,7 @@ Public Class EngineTests
             Conditions.optFrost = 1 : Conditions.ControlTemperature = setPoint : Conditions.ControlCapacity = capacity
             Assert.Empty(Answer(Sub() CalculatedDesignPoint(main, 0)))
             Assert.False(AXOutputs.mfRHError)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>95 F dry bulb, 75 F wet bulb at sea level: about 99 grains/lb, 38.4 Btu/lb, 40 % RH.</summary>

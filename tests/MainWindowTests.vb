@@ -8,25 +8,6 @@ Imports TELBENEXData.TELBENEXProjects
 ''' </summary>
 Public Class MainWindowTests
 
-    ''' <summary>
-    ''' Runs action, closing each message box it shows as the user would with the box's close button;
-    ''' returns the boxes' captions.
-    ''' </summary>
-    Friend Shared Function CloseMessageBoxes(ByVal action As Action) As List(Of String)
-        Dim captions As New List(Of String)
-        Using closer As New Timer With {.Interval = 50}
-            AddHandler closer.Tick, Sub()
-                                        For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Name.Contains("MessageBox")).ToList
-                                            captions.Add(box.Text)
-                                            box.Close()
-                                        Next
-                                    End Sub
-            closer.Start()
-            action()
-        End Using
-        Return captions
-    End Function
-
     Private Shared Function ProjectPath(ByVal name As String) As String
         Return Path.Combine(BaseFolder, name & ".axp")
     End Function
@@ -54,24 +35,18 @@ Public Class MainWindowTests
         picked.TELBENEXGlobalPD.ModelArrayList.Add(New TELBENEXData.clsUnit With {.Cassette = 1, .OEMmodel = 1, .OEMmodelName = "ERW-24", .FreshSupplyFlow = 1500, .ExhaustReturnFlow = 1500})
         AIRXXML.IO.SaveConfigData(ProjectPath("picked"), picked, GetType(TELBENEXProject), False)
         GlobalConstants.gloAFileName = ProjectPath("picked")
-        Dim main As New FrmMain
-        Try
+        WithMainWindow(New FrmMain, Sub(main)
             main.Show()
             Assert.Equal("Picked", DirectCast(main.CurrentPanel, ctrlProjectInfo).txtProjName.Text)
             Assert.False(gfChangesMade)
-            main.ShowPanel(GetType(ctrlUnitSelections))
-            Assert.Equal("1", DirectCast(main.CurrentPanel, ctrlUnitSelections).txtUnitsCount.Text)
-        Finally
-            CloseMainWindow(main)
-        End Try
+            Assert.Equal("1", Panel(Of ctrlUnitSelections)(main).txtUnitsCount.Text)
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub NewProjectWithAUnitIsSavedAndOpenedAgain()
-        Dim main As FrmMain = OpenMainWindow()
-        Try
-            main.ShowPanel(GetType(ctrlUnitSelections))
-            Dim units As ctrlUnitSelections = DirectCast(main.CurrentPanel, ctrlUnitSelections)
+        WithMainWindow(OpenMainWindow(), Sub(main)
+            Dim units As ctrlUnitSelections = Panel(Of ctrlUnitSelections)(main)
             units.txtFAFlow.Text = "1200"
             units.txtExhAF.Text = "1200"
             units.btnAddUnits.PerformClick()
@@ -83,67 +58,53 @@ Public Class MainWindowTests
             Assert.True(main.OpenProject(ProjectPath("oneunit")))
             Assert.Equal(1200.0, gProjectData.TELBENEXGlobalPD.ModelArrayList.Single.FreshSupplyFlow)
             Assert.Equal("1", units.txtUnitsCount.Text)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub AFileHoldingNoProjectIsRefusedAndTheProjectStays()
-        Dim main As FrmMain = OpenMainWindow()
-        Try
+        WithMainWindow(OpenMainWindow(), Sub(main)
             File.WriteAllText(ProjectPath("notaproject"), "not a project")
             Dim project As TELBENEXProject = gProjectData
             Dim opened As Boolean = True
-            Assert.Single(CloseMessageBoxes(Sub() opened = main.OpenProject(ProjectPath("notaproject"))))
+            Assert.Single(Answer(Sub() opened = main.OpenProject(ProjectPath("notaproject"))))
             Assert.False(opened)
             Assert.Same(project, gProjectData)
             Assert.Equal("", GlobalConstants.gloAFileName)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub ProjectInfoTypedInIsSavedAndAnUnsavedEditMakesClosingOfferToSave()
-        Dim main As FrmMain = OpenMainWindow()
-        Try
+        WithMainWindow(OpenMainWindow(), Sub(main)
             Dim info As ctrlProjectInfo = DirectCast(main.CurrentPanel, ctrlProjectInfo)
             info.txtProjName.Text = "Tower One"
             main.SaveProject(ProjectPath("typed"))
             Dim saved As TELBENEXProject = AIRXXML.IO.GetConfigData(ProjectPath("typed"), GetType(TELBENEXProject), False)
             Assert.Equal("Tower One", saved.TELBENEXProjectInfo.Name)
             info.txtCoName.Text = "Acme Air"
-            Assert.Single(CloseMessageBoxes(Sub() main.Close()))
+            Assert.Single(Answer(Sub() main.Close()))
             Assert.True(main.Visible)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub SwitchingToSIRedisplaysEveryLoadedPanel()
-        Dim main As FrmMain = OpenMainWindow()
-        Try
-            main.ShowPanel(GetType(ctrlUtilities))
-            Dim utilities As ctrlUtilities = DirectCast(main.CurrentPanel, ctrlUtilities)
-            main.ShowPanel(GetType(ctrlDesignConditions))
-            Dim conditions As ctrlDesignConditions = DirectCast(main.CurrentPanel, ctrlDesignConditions)
+        WithMainWindow(OpenMainWindow(), Sub(main)
+            Dim utilities As ctrlUtilities = Panel(Of ctrlUtilities)(main)
+            Dim conditions As ctrlDesignConditions = Panel(Of ctrlDesignConditions)(main)
             main.mnuSI.PerformClick()
             Assert.True(gProjectData.TELBENEXGlobalPD.Metric)
             Assert.Equal("23.9", conditions.txtDbsumi.Text)
             Assert.Equal("Nominal COP", utilities.lblClgEER.Text)
             main.mnuIP.PerformClick()
             Assert.Equal("75.0", conditions.txtDbsumi.Text)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub SwitchingOEMReloadsWithThatCustomerFileAndShowsItsLogo()
-        Dim main As FrmMain = OpenMainWindow()
-        Try
+        WithMainWindow(OpenMainWindow(), Sub(main)
             Dim customer As TELBENEXData.TELBENEXCustomers.TELBENEXCustomer = ModuleData.MyLoadedCustomer
             customer.Tagline = "Second OEM"
             Using logo As New Drawing.Bitmap(4, 3), stream As New MemoryStream
@@ -162,9 +123,7 @@ Public Class MainWindowTests
             main.SwitchOEM(gloSwitchOEM)
             Assert.Equal("Second OEM", ModuleData.MyLoadedCustomer.Tagline)
             Assert.Equal(New Drawing.Size(4, 3), main.pnlHeader.Controls.OfType(Of ctrlLogo).Single.imgLogo.Image.Size)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
@@ -176,7 +135,7 @@ Public Class MainWindowTests
             Assert.Equal("Unregistered", about.txtRegistered.Text)
             Assert.Contains(GetType(FrmMain).Assembly.GetName.Version.ToString, about.lblVersion.Text)
             about.txtCustomerRegCode.Text = "12345"
-            Assert.NotEmpty(CloseMessageBoxes(Sub() about.btnRegister.PerformClick()))
+            Assert.NotEmpty(Answer(Sub() about.btnRegister.PerformClick()))
             Assert.Equal("Unregistered", about.txtRegistered.Text)
         End Using
         Assert.Equal(-1, ModuleData.MyLoadedCustomer.TELBENEXCustomerID)
@@ -185,16 +144,13 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub OutputPanelIsRefusedWhenSummerOutdoorIsCoolerThanIndoor()
-        Dim main As FrmMain = OpenMainWindow()
-        Try
+        WithMainWindow(OpenMainWindow(), Sub(main)
             gProjectData.TELBENEXDesignConditions.SummerDBOutdoor = 60
-            Dim boxes As List(Of String) = CloseMessageBoxes(Sub() main.lstPanels.SelectedIndex = 5)
+            Dim boxes As List(Of String) = Answer(Sub() main.lstPanels.SelectedIndex = 5)
             Assert.Equal({" Invalid input"}, boxes)
             Assert.IsType(Of ctrlProjectInfo)(main.CurrentPanel)
             Assert.Equal(0, main.lstPanels.SelectedIndex)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
 End Class

@@ -3,71 +3,10 @@ Imports DALVIVIO
 Imports DALVIVIO.TelbeNexGlobals
 
 ''' <summary>
-''' Drives the output panels as a user does: units added in Unit Info, the panels shown through the
-''' main window, and the modal windows they open (message boxes, diagrams, reports) answered from a
-''' timer while the button that opened them still waits.
+''' Drives the output panels as a user does: a panel's Calculate for the unit chosen in its list,
+''' the rows of its table, and the pages of the report window it prints into.
 ''' </summary>
 Friend Module OutputDriver
-
-    ''' <summary>
-    ''' A main window on a new project with count units of the model, tagged AHU1.., each with 1200 cfm
-    ''' outdoor air and 1300, 1100, ... cfm exhaust.
-    ''' </summary>
-    Friend Function WindowWithUnits(ByVal count As Integer, Optional ByVal model As String = "ERW-24") As FrmMain
-        Dim main As FrmMain = OpenMainWindow()
-        Dim units As ctrlUnitSelections = Panel(Of ctrlUnitSelections)(main)
-        units.cboModels.SelectedIndex = units.cboModels.Properties.Items.Cast(Of Object).Select(Function(i) i.ToString).ToList.IndexOf(model)
-        Assert.Empty(Answer(Sub()
-                                For i As Integer = 1 To count
-                                    units.txtUnitTag.Text = "AHU" & i
-                                    units.txtFAFlow.Text = "1200"
-                                    units.txtExhAF.Text = (1500 - 200 * i).ToString
-                                    units.btnAddUnits.PerformClick()
-                                Next
-                            End Sub))
-        Return main
-    End Function
-
-    Friend Function Panel(Of T As TelbeNexBaseForm)(ByVal main As FrmMain) As T
-        Assert.True(main.ShowPanel(GetType(T)))
-        Return DirectCast(main.CurrentPanel, T)
-    End Function
-
-    ''' <summary>
-    ''' Runs open; each modal window it shows is handed to inside and then closed (a report window
-    ''' with its own Close button). Returns the windows' captions in order.
-    ''' </summary>
-    Friend Function Answer(ByVal open As Action, Optional ByVal inside As Action(Of Form) = Nothing) As List(Of String)
-        Dim captions As New List(Of String)
-        Dim failure As Exception = Nothing
-        Dim answering As New HashSet(Of Form)
-        Dim reply As Action(Of Form) = Sub(f)
-                                            captions.Add(f.Text)
-                                            Try
-                                                If inside IsNot Nothing Then inside(f)
-                                            Catch ex As Exception
-                                                failure = If(failure, ex)
-                                            End Try
-                                            If TypeOf f Is frmReport Then PrintPanel(f).btnClose.PerformClick()
-                                            If f.Visible Then f.Close()
-                                        End Sub
-        Using timer As New Timer With {.Interval = 50}
-            ' Answered outside the tick, so that a window opened while answering gets a tick too.
-            AddHandler timer.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Modal AndAlso o.Visible AndAlso answering.Add(o)).ToList
-                                           f.BeginInvoke(reply, f)
-                                       Next
-                                   End Sub
-            timer.Start()
-            open()
-        End Using
-        If failure IsNot Nothing Then Throw New InvalidOperationException("In " & captions.Last() & ": " & failure.Message, failure)
-        Return captions
-    End Function
-
-    Friend Function PrintPanel(ByVal report As Form) As ctrPrint
-        Return DirectCast(DirectCast(report, frmReport).PanelControl1.Controls(0), ctrPrint)
-    End Function
 
     ''' <summary>
     ''' The finished items of each page the report window shows: its texts, or its pictures. The
@@ -76,7 +15,7 @@ Friend Module OutputDriver
     Friend Function PageItems(Of T)(ByVal report As Form, ByVal field As String) As List(Of List(Of T))
         Dim items As FieldInfo = GetType(DevExpress.XtraPrinting.Page).GetField("Items", BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim pages As New List(Of List(Of T))
-        For Each p As DevExpress.XtraPrinting.Page In PrintPanel(report).ctrPrintArea.PrintingSystem.Pages
+        For Each p As DevExpress.XtraPrinting.Page In Hosted(Of ctrPrint)(report).ctrPrintArea.PrintingSystem.Pages
             pages.Add(DirectCast(items.GetValue(p), IEnumerable).Cast(Of Object).Select(Function(i) i.GetType.GetField(field)?.GetValue(i)).OfType(Of T).ToList)
         Next
         Return pages
@@ -131,20 +70,16 @@ Public Class OutputTests
     <InlineData("WinterHROutdoor", 60.0, False)>
     <InlineData("SummerHROutdoor", 40.0, True)>
     Public Sub OutputPanelChecksTheDesignConditionsFirst(ByVal condition As String, ByVal value As Double, ByVal opens As Boolean)
-        Dim main As FrmMain = WindowWithUnits(1)
-        Try
+        WithMainWindow(WindowWithUnits(1), Sub(main)
             CallByName(gProjectData.TELBENEXDesignConditions, condition, CallType.Let, value)
             Assert.Equal({" Invalid input"}, Answer(Sub() Assert.Equal(opens, main.ShowPanel(GetType(ctrlDesignPointPerformance)))))
             Assert.IsType(If(opens, GetType(ctrlDesignPointPerformance), GetType(ctrlUnitSelections)), main.CurrentPanel)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub DesignPointShowsTheChosenUnitsResults()
-        Dim main As FrmMain = WindowWithUnits(2)
-        Try
+        WithMainWindow(WindowWithUnits(2), Sub(main)
             Dim dpp As ctrlDesignPointPerformance = CalculatedDesignPoint(main, 1)
             Assert.Equal("1100", dpp.txtFlowexh.Text)
             With gProjectData.TELBENEXDesignConditions
@@ -152,9 +87,7 @@ Public Class OutputTests
                 Assert.InRange(CDbl(dpp.txtDbsupw.Text), .WinterDBOutdoor, .WinterDBIndoor)
             End With
             Assert.True(dpp.cmdDiagram.Enabled AndAlso dpp.cmdPrDPP.Enabled AndAlso dpp.cmdPrAll.Enabled)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -163,8 +96,7 @@ Public Class OutputTests
     ''' </summary>
     <Fact>
     Public Sub AllUnitsAddsTheUnitsUp()
-        Dim main As FrmMain = WindowWithUnits(2)
-        Try
+        WithMainWindow(WindowWithUnits(2), Sub(main)
             Dim recovered As Double = CDbl(CalculatedDesignPoint(main, 0).txtRECwin.Text) + CDbl(CalculatedDesignPoint(main, 1).txtRECwin.Text)
             Dim dpp As ctrlDesignPointPerformance = CalculatedDesignPoint(main, -1)
             Assert.Equal("2,400", dpp.txtFlowexh.Text)
@@ -172,25 +104,20 @@ Public Class OutputTests
             Assert.Equal("", dpp.txtDbsups.Text)
             Assert.False(dpp.cmdDiagram.Enabled OrElse dpp.cmdPrDPP.Enabled)
             Assert.True(dpp.cmdPrAll.Enabled)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>A new choice of unit clears the results shown; Calculate with no unit chosen asks for one.</summary>
     <Fact>
     Public Sub DesignPointNeedsAUnit()
-        Dim main As FrmMain = WindowWithUnits(2)
-        Try
+        WithMainWindow(WindowWithUnits(2), Sub(main)
             Dim dpp As ctrlDesignPointPerformance = CalculatedDesignPoint(main, 0)
             dpp.cboUnit2.SelectedIndex = 0
             Assert.Equal("", dpp.txtDbsups.Text)
             Assert.False(dpp.cmdPrAll.Enabled OrElse dpp.cmdDiagram.Enabled OrElse dpp.cmdPrDPP.Enabled)
             Assert.Equal({" Message"}, Answer(AddressOf dpp.cmdCalcdes.PerformClick))
             Assert.False(dpp.cmdPrAll.Enabled)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -199,17 +126,14 @@ Public Class OutputTests
     ''' </summary>
     <Fact>
     Public Sub IcingStopsTheDesignPointCalculation()
-        Dim main As FrmMain = WindowWithUnits(2, "ERC-36")
-        Try
+        WithMainWindow(WindowWithUnits(2, "ERC-36"), Sub(main)
             For Each unit As Integer In {1, -1}
                 Dim dpp As ctrlDesignPointPerformance = Nothing
                 Assert.Equal({" Calculation Terminated"}, Answer(Sub() dpp = CalculatedDesignPoint(main, unit)))
                 Assert.Equal("", dpp.txtOATsum.Text)
                 Assert.False(dpp.cmdPrAll.Enabled)
             Next
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>A channel (purge) unit gets the diagram with the purge angle.</summary>
@@ -217,28 +141,24 @@ Public Class OutputTests
     <InlineData("ERW-24", False, "Summer")>
     <InlineData("ERC-36", True, "Winter")>
     Public Sub DiagramShowsTheSeasonsAirStates(ByVal model As String, ByVal winter As Boolean, ByVal season As String)
-        Dim main As FrmMain = WindowWithUnits(1, model)
-        Try
+        WithMainWindow(WindowWithUnits(1, model), Sub(main)
             Dim dpp As ctrlDesignPointPerformance = CalculatedDesignPoint(main, 0)
             dpp.grpDiagram.SelectedIndex = If(winter, 1, 0)
             Dim supply As Double = CDbl(If(winter, dpp.txtDbsupw, dpp.txtDbsups).Text)
             Dim outdoor As Double = CDbl(If(winter, dpp.txtDbwino4, dpp.txtDbsumo4).Text)
             Assert.Equal({season & " Unit Process Diagram for Unit: AHU1"}, Answer(AddressOf dpp.cmdDiagram.PerformClick,
                 Sub(f)
-                    Dim diagram As Object = DirectCast(f, frmPopup).PanelControl1.Controls(0)
+                    Dim diagram As Object = Hosted(Of Control)(f)
                     Assert.IsType(If(model = "ERC-36", GetType(ctrlPOutput), GetType(ctrlOutput)), diagram)
                     Assert.Equal(supply, CDbl(diagram.lblSupplyTemp.Text), 2)
                     Assert.Equal(outdoor, CDbl(diagram.lblOutdoorDBTemp.Text), 2)
                 End Sub))
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub AnnualEnergyFillsTheBinsOfTheChosenUnit()
-        Dim main As FrmMain = WindowWithUnits(2)
-        Try
+        WithMainWindow(WindowWithUnits(2), Sub(main)
             Dim aea As ctrlAnnualEnergyAnalysis = Energy(main, 0)
             Assert.Equal("ERW-24", aea.txtUnit1.Text)
             Dim bins As List(Of DataRow) = aea.dtEnergyAnalysis.Rows.Cast(Of DataRow).Where(Function(r) IsNumeric(r("DryBulb"))).ToList
@@ -246,16 +166,13 @@ Public Class OutputTests
             Assert.All(bins.Where(Function(r) r("Annual").ToString <> ""), Sub(r) Assert.NotEqual("", r("MCWB").ToString))
             Assert.True(CDbl(Row(aea.dtEnergyAnalysis, "Cooling")("Recovered")) > 0 AndAlso CDbl(Row(aea.dtEnergyAnalysis, "Heating")("Recovered")) > 0)
             Assert.True(aea.cmdPrint.Enabled)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>All Units adds the units' season totals; picking it first clears the last unit's table.</summary>
     <Fact>
     Public Sub AnnualEnergyForAllUnitsAddsTheUnits()
-        Dim main As FrmMain = WindowWithUnits(2)
-        Try
+        WithMainWindow(WindowWithUnits(2), Sub(main)
             Dim heating As Double = CDbl(Row(Energy(main, 0).dtEnergyAnalysis, "Heating")("Recovered")) + CDbl(Row(Energy(main, 1).dtEnergyAnalysis, "Heating")("Recovered"))
             Dim aea As ctrlAnnualEnergyAnalysis = Panel(Of ctrlAnnualEnergyAnalysis)(main)
             aea.cboUnit1.SelectedIndex = aea.cboUnit1.Properties.Items.Count - 1
@@ -263,9 +180,7 @@ Public Class OutputTests
             Assert.False(aea.cmdPrint.Enabled)
             aea.cmdCalcEn.PerformClick()
             Assert.InRange(CDbl(Row(aea.dtEnergyAnalysis, "Heating")("Recovered")), heating - 1, heating + 1)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -274,8 +189,7 @@ Public Class OutputTests
     ''' </summary>
     <Fact>
     Public Sub EconomicsPricesTheRecoveredEnergy()
-        Dim main As FrmMain = WindowWithUnits(2)
-        Try
+        WithMainWindow(WindowWithUnits(2), Sub(main)
             Dim aea As ctrlAnnualEnergyAnalysis = Energy(main, 1)
             Dim recovered As Object() = {Row(aea.dtEnergyAnalysis, "Cooling")("Recovered"), Row(aea.dtEnergyAnalysis, "Heating")("Recovered")}
             Dim es As ctrlEconomicSummary = Panel(Of ctrlEconomicSummary)(main)
@@ -290,9 +204,7 @@ Public Class OutputTests
                 Dim total As Double = units.Sum(Function(r) CDbl(r(column)))
                 Assert.InRange(CDbl(Row(es.dtES, "All Units")(column)), total - 1, total + 1)
             Next
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -301,8 +213,7 @@ Public Class OutputTests
     ''' </summary>
     <Fact>
     Public Sub CombinedEfficiencyAddsTheUnitaryEquipment()
-        Dim main As FrmMain = WindowWithUnits(2)
-        Try
+        WithMainWindow(WindowWithUnits(2), Sub(main)
             Dim cea As ctrlCombinedEfficiencyAnalysis = Panel(Of ctrlCombinedEfficiencyAnalysis)(main)
             Dim grid As DataTable = DirectCast(cea.grdEERData.DataSource, DataTable)
             Assert.Equal({"1 (AHU1)", "2 (AHU2)"}, grid.Rows.Cast(Of DataRow).Select(Function(r) r("Unit").ToString))
@@ -313,9 +224,7 @@ Public Class OutputTests
             Assert.False(cea.cmdPrintAll.Enabled)
             Unitary(cea, 1, "48000")
             Assert.True(cea.cmdPrintAll.Enabled AndAlso cea.cmdPrintSelection.Enabled)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -324,16 +233,13 @@ Public Class OutputTests
     ''' </summary>
     <Fact>
     Public Sub UnitaryDataAreCheckedBeforeTheyAreKept()
-        Dim main As FrmMain = WindowWithUnits(1)
-        Try
+        WithMainWindow(WindowWithUnits(1), Sub(main)
             Dim cea As ctrlCombinedEfficiencyAnalysis = Panel(Of ctrlCombinedEfficiencyAnalysis)(main)
             Assert.Equal({"Data Required"}, Answer(Sub() Unitary(cea, 0, "")))
             Assert.Equal({"Data Check"}, Answer(Sub() Unitary(cea, 0, "100"), Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text = "No").PerformClick()))
             Assert.Equal("", DirectCast(cea.grdEERData.DataSource, DataTable).Rows(0)("UnitaryModel").ToString)
             Assert.False(cea.cmdPrintAll.Enabled)
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
 End Class

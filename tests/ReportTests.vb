@@ -38,8 +38,7 @@ Public Class ReportTests
     <InlineData(False, "Dry Bulb, F")>
     <InlineData(True, "Dry Bulb, C")>
     Public Sub ThisUnitReportPrintsTheUnitsDesignPoint(ByVal metric As Boolean, ByVal dryBulb As String)
-        Dim main As FrmMain = WindowWithUnits(2, "ERC-36")
-        Try
+        WithMainWindow(WindowWithUnits(2, "ERC-36"), Sub(main)
             main.SetUnits(metric)
             Dim dpp As ctrlDesignPointPerformance = CalculatedDesignPoint(main, 0)
             Dim shown As String() = {"AHU1", dryBulb, dpp.txtFlowexh.Text, dpp.txtDbsups.Text, dpp.txtDbsupw.Text, dpp.txtRECsum.Text, dpp.txtNETwin.Text}
@@ -51,16 +50,13 @@ Public Class ReportTests
                     Assert.Equal(2, pictures.Count)
                     Assert.All(pictures, Sub(p) Assert.True(Drawn(p)))
                 End Sub))
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>The Summary Report after a one-unit calculation first calculates all the units.</summary>
     <Fact>
     Public Sub SummaryReportListsEveryUnit()
-        Dim main As FrmMain = WindowWithUnits(2)
-        Try
+        WithMainWindow(WindowWithUnits(2), Sub(main)
             Dim dpp As ctrlDesignPointPerformance = CalculatedDesignPoint(main, 0)
             Dim supply As String = dpp.txtDbsups.Text
             Assert.Equal({"Design Point Summary"}, Answer(AddressOf dpp.cmdPrAll.PerformClick,
@@ -71,15 +67,12 @@ Public Class ReportTests
                     Assert.Contains("All Units", texts)
                     Assert.Contains("2,400", texts)
                 End Sub))
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub EnergyTablePrintsTheCalculatedRows()
-        Dim main As FrmMain = WindowWithUnits(2)
-        Try
+        WithMainWindow(WindowWithUnits(2), Sub(main)
             Dim aea As ctrlAnnualEnergyAnalysis = Energy(main, 1)
             Assert.Equal({"Energy Analysis Report"}, Answer(AddressOf aea.cmdPrint.PerformClick,
                 Sub(f)
@@ -87,21 +80,16 @@ Public Class ReportTests
                     Assert.Contains("Unit: 2 (AHU2)   Model: ERW-24", texts)
                     PrintsRows(aea.dtEnergyAnalysis, texts)
                 End Sub))
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub EconomicsTablePrintsTheCalculatedRows()
-        Dim main As FrmMain = WindowWithUnits(2)
-        Try
+        WithMainWindow(WindowWithUnits(2), Sub(main)
             Dim es As ctrlEconomicSummary = Panel(Of ctrlEconomicSummary)(main)
             es.cmdCalcEc.PerformClick()
             Assert.Equal({"Economics"}, Answer(AddressOf es.btnPrintTable.PerformClick, Sub(f) PrintsRows(es.dtES, AllTexts(f))))
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>
@@ -112,8 +100,7 @@ Public Class ReportTests
     <InlineData(0)>
     <InlineData(2)>
     Public Sub EntireReportPutsTheReportsTogether(ByVal units As Integer)
-        Dim main As FrmMain = WindowWithUnits(units)
-        Try
+        WithMainWindow(WindowWithUnits(units), Sub(main)
             Dim titles As New List(Of String) From {"Submittal", "OPERATING SPECIFICATION"}
             If units > 0 Then titles.AddRange(Enumerable.Repeat("DESIGN POINT ANALYSIS", units).Concat({"DESIGN POINT SUMMARY", "ANNUAL ENERGY ANALYSIS", "ECONOMIC SUMMARY"}))
             Dim es As ctrlEconomicSummary = Panel(Of ctrlEconomicSummary)(main)
@@ -128,16 +115,13 @@ Public Class ReportTests
                         Assert.Contains((1500 - 200 * unit).ToString, pages(1 + unit))
                     Next
                 End Sub))
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>Print All prints every unit's row; Print Selection only the grid's focused row.</summary>
     <Fact>
     Public Sub CombinedEfficiencyPrintsAllOrTheFocusedRow()
-        Dim main As FrmMain = WindowWithUnits(2)
-        Try
+        WithMainWindow(WindowWithUnits(2), Sub(main)
             Dim cea As ctrlCombinedEfficiencyAnalysis = Panel(Of ctrlCombinedEfficiencyAnalysis)(main)
             Unitary(cea, 0, "60000")
             Unitary(cea, 1, "48000")
@@ -152,28 +136,23 @@ Public Class ReportTests
             Assert.Contains("2 (AHU2)", printed(1))
             Assert.DoesNotContain("1 (AHU1)", printed(1))
             Assert.Contains(grid.Rows(1)("CEF").ToString, printed(1))
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>The report window previews the report's pages; Print asks for a printer; Close closes it.</summary>
     <Fact>
     Public Sub ReportWindowPrintsAndCloses()
-        Dim main As FrmMain = WindowWithUnits(1)
-        Try
+        WithMainWindow(WindowWithUnits(1), Sub(main)
             Dim es As ctrlEconomicSummary = Panel(Of ctrlEconomicSummary)(main)
             Assert.Equal({"Economics", "Print"}, Answer(AddressOf es.btnPrintTable.PerformClick,
                 Sub(f)
                     If TypeOf f IsNot frmReport Then Exit Sub
-                    Assert.Single(PrintPanel(f).ctrPrintArea.PrintingSystem.Pages)
-                    PrintPanel(f).btnPrint.PerformClick()
-                    PrintPanel(f).btnClose.PerformClick()
+                    Assert.Single(Hosted(Of ctrPrint)(f).ctrPrintArea.PrintingSystem.Pages)
+                    Hosted(Of ctrPrint)(f).btnPrint.PerformClick()
+                    Hosted(Of ctrPrint)(f).btnClose.PerformClick()
                     Assert.False(f.Visible)
                 End Sub))
-        Finally
-            CloseMainWindow(main)
-        End Try
+        End Sub)
     End Sub
 
 End Class
