@@ -377,6 +377,7 @@ Public Class OutputFunctions
 										' CALCULATES THE PREHEAT PER CWAH
 
 										ModuleData.AXOutputs.EnergyPre = 0.24 * ModuleData.AXOutputs.PreTempRise
+										ModuleData.AXOutputs.EnthPre = Psychrometrics.Enthalpy(DBx, ModuleData.AXOutputs.HumRatio(J))
 
 										' CALCULATES SUM FOR RECOVERY FACTOR
 										ModuleData.AXOutputs.RecFactorH(K) = ModuleData.AXOutputs.RecFactorH(K) - FuelUnits / EH * (ModuleData.AXOutputs.EnthPre - Es) * ModuleData.AXOutputs.HR(J)

@@ -150,6 +150,22 @@ Public Class EngineTests
     End Sub
 
     ''' <summary>
+    ''' Frost-control preheat warms the outdoor air ahead of the wheel, so in the preheated bins the
+    ''' wheel recovers heat from the warmed air and saves less heating than without preheat.
+    ''' </summary>
+    <Fact>
+    Public Sub PreheatedBinsRecoverFromThePreheatedAir()
+        WithMainWindow(WindowWithUnits(1), Sub(main)
+            Dim es As ctrlEconomicSummary = Panel(Of ctrlEconomicSummary)(main)
+            es.cmdCalcEc.PerformClick()
+            Dim plain As Double = CDbl(Row(es.dtES, "1")("HeatingSSaved"))
+            Conditions.optFrost = 1 : Conditions.ControlTemperature = 60 : Conditions.ControlCapacity = 5
+            es.cmdCalcEc.PerformClick()
+            Assert.InRange(CDbl(Row(es.dtES, "1")("HeatingSSaved")), 0.5 * plain, 0.99 * plain)
+        End Sub)
+    End Sub
+
+    ''' <summary>
     ''' The Combined Efficiency grid: the recovered load is the design point's, the recovery
     ''' efficiency ratio is that load per fan watt, and a unitary unit of 60,000 Btu/h at EER 10
     ''' combines with it; without unitary data nothing is divided by zero.
