@@ -147,21 +147,8 @@ Public Class ChannelSubs
         ModelData = ModuleData.MyLoadedModelsCollection. _
      Model(TelbeNexGlobals.gsLeakageModel).ModelData
 
-        Seal = ModelData.SEALDIM
-        Rim = ModelData.WHEELOD
-        Hub = ModelData.WHEELID
-        Core = ModelData.WHEELDEPTH
-        Spacing = ModelData.SPACING
-
-        ' Void is held as a percent, so every later use divides by 100 again. For example, 0.85
-        ' becomes 85.
-        Void = ModelData.VOIDFRACTION * 100
-        RPM = ModelData.WHEELRPM
-        NSpokes = ModelData.NUMSPOKES
-        B = ModelData.B1
+        SetWheel(ModelData)
         TelbeNexGlobals.gloAllowedDP = ModelData.MAXDELTA
-        OD = ModelData.WHEELOD
-        L = ModelData.SEALDIM
         CalculateLeakageP()
         With TelbeNexGlobals.gTempUnit
 
@@ -264,6 +251,27 @@ Public Class ChannelSubs
         TelbeNexGlobals.gfChangesMade = True
         TelbeNexGlobals.gfFans = False
 
+    End Sub
+
+    ''' <summary>
+    ''' Loads a model's wheel geometry and core coefficient into the shared state that PurgeLeakage
+    ''' works on; ChannelLeak and the engine (AirXDLL.Calculate) both start from it.
+    ''' </summary>
+    Friend Shared Sub SetWheel(ByVal ModelData As TELBENEXModels.ModelData)
+        Seal = ModelData.SEALDIM
+        Rim = ModelData.WHEELOD
+        Hub = ModelData.WHEELID
+        Core = ModelData.WHEELDEPTH
+        Spacing = ModelData.SPACING
+
+        ' Void is held as a percent, so every later use divides by 100 again. For example, 0.85
+        ' becomes 85.
+        Void = ModelData.VOIDFRACTION * 100
+        RPM = ModelData.WHEELRPM
+        NSpokes = ModelData.NUMSPOKES
+        B = ModelData.B1
+        OD = ModelData.WHEELOD
+        L = ModelData.SEALDIM
     End Sub
 
 #End Region

@@ -82,20 +82,8 @@ Public Class FrmMain
                 .Elevation = city.Elevation
                 ' The humidity ratios depend on the air pressure at this elevation.
                 gloElevation = .Elevation
-                Psychrometrics.SetAirProperties()
-                .SummerDBOutdoor = city.DesignData.SummerDBOutdoor
-                .SummerWBOutdoor = city.DesignData.SummerWBOutdoor
-                .SummerDBIndoor = city.DesignData.SummerDBIndoor
-                .SummerWBIndoor = city.DesignData.SummerWBIndoor
-                .WinterDBOutdoor = city.DesignData.WinterDBOutdoor
-                .WinterWBOutdoor = city.DesignData.WinterWBOutdoor
-                .WinterDBIndoor = city.DesignData.WinterDBIndoor
-                .WinterWBIndoor = city.DesignData.WinterWBIndoor
-                .SummerHROutdoor = Psychrometrics.WetBulbHR(.SummerDBOutdoor, .SummerWBOutdoor)
-                .SummerHRIndoor = Psychrometrics.WetBulbHR(.SummerDBIndoor, .SummerWBIndoor)
-                .WinterHROutdoor = Psychrometrics.WetBulbHR(.WinterDBOutdoor, .WinterWBOutdoor)
-                .WinterHRIndoor = Psychrometrics.WetBulbHR(.WinterDBIndoor, .WinterWBIndoor)
             End With
+            ctrlDesignConditions.SetDesignTemperatures(city)
         End If
         GlobalConstants.gloAFileName = ""
         ProjectChanged()

@@ -30,8 +30,8 @@ Public Class GlobalFunctions
         ' the result is 0 rather than an extrapolated value.
         If (SupplyFlow <= Model.ModelData.MAXFLOW And ExhaustFlow <= Model.ModelData.MAXFLOW And SupplyFlow >= Model.ModelData.MINFLOW And ExhaustFlow >= Model.ModelData.MINFLOW) Then
 
-            Dim dLAT As Double = Model.ModelData.A1LAT + Model.ModelData.A2LAT * ERTRef + Model.ModelData.A3LAT * MinFlow + Model.ModelData.A4LAT * (ERTRef * MinFlow) ^ 0.5 + Model.ModelData.A5LAT * (ERTRef * MinFlow) ^ 0.25
-            Dim dSens As Double = Model.ModelData.A1SENS + Model.ModelData.A2SENS * ERTRef + Model.ModelData.A3SENS * MinFlow + Model.ModelData.A4SENS * (ERTRef * MinFlow) ^ 0.5 + Model.ModelData.A5SENS * (ERTRef * MinFlow) ^ 0.25
+            Dim dLAT As Double = EffectivenessFit(Model.ModelData.A1LAT, Model.ModelData.A2LAT, Model.ModelData.A3LAT, Model.ModelData.A4LAT, Model.ModelData.A5LAT, ERTRef, MinFlow)
+            Dim dSens As Double = EffectivenessFit(Model.ModelData.A1SENS, Model.ModelData.A2SENS, Model.ModelData.A3SENS, Model.ModelData.A4SENS, Model.ModelData.A5SENS, ERTRef, MinFlow)
             '6-19-2015
             'corrected weighting factors between latent and sensible rated effectiveness
             ' Have to use values from DDP document
@@ -54,6 +54,15 @@ Public Class GlobalFunctions
         If ERTRef > 1 Then
             RatedEffectiveness = RatedEffectiveness / ERTRef
         End If
+    End Function
+
+    ''' <summary>
+    ''' A model's effectiveness curve fit, A1 + A2 r + A3 q + A4 (r q)^0.5 + A5 (r q)^0.25, for flow
+    ''' ratio r and flow q.
+    ''' </summary>
+    Public Shared Function EffectivenessFit(ByVal A1 As Double, ByVal A2 As Double, ByVal A3 As Double, ByVal A4 As Double, ByVal A5 As Double, _
+                                            ByVal Ratio As Double, ByVal Flow As Double) As Double
+        Return A1 + A2 * Ratio + A3 * Flow + A4 * (Ratio * Flow) ^ 0.5 + A5 * (Ratio * Flow) ^ 0.25
     End Function
 
     ''' <summary>

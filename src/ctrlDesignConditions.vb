@@ -675,7 +675,7 @@ Public Class ctrlDesignConditions
                 If (Not gfLoadingSavedData) Then
                     ' Each assignment fires its EditValueChanged handler. Those interim writes
                     ' store "#.0"-rounded values and humidity ratios built from a mix of old and
-                    ' new temperatures. The With block below then rewrites all of them from the
+                    ' new temperatures. SetDesignTemperatures then rewrites all of them from the
                     ' unrounded city data.
                     txtDbsumo.Text = AXConversions.TemperatureToDisplay(MyCity.DesignData.SummerDBOutdoor).ToString("#.0")
                     txtWbsumo.Text = AXConversions.TemperatureToDisplay(MyCity.DesignData.SummerWBOutdoor).ToString("#.0")
@@ -685,20 +685,7 @@ Public Class ctrlDesignConditions
                     txtWbwino.Text = AXConversions.TemperatureToDisplay(MyCity.DesignData.WinterWBOutdoor).ToString("#.0")
                     txtDbwini.Text = AXConversions.TemperatureToDisplay(MyCity.DesignData.WinterDBIndoor).ToString("#.0")
                     txtWbwini.Text = AXConversions.TemperatureToDisplay(MyCity.DesignData.WinterWBIndoor).ToString("#.0")
-                    With TelbeNexGlobals.gProjectData.TELBENEXDesignConditions
-                        .SummerDBOutdoor = MyCity.DesignData.SummerDBOutdoor
-                        .SummerWBOutdoor = MyCity.DesignData.SummerWBOutdoor
-                        .SummerDBIndoor = MyCity.DesignData.SummerDBIndoor
-                        .SummerWBIndoor = MyCity.DesignData.SummerWBIndoor
-                        .WinterDBOutdoor = MyCity.DesignData.WinterDBOutdoor
-                        .WinterWBOutdoor = MyCity.DesignData.WinterWBOutdoor
-                        .WinterDBIndoor = MyCity.DesignData.WinterDBIndoor
-                        .WinterWBIndoor = MyCity.DesignData.WinterWBIndoor
-                        .SummerHROutdoor = Psychrometrics.WetBulbHR(.SummerDBOutdoor, .SummerWBOutdoor)
-                        .SummerHRIndoor = Psychrometrics.WetBulbHR(.SummerDBIndoor, .SummerWBIndoor)
-                        .WinterHROutdoor = Psychrometrics.WetBulbHR(.WinterDBOutdoor, .WinterWBOutdoor)
-                        .WinterHRIndoor = Psychrometrics.WetBulbHR(.WinterDBIndoor, .WinterWBIndoor)
-                    End With
+                    SetDesignTemperatures(MyCity)
                 End If
                 TelbeNexGlobals.gfChangesMade = True
                 ' WeatherCity is stored only when the lookup found the city.
@@ -708,6 +695,27 @@ Public Class ctrlDesignConditions
                 cboCity.SelectedIndex = -1
             End If
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Puts a city's eight design temperatures into the project, with their humidity ratios at
+    ''' gloElevation.
+    ''' </summary>
+    Friend Shared Sub SetDesignTemperatures(ByVal MyCity As AIRXCities.City)
+        With TelbeNexGlobals.gProjectData.TELBENEXDesignConditions
+            .SummerDBOutdoor = MyCity.DesignData.SummerDBOutdoor
+            .SummerWBOutdoor = MyCity.DesignData.SummerWBOutdoor
+            .SummerDBIndoor = MyCity.DesignData.SummerDBIndoor
+            .SummerWBIndoor = MyCity.DesignData.SummerWBIndoor
+            .WinterDBOutdoor = MyCity.DesignData.WinterDBOutdoor
+            .WinterWBOutdoor = MyCity.DesignData.WinterWBOutdoor
+            .WinterDBIndoor = MyCity.DesignData.WinterDBIndoor
+            .WinterWBIndoor = MyCity.DesignData.WinterWBIndoor
+            .SummerHROutdoor = Psychrometrics.WetBulbHR(.SummerDBOutdoor, .SummerWBOutdoor)
+            .SummerHRIndoor = Psychrometrics.WetBulbHR(.SummerDBIndoor, .SummerWBIndoor)
+            .WinterHROutdoor = Psychrometrics.WetBulbHR(.WinterDBOutdoor, .WinterWBOutdoor)
+            .WinterHRIndoor = Psychrometrics.WetBulbHR(.WinterDBIndoor, .WinterWBIndoor)
+        End With
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click

@@ -124,13 +124,12 @@ Namespace Global.AirXDLL
         End Sub
 
         ''' <summary>
-        ''' Curve fit of a model's effectiveness: A1 + A2 r + A3 q + A4 (r q)^0.5 + A5 (r q)^0.25 for
-        ''' flow ratio r (at most 1) and smaller flow q per wheel, held between 0 and 0.99.
+        ''' The model's effectiveness curve fit (GlobalFunctions.EffectivenessFit) for flow ratio r (at
+        ''' most 1) and smaller flow q per wheel, held between 0 and 0.99.
         ''' </summary>
         Private Shared Function Fit(ByVal A1 As Double, ByVal A2 As Double, ByVal A3 As Double, ByVal A4 As Double, ByVal A5 As Double,
                                     ByVal Ratio As Double, ByVal Flow As Double) As Double
-            Dim E As Double = A1 + A2 * Ratio + A3 * Flow + A4 * (Ratio * Flow) ^ 0.5 + A5 * (Ratio * Flow) ^ 0.25
-            Return Math.Max(0, Math.Min(E, 0.99))
+            Return Math.Max(0, Math.Min(GlobalFunctions.EffectivenessFit(A1, A2, A3, A4, A5, Ratio, Flow), 0.99))
         End Function
 
         ''' <summary>
