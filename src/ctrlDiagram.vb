@@ -496,8 +496,8 @@ Public Class ctrlDiagram
             Case 1
                 gTempUnit.SupplyPressure = SupplyPress - Return1.SupPressDrop
                 gTempUnit.ExhaustPressure = ReturnPress - Return1.ExhPressDrop
-                gTempUnit.OutdoorPressure = txtP1.Text
-                gTempUnit.ReturnPressure = txtP3.Text
+                gTempUnit.OutdoorPressure = DisplayToPressure(txtP1.Text)
+                gTempUnit.ReturnPressure = DisplayToPressure(txtP3.Text)
                 P1 = SupplyPress
                 P2 = gTempUnit.SupplyPressure
                 P3 = ReturnPress
@@ -505,8 +505,8 @@ Public Class ctrlDiagram
             Case 2
                 gTempUnit.SupplyPressure = SupplyPress - Return1.SupPressDrop
                 gTempUnit.ReturnPressure = ReturnPress + Return1.ExhPressDrop
-                gTempUnit.OutdoorPressure = txtP1.Text
-                gTempUnit.ExhaustPressure = txtP4.Text
+                gTempUnit.OutdoorPressure = DisplayToPressure(txtP1.Text)
+                gTempUnit.ExhaustPressure = DisplayToPressure(txtP4.Text)
                 P1 = SupplyPress
                 P2 = gTempUnit.SupplyPressure
                 P4 = ReturnPress
@@ -514,8 +514,8 @@ Public Class ctrlDiagram
             Case 3
                 gTempUnit.OutdoorPressure = SupplyPress + Return1.SupPressDrop
                 gTempUnit.ExhaustPressure = ReturnPress - Return1.ExhPressDrop
-                gTempUnit.SupplyPressure = txtP2.Text
-                gTempUnit.ReturnPressure = txtP3.Text
+                gTempUnit.SupplyPressure = DisplayToPressure(txtP2.Text)
+                gTempUnit.ReturnPressure = DisplayToPressure(txtP3.Text)
                 P2 = SupplyPress
                 P1 = gTempUnit.OutdoorPressure
                 P3 = ReturnPress
@@ -523,8 +523,8 @@ Public Class ctrlDiagram
             Case 4
                 gTempUnit.OutdoorPressure = SupplyPress + Return1.SupPressDrop
                 gTempUnit.ReturnPressure = ReturnPress + Return1.ExhPressDrop
-                gTempUnit.SupplyPressure = txtP2.Text
-                gTempUnit.ExhaustPressure = txtP4.Text
+                gTempUnit.SupplyPressure = DisplayToPressure(txtP2.Text)
+                gTempUnit.ExhaustPressure = DisplayToPressure(txtP4.Text)
                 P2 = SupplyPress
                 P1 = gTempUnit.OutdoorPressure
                 P4 = ReturnPress
@@ -663,13 +663,13 @@ Public Class ctrlDiagram
     ''' </summary>
     Private Sub lblActualExhaustFlow_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblActualExhaustFlow.TextChanged
         If lblActualExhaustFlow.Text <> "" Then
-            gTempUnit.ExhaustReturnFlow = lblActualExhaustFlow.Text
+            gTempUnit.ExhaustReturnFlow = DisplayToVolumeFlow(lblActualExhaustFlow.Text)
         End If
     End Sub
 
     Private Sub lblFreshFlow_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblFreshFlow.TextChanged
         If lblFreshFlow.Text <> "" Then
-            gTempUnit.FreshSupplyFlow = lblFreshFlow.Text
+            gTempUnit.FreshSupplyFlow = DisplayToVolumeFlow(lblFreshFlow.Text)
         End If
     End Sub
 #End Region

@@ -170,11 +170,9 @@ Public Class ctrlSchedule
         gfChangesMade = True
     End Sub
 
-    ''' <summary>
-    ''' Unlike the check boxes, changing the days does not set gfChangesMade.
-    ''' </summary>
     Private Sub grpDays_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grpDays.SelectedIndexChanged
         gProjectData.TELBENEXDesignConditions.DaysIndex = grpDays.SelectedIndex
+        gfChangesMade = True
     End Sub
 
 End Class

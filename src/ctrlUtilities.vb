@@ -75,6 +75,7 @@ Public Class ctrlUtilities
     Private Sub btnEditPricing_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnEditPricing.Click
         ShowTODForm()
         txtClgCost.Text = ""
+        TelbeNexGlobals.gfChangesMade = True
     End Sub
     Private Sub ShowTODForm()
         Dim frmUseControl As New ctrlTOD

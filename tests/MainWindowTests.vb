@@ -88,6 +88,22 @@ Public Class MainWindowTests
         End Sub)
     End Sub
 
+    ''' <summary>The days per week and the Time-of-Day prices, each changed alone, make closing offer to save.</summary>
+    <Fact>
+    Public Sub DaysPerWeekOrTimeOfDayPricesChangedAloneMakeClosingOfferToSave()
+        WithMainWindow(OpenMainWindow(), Sub(main)
+            Panel(Of ctrlSchedule)(main).grpDays.SelectedIndex = 1
+            Assert.Single(Answer(Sub() main.Close()))
+            main.SaveProject(ProjectPath("days"))
+            Dim utilities As ctrlUtilities = Panel(Of ctrlUtilities)(main)
+            Answer(Sub() utilities.chkTOD.Checked = True)
+            main.SaveProject(ProjectPath("days"))
+            Answer(Sub() utilities.btnEditPricing.PerformClick())
+            Assert.Single(Answer(Sub() main.Close()))
+            Assert.True(main.Visible)
+        End Sub)
+    End Sub
+
     <Fact>
     Public Sub SwitchingToSIRedisplaysEveryLoadedPanel()
         WithMainWindow(OpenMainWindow(), Sub(main)

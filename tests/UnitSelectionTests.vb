@@ -107,6 +107,40 @@ Public Class UnitSelectionTests
     End Sub
 
     ''' <summary>
+    ''' In SI the popup shows cu. m/h and Pa and stores cfm and in. wc: 1700 m3/h is 1000.45 cfm and
+    ''' 125 Pa 0.502 in. wc, and a ReCalculate with no edits keeps them.
+    ''' </summary>
+    <Fact>
+    Public Sub DiagramPopupInSIStoresTheUnitsConverted()
+        WithMainWindow(OpenMainWindow(), Sub(main)
+            gloPressuresInput = True
+            main.SetUnits(True)
+            Dim unitInfo As ctrlUnitSelections = Panel(Of ctrlUnitSelections)(main)
+            Pick(unitInfo, "ERW-24")
+            unitInfo.txtFAFlow.Text = "1700"
+            unitInfo.txtExhAF.Text = "1700"
+            For Each edit As Action(Of ctrlDiagram) In {Sub(d As ctrlDiagram)
+                                                             d.txtP1.Text = "125"
+                                                             d.txtP3.Text = "-125"
+                                                         End Sub, Sub(d As ctrlDiagram) Return}
+                Answer(Sub() If Units.Count = 0 Then unitInfo.btnAddUnits.PerformClick() Else unitInfo.btnReCalc.PerformClick(),
+                       Sub(f)
+                           Dim d As ctrlDiagram = Hosted(Of ctrlDiagram)(f)
+                           edit(d)
+                           d.btnCalculate.PerformClick()
+                           d.btnClose.PerformClick()
+                       End Sub)
+                Dim u As TELBENEXData.clsUnit = Assert.Single(Units)
+                Assert.Equal(1000.45, u.FreshSupplyFlow, 0.5)
+                Assert.Equal(1000.45, u.ExhaustReturnFlow, 0.5)
+                Assert.Equal(125 / 249, u.OutdoorPressure, 0.005)
+                Assert.Equal(-125 / 249, u.ReturnPressure, 0.005)
+                Assert.Equal(125 / 249 - u.SupplyPressureDrop, u.SupplyPressure, 2)
+            Next
+        End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Typing an angle stores it plus gdPAOffset and draws the purge line at that angle (sampled
     ''' on the picture, part way out from the centre); the stored unit keeps the angle itself.
     ''' </summary>
