@@ -14,7 +14,7 @@ Public Class FrostControl
     Private Shared Alpha, Beta As Double
     Private Shared x, P, Q, R As Double
 
-    Public Sub Preheat(ByVal Tfrost As Double, ByVal Capacity As Double)
+    Public Sub Preheat(ByRef Tfrost As Double, ByRef Capacity As Double)
         Dim Delta, M, ys, D1, D2, D3, D4, D5, value1, value2, cphi, Phi, Tfrost1 As Double
         Dim S1, Z, tfr, Wiz, Wos, Alpha1, Beta1 As Double
         Dim Qs, Qr As Double
