@@ -67,6 +67,10 @@ Public Class OutputFunctions
 			AXOutputs.RecFactorC(I) = 0
 			AXOutputs.RecFactorH(I) = 0
 			AXOutputs.FanFactor(I) = 0
+			For mm As Integer = 0 To 11
+				AXOutputs.MaxDemFac(mm, I) = 0
+				AXOutputs.FanDemFac(mm, I) = 0
+			Next
 
 			SCFMSA(I) = u.FreshSCFM
 			EXHCFMA(I) = u.ExhaustSCFM
@@ -78,6 +82,7 @@ Public Class OutputFunctions
 
 			For J As Integer = 0 To 29
 				AXOutputs.TotES(I, J) = 0
+				AXOutputs.TotPreUnit(I, J) = 0
 				AXOutputs.VLoad(I, J) = 0
 				AXOutputs.RLoad(I, J) = 0
 				AXOutputs.NLoad(I, J) = 0
@@ -95,6 +100,7 @@ Public Class OutputFunctions
 			AXOutputs.MCWB(I) = 0
 			AXOutputs.TotEnthS(I) = 0
 			AXOutputs.TotEnthB(I) = 0
+			AXOutputs.TotEnthBMetricOffset(I) = 0
 
 			AXOutputs.VentLoad(I) = 0
 			AXOutputs.RecLoad(I) = 0
@@ -574,6 +580,8 @@ Module PrintFormStuff
 	ByVal dwRop As Int32) As Boolean
 	Private Declare Auto Function GetWindowDC Lib "user32" ( _
 		ByVal hwnd As IntPtr) As IntPtr
+	Private Declare Auto Function ReleaseDC Lib "user32" ( _
+		ByVal hwnd As IntPtr, ByVal hdc As IntPtr) As Int32
 
 	''' <summary>
 	''' Raster operation that copies source pixels unchanged.
@@ -633,7 +641,11 @@ Module PrintFormStuff
 		result_gr.ReleaseHdc(result_dc)
 		If Not with_decoration Then
 			form_gr.ReleaseHdc(form_dc)
+		Else
+			ReleaseDC(frm.Handle, form_dc)
 		End If
+		result_gr.Dispose()
+		form_gr.Dispose()
 
 	End Function
 End Module
