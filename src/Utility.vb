@@ -38,7 +38,7 @@ Public Class Utility
         'save bitmap to a stream
         bmp.Save(memoryStream, System.Drawing.Imaging.ImageFormat.Jpeg)
         'get bytes from the stream
-        BmpToBytes_MemStream = memoryStream.GetBuffer()
+        BmpToBytes_MemStream = memoryStream.ToArray()
         'release resources
         bmp.Dispose()
         memoryStream.Close()
