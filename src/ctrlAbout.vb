@@ -35,7 +35,9 @@ Public Class ctrlAbout
         Dim logoBmp As System.IO.FileInfo = New System.IO.FileInfo(imgPath)
         If logoBmp.Exists Then
             Dim bmpStream As System.IO.FileStream = New System.IO.FileStream(imgPath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Me.imgLogo.Image = Image.FromStream(bmpStream)
+            Using streamImg As Image = Image.FromStream(bmpStream)
+                Me.imgLogo.Image = New Bitmap(streamImg)
+            End Using
             bmpStream.Close()
         End If
         ' An ID of 0 passes this check and fills the contact labels, but the check above leaves
