@@ -210,7 +210,7 @@ Public Class ctrlAnnualEnergyAnalysis
         EnergyAnalysesForm.Text = "Energy Analysis Report"
         ' The report gets its own copy of the rows as currently shown, including blank cells.
         report.dsEnergyAnalysis.Merge(Me.dtEnergyAnalysis)
-        report.projectUnit = Me.cboUnit1.SelectedText
+        report.projectUnit = Me.cboUnit1.Text
         report.model = Me.txtUnit1.Text
         report.ShowPrintMarginsWarning = False
         ' The printing system must be attached before CreateDocument so the preview shows the
@@ -220,6 +220,8 @@ Public Class ctrlAnnualEnergyAnalysis
         report.CreateDocument()
 
         EnergyAnalysesForm.ShowDialog()
+        EnergyAnalysesForm.Dispose()
+        report.Dispose()
 
     End Sub
     ''' <summary>
@@ -396,7 +398,7 @@ Public Class ctrlAnnualEnergyAnalysis
                     AXOutputs.RecLoad(I) = AXOutputs.RecLoad(I) + BinData.BinRecLoad(I)
                 Next
                 AXOutputs.Factor = BinData.Factor
-                For I = 0 To BinData.BinVentLoad.GetUpperBound(0) - 1
+                For I = 0 To BinData.BinVentLoad.GetUpperBound(0)
                     AXOutputs.VentLoad(I) = AXOutputs.VentLoad(I) + BinData.BinVentLoad(I)
                 Next
                 For I = 0 To BinData.BinNetLoad.GetUpperBound(0)
