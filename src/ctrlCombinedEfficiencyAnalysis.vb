@@ -60,11 +60,12 @@ Public Class ctrlCombinedEfficiencyAnalysis
         With TelbeNexGlobals.gProjectData
 
 
+            cboUnit0.Properties.Items.Clear()
+
             If .TELBENEXGlobalPD.ModelArrayList.Count <> 1 Then
                 cboUnit0.Properties.Items.Add(New ListItem(-1, ""))
             End If
 
-            cboUnit0.Properties.Items.Clear()
             ' The item key is the zero-based index into ModelArrayList, and the caption is
             ' one-based. For example, index 0 with tag "A" shows as "1 (A)".
             For i As Integer = 0 To .TELBENEXGlobalPD.ModelArrayList.Count - 1 Step 1
@@ -222,9 +223,9 @@ Public Class ctrlCombinedEfficiencyAnalysis
             Else
                 If .TELBENEXGlobalPD.ModelArrayList(i).EERDone = True Then
                     txtName.Text = .TELBENEXGlobalPD.ModelArrayList(i).RTUName
-                    ' In metric mode the capacity shown is divided by 3413, so 34130 appears as
-                    ' "10". The "0" format drops any decimals.
-                    txtCapacity.Text = (.TELBENEXGlobalPD.ModelArrayList(i).RTUCapacity / CDbl(IIf(gloMetric, 3413, 1))).ToString("0")
+                    ' The capacity is shown in display units with the same conversion that
+                    ' reads it back, and without rounding.
+                    txtCapacity.Text = AXConversions.HeatingToDisplay(.TELBENEXGlobalPD.ModelArrayList(i).RTUCapacity).ToString()
                     txtEER.Text = .TELBENEXGlobalPD.ModelArrayList(i).RTUEER.ToString("0.00")
                     cmdPrintSelection.Enabled = True
                 Else
@@ -330,6 +331,8 @@ Public Class ctrlCombinedEfficiencyAnalysis
         report.CreateDocument()
 
         form.ShowDialog()
+        form.Dispose()
+        report.Dispose()
     End Sub
 
     Private Sub cmdPrintSelection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrintSelection.Click
@@ -362,5 +365,7 @@ Public Class ctrlCombinedEfficiencyAnalysis
 
 
         form.ShowDialog()
+        form.Dispose()
+        report.Dispose()
     End Sub
 End Class

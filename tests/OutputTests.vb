@@ -49,7 +49,7 @@ Friend Module OutputDriver
 
     ''' <summary>Enters a unitary model, EER 11 and the capacity for the unit at index unit, then Calculate.</summary>
     Friend Sub Unitary(ByVal cea As ctrlCombinedEfficiencyAnalysis, ByVal unit As Integer, ByVal capacity As String)
-        cea.cboUnit0.SelectedIndex = unit
+        cea.cboUnit0.SelectedIndex = cea.cboUnit0.Properties.Items.Cast(Of ListItem).ToList.FindIndex(Function(i) i.key = unit)
         cea.txtName.Text = "RTU-" & unit
         cea.txtEER.Text = "11"
         cea.txtCapacity.Text = capacity
