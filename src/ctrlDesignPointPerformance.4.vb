@@ -142,9 +142,11 @@ Partial Public Class ctrlDesignPointPerformance
             AXOutputs.Dbss(iLoop) = Outputs.SupDBSum
             AXOutputs.Hrss(iLoop) = Outputs.SupHRSum
             AXOutputs.Enthss(iLoop) = Outputs.SupEnthSum
-            AXOutputs.Wbss(iLoop) = Outputs.DBSupSNet
-            AXOutputs.Rhss(iLoop) = Outputs.HRSupSNet
-            AXOutputs.Enthss(iLoop) = Outputs.EnthSupSNet
+            gDbsupsNet = Outputs.DBSupSNet
+            gHrsupsNet = Outputs.HRSupSNet
+            gEnthsupsNet = Outputs.EnthSupSNet
+            AXOutputs.Wbss(iLoop) = Outputs.WBSupSNet
+            AXOutputs.Rhss(iLoop) = Outputs.RHSupSNet
             AXOutputs.TwbEsts = Outputs.TwbEsts
 
             gWbsupsNet = Outputs.WBSupSNet
@@ -314,7 +316,7 @@ Partial Public Class ctrlDesignPointPerformance
 
         AXOutputs.Dbsupw = Outputs.SupDBWin
         AXOutputs.Hrsupw = Outputs.SupHRWin
-        AXOutputs.EnthWIn = Outputs.SupEnthWin
+        AXOutputs.Enthsupw = Outputs.SupEnthWin
         gDbsupwNet = Outputs.DbsupwNet
         gHrsupwNet = Outputs.HRsupwNet
         gEnthsupwNet = Outputs.EnthsupwNet
