@@ -1443,7 +1443,7 @@ Partial Class ctrlDesignPointPerformance
         Me.grpDiagram.Location = New System.Drawing.Point(86, 75)
         Me.grpDiagram.Name = "grpDiagram"
         Me.grpDiagram.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
-        Me.grpDiagram.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(0, "Summer Diagam"), New DevExpress.XtraEditors.Controls.RadioGroupItem(0, "Winter Diagram")})
+        Me.grpDiagram.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(0, "Summer Diagam"), New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Winter Diagram")})
         Me.grpDiagram.Properties.LookAndFeel.SkinName = "McSkin"
         Me.grpDiagram.Properties.LookAndFeel.UseDefaultLookAndFeel = False
         Me.grpDiagram.Size = New System.Drawing.Size(210, 39)
