@@ -97,8 +97,8 @@ Public Class ctrlEconomicSummary
 
     Private Sub BuildLabels()
 
-        ' Captions follow the current unit system. ChangedSIIP calls this again when that setting
-        ' changes, while the values already in the grid are not converted.
+        ' Captions follow the current unit system. ChangedSIIP refills the grid through LoadMe when
+        ' that setting changes, so the values are shown in the same units.
         colSup.Caption = IIf(gloMetric, "Sup cu. m/h", "Supply cfm").ToString
         colExh.Caption = IIf(gloMetric, "Exh cu. m/h", "Exhaust cfm").ToString
         colCoolgSaved.Caption = IIf(gloMetric, "Coolg Saved, kWh", "Coolg Saved, MBtu").ToString
@@ -112,7 +112,7 @@ Public Class ctrlEconomicSummary
     End Sub
 
     Public Overrides Sub ChangedSIIP()
-        BuildLabels()
+        LoadMe()
     End Sub
 
 
@@ -177,6 +177,10 @@ Public Class ctrlEconomicSummary
 
 
         x.ShowDialog()
+
+        x.Dispose()
+        y.Dispose()
+        r.Dispose()
 
     End Sub
 
