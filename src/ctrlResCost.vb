@@ -1,6 +1,8 @@
 Imports DevExpress.XtraEditors.Controls
 Public Class ctrlResCost
 
+    Private mfDisplaying As Boolean
+
     Sub New()
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
@@ -27,7 +29,12 @@ Public Class ctrlResCost
     Private Sub DisplayProjectData()
         With gProjectData.TELBENEXDesignConditions
             ' For example, 0.085 shows as ".085" and zero shows as ".000".
-            txtResHtgCost.Text = .WinterElecCost.ToString("#.000")
+            mfDisplaying = True
+            Try
+                txtResHtgCost.Text = .WinterElecCost.ToString("#.000")
+            Finally
+                mfDisplaying = False
+            End Try
 
         End With
 
@@ -36,7 +43,7 @@ Public Class ctrlResCost
     Private Sub txtResHtgCost_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
             Handles txtResHtgCost.EditValueChanged
 
-        If Not gfLoading Then
+        If Not gfLoading AndAlso Not mfDisplaying Then
             ' Val reads only the leading number, so empty or non-numeric text stores 0. Nothing is
             ' written while gfLoading is set, so filling the field during a load does not write
             ' back to the project.

@@ -17,8 +17,12 @@ Public Class UtilitiesTests
             Assert.Equal(3.5 * 3.413, Conditions.HeatingEER, 6)
             Assert.Equal(0.125, Conditions.WinterElecCost)
 
+            Conditions.WinterElecCost = 0.1234
             Answer(Sub() utilities.grpHeating.SelectedIndex = 2,
-                   Sub(f) Hosted(Of ctrlResCost)(f).txtResHtgCost.Text = "0.09")
+                   Sub(f)
+                       Assert.Equal(0.1234, Conditions.WinterElecCost)
+                       Hosted(Of ctrlResCost)(f).txtResHtgCost.Text = "0.09"
+                   End Sub)
             Assert.Equal({2, 0.09}, {Conditions.FuelIndex, Conditions.WinterElecCost})
 
             utilities.txtClgEER.Text = "12"
