@@ -44,9 +44,9 @@ Public Class rptOpSpec
         txtCoolingEER.Text = Format(IIf(gloMetric, glP.TELBENEXDesignConditions.CoolingEER / 3.413, glP.TELBENEXDesignConditions.CoolingEER), "0.0#")
         lblSummerElectric.Text = "Summer Electric, $/kWh"
         ' IIf evaluates both branches, so the fixed cost is always formatted even when the text
-        ' shown is "(See Below)". "Fixed" gives two decimals, so 0.1234 prints as 0.12, while the
-        ' winter rate keeps three.
-        txtSummerElectric.Text = IIf(glP.TELBENEXDesignConditions.chkTOD, "(See Below)", Format(glP.TELBENEXDesignConditions.SummerElecCost, "Fixed")).ToString
+        ' shown is "(See Below)". The rate shows three decimals, like the winter rate, so 0.085
+        ' prints as 0.085.
+        txtSummerElectric.Text = IIf(glP.TELBENEXDesignConditions.chkTOD, "(See Below)", Format(glP.TELBENEXDesignConditions.SummerElecCost, "0.000")).ToString
         lblSummerDemand.Text = "Summer Demand, $/kW"
         txtSummerDemand.Text = Format(glP.TELBENEXDesignConditions.SummerDemandCost, "Fixed")
         Select Case glP.TELBENEXDesignConditions.FuelIndex
@@ -75,7 +75,10 @@ Public Class rptOpSpec
                 txtEfficiency.Text = ""
                 lblFuelCost.Text = ""
                 txtFuelCost.Text = ""
-                lblEfficiency.Visible = Not (txtEfficiency.Visible = lblFuelCost.Visible = txtFuelCost.Visible)
+                lblEfficiency.Visible = False
+                txtEfficiency.Visible = False
+                lblFuelCost.Visible = False
+                txtFuelCost.Visible = False
         End Select
         lblWinterElectric.Text = "Winter Electric, $/kWh"
         txtWinterElectric.Text = Format(glP.TELBENEXDesignConditions.WinterElecCost, "0.000")
