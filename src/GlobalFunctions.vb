@@ -504,6 +504,8 @@ Public Class GlobalFunctions
         ctrlPrint1.ctrPrintArea.PrintingSystem = EntireReport.PrintingSystem
 
         fPopup.ShowDialog()
+        fPopup.Dispose()
+        EntireReport.Dispose()
     End Sub
 
 #End Region

@@ -468,6 +468,8 @@ Partial Public Class ctrlDesignPointPerformance
         rpt.CreateDocument()
 
         f.ShowDialog()
+        f.Dispose()
+        rpt.Dispose()
     End Sub
 
     Private Sub cmdPrAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrAll.Click
@@ -506,6 +508,8 @@ Partial Public Class ctrlDesignPointPerformance
         r.CreateDocument()
 
         f.ShowDialog()
+        f.Dispose()
+        r.Dispose()
 
     End Sub
 
