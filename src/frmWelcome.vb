@@ -37,7 +37,9 @@ Public Class frmWelcome
         Dim imgFileName As String = String.Format("{0}\Logo_{1}.bmp", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\MeldaLor ERC 5.0", ModuleData.MyLoadedCustomer.TELBENEXCompanyRegCode)
         Dim fInfo As New IO.FileInfo(imgFileName)
         Dim fs As New IO.FileStream(imgFileName, IO.FileMode.Open, IO.FileAccess.Read)
-        Me.imgLogo.Image = System.Drawing.Image.FromStream(fs)
+        Using streamImg As Image = System.Drawing.Image.FromStream(fs)
+            Me.imgLogo.Image = New Bitmap(streamImg)
+        End Using
 
         fs.Close()
 
