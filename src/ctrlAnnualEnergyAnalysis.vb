@@ -154,7 +154,7 @@ Public Class ctrlAnnualEnergyAnalysis
 
     End Sub
     Public Overrides Sub ChangedSIIP()
-        LoadTable()
+        LoadValues()
 
     End Sub
 #End Region

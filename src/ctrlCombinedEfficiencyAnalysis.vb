@@ -190,15 +190,17 @@ Public Class ctrlCombinedEfficiencyAnalysis
 
     Public Sub SetLabels()
 
-        ' This changes only the label. Grid text and the capacity box keep their old units until
-        ' they are filled again.
+        ' This changes only the label. ChangedSIIP refills the grid through LoadMe, so its text
+        ' follows the same units.
         lblEERUnits.Text = IIf(gloMetric, "kW:", "Btu/h:").ToString
 
 
     End Sub
 
     Public Overrides Sub ChangedSIIP()
-        SetLabels()
+        LoadMe()
+        ' Selecting the first entry again refills or clears the boxes in the new units.
+        cboUnit0.SelectedIndex = 0
 
     End Sub
 

@@ -249,12 +249,12 @@ Partial Public Class ctrlDesignPointPerformance
 
     End Sub
     ''' <summary>
-    ''' Only the labels are redone on a unit-system change, plus the frost setpoint value that
-    ''' SetLabels itself writes. Other numbers already shown are not reconverted here.
+    ''' A unit-system change reloads the panel, so the labels and design conditions follow the new
+    ''' units and the results are cleared until the next calculation.
     ''' </summary>
     Public Overrides Sub ChangedSIIP()
 
-        Me.SetLabels()
+        LoadMe()
 
     End Sub
 

@@ -106,10 +106,13 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub SwitchingToSIRedisplaysEveryLoadedPanel()
-        WithMainWindow(OpenMainWindow(), Sub(main)
+        WithMainWindow(WindowWithUnits(1), Sub(main)
             Dim utilities As ctrlUtilities = Panel(Of ctrlUtilities)(main)
             Dim conditions As ctrlDesignConditions = Panel(Of ctrlDesignConditions)(main)
+            Dim economics As ctrlEconomicSummary = Panel(Of ctrlEconomicSummary)(main)
+            economics.cmdCalcEc.PerformClick()
             main.mnuSI.PerformClick()
+            Assert.Equal(AXConversions.VolumeFlowToDisplay(Units()(0).FreshSupplyFlow).ToString("#"), economics.dtES.Rows(0)("Sup"))
             Assert.True(gProjectData.TELBENEXGlobalPD.Metric)
             Assert.Equal("23.9", conditions.txtDbsumi.Text)
             Assert.Equal("Nominal COP", utilities.lblClgEER.Text)

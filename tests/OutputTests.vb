@@ -209,7 +209,8 @@ Public Class OutputTests
 
     ''' <summary>
     ''' The grid rates each unit alone; a unit's unitary data add its capacity and combined
-    ''' efficiency, and Print All waits until every unit has them.
+    ''' efficiency, and Print All waits until every unit has them. In SI the grid shows kW, and the
+    ''' unit picked again keeps its stored capacity.
     ''' </summary>
     <Fact>
     Public Sub CombinedEfficiencyAddsTheUnitaryEquipment()
@@ -224,6 +225,11 @@ Public Class OutputTests
             Assert.False(cea.cmdPrintAll.Enabled)
             Unitary(cea, 1, "48000")
             Assert.True(cea.cmdPrintAll.Enabled AndAlso cea.cmdPrintSelection.Enabled)
+            main.SetUnits(True)
+            Assert.Equal("17.58", grid.Rows(0)("UnitaryCap"))
+            cea.cboUnit0.SelectedIndex = 1
+            cea.cmdCalcEER.PerformClick()
+            Assert.Equal(60000, gProjectData.TELBENEXGlobalPD.ModelArrayList(0).RTUCapacity, 3)
         End Sub)
     End Sub
 
