@@ -6,6 +6,8 @@ Imports DevExpress.XtraEditors
 Public Class ctrlFuelCost
     Inherits DALVIVIO.TelbeNexBaseForm
 
+    Private mfDisplaying As Boolean
+
     Public Sub New()
         InitializeComponent() 'This call is required by the designer.
         HasProjectBindings = True
@@ -29,8 +31,9 @@ Public Class ctrlFuelCost
     End Sub
 
     Private Sub DisplayProjectData()
-        ' Setting Text here raises EditValueChanged, so the rounded display values are written
-        ' back unless gfLoading is set.
+        ' Setting Text here raises EditValueChanged; mfDisplaying keeps the rounded display values
+        ' from being written back.
+        mfDisplaying = True
         With gProjectData.TELBENEXDesignConditions
             txtEff.Text = CStr(.HeatingEfficiency)
             ' This label and the factor below must change together, or the stored fuel cost will
@@ -42,11 +45,12 @@ Public Class ctrlFuelCost
             ' The "#.000" format drops the leading zero, so 0.12 shows as ".120".
             txtElecWin.Text = .WinterElecCost.ToString("#.000")
         End With 'gProjectData.TELBENEXDesignConditions
+        mfDisplaying = False
 
     End Sub
 
     Private Sub txtEff_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEff.EditValueChanged
-        If Not gfLoading Then
+        If Not gfLoading AndAlso Not mfDisplaying Then
             gProjectData.TELBENEXDesignConditions.HeatingEfficiency = Val(txtEff.Text)
         End If 'Loading
 
@@ -73,7 +77,7 @@ Public Class ctrlFuelCost
     End Sub
 
     Private Sub txtElecWin_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtElecWin.EditValueChanged
-        If Not gfLoading Then
+        If Not gfLoading AndAlso Not mfDisplaying Then
             gProjectData.TELBENEXDesignConditions.WinterElecCost = Val(txtElecWin.Text)
         End If 'Loading
         
@@ -90,7 +94,7 @@ Public Class ctrlFuelCost
     End Sub
 
     Private Sub txtFuelCost_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFuelCost.EditValueChanged
-        If Not gfLoading Then
+        If Not gfLoading AndAlso Not mfDisplaying Then
             ' Fuel cost is always stored per MMBtu, so metric entries are divided by the factor
             ' that DisplayProjectData multiplies by: entering 34.13 stores 10.
             gProjectData.TELBENEXDesignConditions.FuelCost = IIf(gloMetric, _

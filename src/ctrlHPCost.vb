@@ -2,6 +2,8 @@ Imports DevExpress.XtraEditors
 
 Public Class ctrlHPCost
 
+    Private mfDisplaying As Boolean
+
 #Region " Windows Form Designer generated code "
 
     Public Sub New()
@@ -36,6 +38,7 @@ Public Class ctrlHPCost
         Dim DesignCond As TELBENEXData.TELBENEXProjects.DesignConditions
 
         DesignCond = gProjectData.TELBENEXDesignConditions
+        mfDisplaying = True
 
         lblHPEER.Text = "Heating COP"
         ' HeatingEER is stored in Btu/h per watt, so dividing by 3.413 shows it as COP; a stored
@@ -43,6 +46,7 @@ Public Class ctrlHPCost
         txtHPEER.Text = (DesignCond.HeatingEER / 3.413).ToString("0.000")
 
         txtHPCost.Text = CStr(DesignCond.WinterElecCost.ToString("0.000"))
+        mfDisplaying = False
         DesignCond = Nothing
 
     End Sub
@@ -60,13 +64,13 @@ Public Class ctrlHPCost
     End Sub
 
     Private Sub txtHPCost_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHPCost.EditValueChanged
-        If Not gfLoading Then
+        If Not gfLoading AndAlso Not mfDisplaying Then
             gProjectData.TELBENEXDesignConditions.WinterElecCost = Val(txtHPCost.Text)
         End If
     End Sub
 
     Private Sub txtHPEER_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHPEER.EditValueChanged
-        If Not gfLoading Then
+        If Not gfLoading AndAlso Not mfDisplaying Then
             ' Converts the COP back to EER before storing, so 3.0 is saved as 10.239. Val returns
             ' 0 for empty or non-numeric text. Nothing is written while gfLoading is set.
             gProjectData.TELBENEXDesignConditions.HeatingEER = 3.413 * Val(txtHPEER.Text)

@@ -6,6 +6,8 @@ Imports DevExpress.XtraGrid.Views.Grid
 
 Public Class ctrlTOD
 
+    Private mfDisplaying As Boolean
+
     Public Sub New()
         MyBase.New()
 
@@ -41,14 +43,16 @@ Public Class ctrlTOD
         ' TOD0 to TOD5 are the four-hour periods in order, starting at midnight.
         With gProjectData.TELBENEXDesignConditions
 
-            ' Setting Text raises EditValueChanged, so showing the data writes each value back
-            ' rounded to three places: a stored 0.12345 becomes 0.123.
+            ' Setting Text raises EditValueChanged; mfDisplaying keeps the values shown, rounded to
+            ' three places, from being written back.
+            mfDisplaying = True
             txtTOD0.Text = .TOD0.ToString("0.000")
             txtTOD1.Text = .TOD1.ToString("0.000")
             txtTOD2.Text = .TOD2.ToString("0.000")
             txtTOD3.Text = .TOD3.ToString("0.000")
             txtTOD4.Text = .TOD4.ToString("0.000")
             txtTOD5.Text = .TOD5.ToString("0.000")
+            mfDisplaying = False
 
         End With
 
@@ -58,27 +62,27 @@ Public Class ctrlTOD
         ' Val reads only the leading number, with "." as the decimal point whatever the culture.
         ' An empty box stores 0, and "0.12x" stores 0.12. The project is updated on every
         ' keystroke.
-        gProjectData.TELBENEXDesignConditions.TOD0 = Val(txtTOD0.Text)
+        If Not mfDisplaying Then gProjectData.TELBENEXDesignConditions.TOD0 = Val(txtTOD0.Text)
     End Sub
 
     Private Sub txtTOD1_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTOD1.EditValueChanged
-        gProjectData.TELBENEXDesignConditions.TOD1 = Val(txtTOD1.Text)
+        If Not mfDisplaying Then gProjectData.TELBENEXDesignConditions.TOD1 = Val(txtTOD1.Text)
     End Sub
 
     Private Sub txtTOD2_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTOD2.EditValueChanged
-        gProjectData.TELBENEXDesignConditions.TOD2 = Val(txtTOD2.Text)
+        If Not mfDisplaying Then gProjectData.TELBENEXDesignConditions.TOD2 = Val(txtTOD2.Text)
     End Sub
 
     Private Sub txtTOD3_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTOD3.EditValueChanged
-        gProjectData.TELBENEXDesignConditions.TOD3 = Val(txtTOD3.Text)
+        If Not mfDisplaying Then gProjectData.TELBENEXDesignConditions.TOD3 = Val(txtTOD3.Text)
     End Sub
 
     Private Sub txtTOD4_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTOD4.EditValueChanged
-        gProjectData.TELBENEXDesignConditions.TOD4 = Val(txtTOD4.Text)
+        If Not mfDisplaying Then gProjectData.TELBENEXDesignConditions.TOD4 = Val(txtTOD4.Text)
     End Sub
 
     Private Sub txtTOD5_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTOD5.EditValueChanged
-        gProjectData.TELBENEXDesignConditions.TOD5 = Val(txtTOD5.Text)
+        If Not mfDisplaying Then gProjectData.TELBENEXDesignConditions.TOD5 = Val(txtTOD5.Text)
     End Sub
 
     Private Sub txtTOD0_KeyPress(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtTOD0.KeyPress, txtTOD1.KeyPress, txtTOD2.KeyPress, txtTOD3.KeyPress, txtTOD4.KeyPress, txtTOD5.KeyPress
