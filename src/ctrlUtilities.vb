@@ -44,7 +44,7 @@ Public Class ctrlUtilities
             ' 3.413, e.g. a stored 10.24 displays as "3.00".
             txtClgEER.Text = IIf(TelbeNexGlobals.gloMetric, (.CoolingEER / 3.413).ToString("0.00"), .CoolingEER.ToString("0.00")).ToString
 
-            txtClgCost.Text = .SummerElecCost.ToString("0.00")
+            txtClgCost.Text = .SummerElecCost.ToString("0.000")
             txtDmndChg.Text = .SummerDemandCost.ToString("0.00")
             chkTOD.Checked = .chkTOD
         End With
@@ -61,7 +61,7 @@ Public Class ctrlUtilities
         txtClgCost.Enabled = IIf(chkTOD.Checked, False, True)
         If chkTOD.Checked = False Then
             ' The flat summer rate kept while time-of-day pricing was on is restored here.
-            txtClgCost.Text = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.SummerElecCost.ToString("#0.00")
+            txtClgCost.Text = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.SummerElecCost.ToString("#0.000")
             btnEditPricing.Visible = False
         End If
         If chkTOD.Checked = True Then

@@ -37,7 +37,7 @@ Public Class UtilitiesTests
     Public Sub TimeOfDayPricingKeepsTheFlatRate()
         WithMainWindow(OpenMainWindow(), Sub(main)
             Dim utilities As ctrlUtilities = Panel(Of ctrlUtilities)(main)
-            utilities.txtClgCost.Text = "0.11"
+            utilities.txtClgCost.Text = "0.085"
             Answer(Sub() utilities.chkTOD.Checked = True,
                    Sub(f)
                        Dim tod As ctrlTOD = Hosted(Of ctrlTOD)(f)
@@ -48,10 +48,11 @@ Public Class UtilitiesTests
             Assert.Equal(0.22, Conditions.TOD3)
             Assert.Equal("", utilities.txtClgCost.Text)
             Assert.False(utilities.txtClgCost.Enabled)
-            Assert.Equal(0.11, Conditions.SummerElecCost)
+            Assert.Equal(0.085, Conditions.SummerElecCost)
 
             utilities.chkTOD.Checked = False
-            Assert.Equal("0.11", utilities.txtClgCost.Text)
+            Assert.Equal("0.085", utilities.txtClgCost.Text)
+            Assert.Equal(0.085, Conditions.SummerElecCost)
         End Sub)
     End Sub
 
