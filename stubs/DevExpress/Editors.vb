@@ -290,6 +290,16 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ''' <summary>The edit value, as in the editor: it stays when the items are cleared. Setting it selects that item.</summary>
+        Public Shadows Property SelectedItem As Object
+            Get
+                Return mEditValue
+            End Get
+            Set(ByVal value As Object)
+                If Items.Contains(value) Then EditValue = value
+            End Set
+        End Property
+
         ''' <summary>Setting -1 clears the value and the text as well as the selection.</summary>
         Public Overrides Property SelectedIndex As Integer
             Get
@@ -308,12 +318,12 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
-            If Not mSetting AndAlso SelectedIndex >= 0 Then ChangeValue(SelectedItem)
+            If Not mSetting AndAlso SelectedIndex >= 0 Then ChangeValue(MyBase.SelectedItem)
             MyBase.OnSelectedIndexChanged(e)
         End Sub
 
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
-            If Not mSetting AndAlso (SelectedIndex < 0 OrElse GetItemText(SelectedItem) <> Text) Then ChangeValue(Text)
+            If Not mSetting AndAlso (SelectedIndex < 0 OrElse GetItemText(MyBase.SelectedItem) <> Text) Then ChangeValue(Text)
             MyBase.OnTextChanged(e)
         End Sub
     End Class
