@@ -57,7 +57,7 @@ Public Class ctrlAbout
         lblVersion.Text = "File Version: " & System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString()
     End Sub
 
-    Private Sub ctrlProjectInfo_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+    Private Sub ctrlAbout_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         Dim x As Boolean = Me.Visible
     End Sub
 

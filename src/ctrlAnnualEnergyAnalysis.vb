@@ -49,11 +49,11 @@ Public Class ctrlAnnualEnergyAnalysis
     ''' <summary>
     ''' Columns must exist before any rows are filled, so LoadForm runs the first fill itself.
     ''' </summary>
-    Private Sub ctrlProjectInfo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub ctrlAnnualEnergyAnalysis_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.LoadForm()
     End Sub
 
-    Private Sub ctrlProjectInfo_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub ctrlAnnualEnergyAnalysis_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
 
 
         If Me.Visible = True Then

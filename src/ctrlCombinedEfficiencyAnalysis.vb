@@ -38,7 +38,7 @@ Public Class ctrlCombinedEfficiencyAnalysis
 
     End Sub
 
-    Private Sub ctrlProjectInfo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ctrlCombinedEfficiencyAnalysis_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         dtEER.Columns.Add("Unit")
         dtEER.Columns.Add("Model")
         dtEER.Columns.Add("ERVRER")
@@ -84,7 +84,7 @@ Public Class ctrlCombinedEfficiencyAnalysis
         End With
     End Sub
 
-    Private Sub ctrlProjectInfo_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub ctrlCombinedEfficiencyAnalysis_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
 
         If Me.Visible = True Then
         End If

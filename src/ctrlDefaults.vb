@@ -24,11 +24,11 @@ Public Class ctrlDefaults
         Me.CanClose = False
     End Sub
 
-    Private Sub ctrlProjectInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub ctrlDefaults_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.RefreshBinding()
     End Sub
 
-    Private Sub ctrlProjectInfo_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub ctrlDefaults_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If Me.Visible Then
         End If
     End Sub

@@ -51,11 +51,11 @@ Public Class ctrlDesignConditions
         DisplayProjectData()
     End Sub
 
-    Private Sub ctrlProjectInfo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ctrlDesignConditions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         RefreshBinding()
     End Sub
 
-    Private Sub ctrlProjectInfo_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+    Private Sub ctrlDesignConditions_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         If Me.Visible Then
         End If
     End Sub

@@ -29,7 +29,7 @@ Partial Public Class ctrlDesignPointPerformance
 
     End Sub
 
-    Private Sub ctrlProjectInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub ctrlDesignPointPerformance_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Me.RefreshBinding()
 
@@ -181,7 +181,7 @@ Partial Public Class ctrlDesignPointPerformance
 
     End Sub
 
-    Private Sub ctrlProjectInfo_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub ctrlDesignPointPerformance_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
 
         If Not Me.Visible Then
             Exit Sub

@@ -313,7 +313,7 @@ Public Class ctrlDiagram
 
     End Sub
 
-    Private Sub btbSetDefaults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetDefaults.Click
+    Private Sub btnSetDefaults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetDefaults.Click
 
         SetDefaults()
 

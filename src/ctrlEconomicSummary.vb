@@ -29,7 +29,7 @@ Public Class ctrlEconomicSummary
         LoadMe()
     End Sub
 
-    Private Sub ctrlProjectInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub ctrlEconomicSummary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Call LoadForm()
     End Sub
 
@@ -106,7 +106,7 @@ Public Class ctrlEconomicSummary
 
     End Sub
 
-    Private Sub ctrlProjectInfo_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub ctrlEconomicSummary_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If Not Me.Visible Then
         End If
     End Sub

@@ -165,7 +165,7 @@ Public Class ctrlOutput
 
     End Sub
 
-    Private Sub ctrlProjectInfo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ctrlOutput_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' RefreshBinding has to run first because it is what assigns u; reading u.Wheels before it
         ' would dereference Nothing.
         RefreshBinding()
@@ -178,7 +178,7 @@ Public Class ctrlOutput
         End If
     End Sub
 
-    Private Sub ctrlProjectInfo_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+    Private Sub ctrlOutput_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         Dim bVisible As Boolean = Me.Visible
 
 
@@ -200,6 +200,6 @@ Public Class ctrlOutput
 
     End Sub
 
-    Private Sub btbSetDefaults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSetDefaults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 End Class

@@ -145,7 +145,7 @@ Public Class ctrlPOutput
         End If
     End Sub
 
-    Private Sub ctrlProjectInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub ctrlPOutput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         RefreshBinding()
         ' RefreshBinding must run first because it assigns u, which is read here. A wheel count
         ' other than 1 or 2 keeps the current image, which the designer sets to the dual-wheel
@@ -165,6 +165,6 @@ Public Class ctrlPOutput
         End If
     End Sub
 
-    Private Sub ctrlProjectInfo_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub ctrlPOutput_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
     End Sub
 End Class

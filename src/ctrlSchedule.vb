@@ -28,11 +28,11 @@ Public Class ctrlSchedule
     ''' <summary>
     ''' Fills the controls from the current project the first time the panel is shown.
     ''' </summary>
-    Private Sub ctrlProjectInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ctrlSchedule_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         RefreshBinding()
     End Sub
 
-    Private Sub ctrlProjectInfo_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub ctrlSchedule_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         Dim fVisible As Boolean = Me.Visible
     End Sub
 
@@ -140,7 +140,7 @@ Public Class ctrlSchedule
     ''' <summary>
     ''' Each hour box covers a four-hour block. All six together cover the full 24 hours.
     ''' </summary>
-    Private Sub chkPer1_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkMid4AM.CheckStateChanged
+    Private Sub chkMid4AM_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkMid4AM.CheckStateChanged
         gProjectData.TELBENEXDesignConditions.chkMid4AM = chkMid4AM.Checked
         gfChangesMade = True
     End Sub

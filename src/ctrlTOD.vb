@@ -85,7 +85,7 @@ Public Class ctrlTOD
         If Not mfDisplaying Then gProjectData.TELBENEXDesignConditions.TOD5 = Val(txtTOD5.Text)
     End Sub
 
-    Private Sub txtTOD0_KeyPress(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtTOD0.KeyPress, txtTOD1.KeyPress, txtTOD2.KeyPress, txtTOD3.KeyPress, txtTOD4.KeyPress, txtTOD5.KeyPress
+    Private Sub txtTOD_KeyPress(ByVal sender As Object, ByVal EventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtTOD0.KeyPress, txtTOD1.KeyPress, txtTOD2.KeyPress, txtTOD3.KeyPress, txtTOD4.KeyPress, txtTOD5.KeyPress
 
         ' A zero code after NumericInput marks the key as rejected, and Handled stops the editor
         ' from inserting it.

@@ -137,7 +137,7 @@ Public Class ctrlUnitSelections
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
     End Sub
 
-    Private Sub ctrlProjectInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ctrlUnitSelections_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         gfLoading = True
@@ -228,7 +228,7 @@ Public Class ctrlUnitSelections
         gfLoading = False
     End Sub
 
-    Private Sub ctrlProjectInfo_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+    Private Sub ctrlUnitSelections_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         Dim temp As Boolean = Me.Visible
     End Sub
     Private Sub btnListAllowableUnits_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnListAllowableUnits.Click

@@ -28,7 +28,7 @@ Public Class ctrlUtilities
         Call DisplayProjectData()
     End Sub
 
-    Private Sub ctrlProjectInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ctrlUtilities_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call RefreshBinding()
 
     End Sub

@@ -21,7 +21,7 @@ Public Class frmProgressWorker
     ''' The job starts when the form loads, so DoWork handlers must be attached before the form is
     ''' shown.
     ''' </summary>
-    Private Sub ProgressWorkerDialog_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+    Private Sub frmProgressWorker_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         If arguments IsNot Nothing Then
             backgroundWorker.RunWorkerAsync(arguments)
         Else

@@ -77,7 +77,7 @@ Public Class frmWelcome
         Me.lblUpdateAvailable.Visible = value
 
     End Sub
-    Private Sub btnStartApplication_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartANewProject.Click
+    Private Sub btnStartANewProject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartANewProject.Click
         Logger.WriteToLog("Start a new project clicked.")
         Me.Close()
     End Sub
