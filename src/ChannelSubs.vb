@@ -707,9 +707,9 @@ Public Class ChannelSubs
 
         ' leakage across the seal (outer seal, shell)
 
-        Dim BaseDP As Double
+        Dim BaseLeakage As Double
         Dim Avalue As Double, TDP As Double
-        Dim CfNew As Double
+        Dim Viscosity As Double
         Dim Agap As Double, RhoAir As Double
 
         '-------------------------------------------------------- Variables
@@ -723,13 +723,13 @@ Public Class ChannelSubs
 
         If DeltaP <> 0 Then
             ' Keeps the sign of DeltaP. With OD 60 and DeltaP 1 this gives 23.4.
-            BaseDP = DeltaP / Math.Abs(DeltaP) * (0.39 * OD * Math.Abs(DeltaP) ^ 0.68)
+            BaseLeakage = DeltaP / Math.Abs(DeltaP) * (0.39 * OD * Math.Abs(DeltaP) ^ 0.68)
         End If
 
         'iterative solution
         'assume friction factor
         Dim Friction As Double
-        Dim ReynoldsN, FlowRate, HydraulicD, BaseD, NewDp As Double
+        Dim ReynoldsN, GapVelocity, LossCoefficient, HydraulicD, GapLeakage As Double
 
         'Initialize during each new point call to avoid illegal values.
         Avalue = 1.0#
@@ -739,7 +739,7 @@ Public Class ChannelSubs
         Agap = TelbeNexGlobals.gloGap
 
         Dim counter As Integer = 1
-        BaseD = 2 * Agap
+        HydraulicD = 2 * Agap
         ReynoldsN = 100
         ' Exactly 10 passes, since counter runs from 1 to 10. The first pass uses a friction
         ' factor of 24/100 = 0.24.
@@ -751,26 +751,26 @@ Public Class ChannelSubs
             End Try
 
             'effective leakage is forced through this area
-            HydraulicD = Avalue + (4 * Friction * _
-                (L / BaseD)) + TDP
+            LossCoefficient = Avalue + (4 * Friction * _
+                (L / HydraulicD)) + TDP
             RhoAir = TelbeNexGlobals.gloAirDensity
             'Equation A.3, take abs value of DP so it's real number
             If DeltaP <> 0 Then
-                NewDp = DeltaP / Math.Abs(DeltaP) * (OD * Agap * (5 / 12) * _
-                        Math.Sqrt(2 * 32.2 * (144 * Math.Abs(DeltaP) / 27.2) / (RhoAir * HydraulicD)))
+                GapLeakage = DeltaP / Math.Abs(DeltaP) * (OD * Agap * (5 / 12) * _
+                        Math.Sqrt(2 * 32.2 * (144 * Math.Abs(DeltaP) / 27.2) / (RhoAir * LossCoefficient)))
             End If
             'Equation A.5, assume leakage from seal is solely in
             'centrifugal direction
-            FlowRate = Math.Abs(NewDp) / (OD * Agap / 144)
+            GapVelocity = Math.Abs(GapLeakage) / (OD * Agap / 144)
 
             'Equation A.4, assume kinematic viscosity
-            CfNew = 0.00001241
-            ReynoldsN = RhoAir * (FlowRate / 60) * (BaseD / 12) / CfNew
+            Viscosity = 0.00001241
+            ReynoldsN = RhoAir * (GapVelocity / 60) * (HydraulicD / 12) / Viscosity
             counter = counter + 1
         Loop
 
         ' Both terms carry the sign of DeltaP. gloSealFactor then scales the sum.
-        Leakage = BaseDP + NewDp
+        Leakage = BaseLeakage + GapLeakage
 
         'apply system losses
         Leakage = Leakage * TelbeNexGlobals.gloSealFactor

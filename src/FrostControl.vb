@@ -135,8 +135,8 @@ Public Class FrostControl
 
     Public Shared Sub Preheat2(ByRef Tfrost As Double, ByRef Capacity As Double)
 
-        Dim Ind As New AirXDLL.Inputs
-        With Ind
+        Dim Inputs As New AirXDLL.Inputs
+        With Inputs
             .Elevation = gloElevation
 
             .OutDBWin = gProjectData.TELBENEXDesignConditions.WinterDBOutdoor
@@ -146,14 +146,14 @@ Public Class FrostControl
         End With
 
 
-        Dim Outd As New AirXDLL.Outputs
-        Dim XAir As New AirXDLL.Calculate
-        Dim ErrFlags As New List(Of AirXDLL.ErrFlags)
+        Dim Outputs As New AirXDLL.Outputs
+        Dim Calculator As New AirXDLL.Calculate
+        Dim Errors As New List(Of AirXDLL.ErrFlags)
 
-        Call XAir.CalculatePreHeat2(Ind, Outd, ErrFlags)
+        Call Calculator.CalculatePreHeat2(Inputs, Outputs, Errors)
 
-        Tfrost = Outd.TFrost
-        Capacity = Outd.Capacity
+        Tfrost = Outputs.TFrost
+        Capacity = Outputs.Capacity
 
         ' Only an exact zero triggers the notice.
         If Capacity = 0 Then

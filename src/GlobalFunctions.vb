@@ -452,10 +452,10 @@ Public Class GlobalFunctions
         If unitsCount > 0 Then
             'design point performance
             Dim DesignPoint(unitsCount) As rptDesignPoint
-            Dim rptDPC As New ctrlDesignPointPerformance
+            Dim DesignPointPanel As New ctrlDesignPointPerformance
 
             For J = 0 To gProjectData.TELBENEXGlobalPD.ModelArrayList.Count - 1
-                rptDPC.SingleDesign(J)
+                DesignPointPanel.SingleDesign(J)
                 ' Each unit gets two images: the winter view first, then the non-winter view.
                 DesignPoint(J) = New rptDesignPoint(gProjectData.TELBENEXGlobalPD.ModelArrayList.Item(J), J, GenerateFormImage(J, True),
                                                      GenerateFormImage(J, False))
@@ -467,8 +467,8 @@ Public Class GlobalFunctions
 
             Dim AllDesign As DataTable
 
-            rptDPC.AllDesign()
-            AllDesign = rptDPC.GetAllDesignDataTable()
+            DesignPointPanel.AllDesign()
+            AllDesign = DesignPointPanel.GetAllDesignDataTable()
 
             Dim rptDPS As New rptDesignPointSummary
             rptDPS.dtDesignPointSummary.Merge(AllDesign)

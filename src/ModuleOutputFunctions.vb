@@ -16,7 +16,7 @@ Public Class OutputFunctions
 		Dim EH As Double, EC As Double
 		Dim I As Integer, K As Integer, H As Integer
 
-		Dim TwbEst As Double
+		Dim SupplyDB As Double
 
 		Dim tWB As Double
 		Dim DB As Double, DBx As Double, TL As Double
@@ -151,8 +151,8 @@ Public Class OutputFunctions
 					If dc.chkDecember = False Then tmon = True
 			End Select
 			If tmon = False Then ' MONTH IS TURNED ON
-				Dim tmpTemperatureArray As AIRXCities.TemperatureData
-				tmpTemperatureArray = ModuleData.MyLoadedCitiesCollection.City(dc.WeatherCity, dc.WeatherState).MonthlyWeather.MonthTemps(CType(m + 1, GlobalStatics.MonthNames))
+				Dim MonthTemps As AIRXCities.TemperatureData
+				MonthTemps = ModuleData.MyLoadedCitiesCollection.City(dc.WeatherCity, dc.WeatherState).MonthlyWeather.MonthTemps(CType(m + 1, GlobalStatics.MonthNames))
 
 				' SETS COSTS AND EFFICIENCIES FROM THE SELECTED FUEL TYPE
 				If m + 1 < 5 Or m + 1 > 10 Then ' WINTER              
@@ -212,23 +212,23 @@ Public Class OutputFunctions
 
 				For count As Integer = 0 To 29
 					' Weather rows are read until the list ends, at most 30 per month.
-					If count = tmpTemperatureArray.TemperatureData.Count Then Exit For
+					If count = MonthTemps.TemperatureData.Count Then Exit For
 					Dim TLS As Object
-					TLS = tmpTemperatureArray.TemperatureData(count).TLS
-					Dim TU As Double = tmpTemperatureArray.TemperatureData(count).TU
+					TLS = MonthTemps.TemperatureData(count).TLS
+					Dim TU As Double = MonthTemps.TemperatureData(count).TU
 
-					ModuleData.AXOutputs.HR(1) = tmpTemperatureArray.TemperatureData(count).HR1
-					ModuleData.AXOutputs.WB(1) = tmpTemperatureArray.TemperatureData(count).WB1
-					ModuleData.AXOutputs.HR(2) = tmpTemperatureArray.TemperatureData(count).HR2
-					ModuleData.AXOutputs.WB(2) = tmpTemperatureArray.TemperatureData(count).WB2
-					ModuleData.AXOutputs.HR(3) = tmpTemperatureArray.TemperatureData(count).HR3
-					ModuleData.AXOutputs.WB(3) = tmpTemperatureArray.TemperatureData(count).WB3
-					ModuleData.AXOutputs.HR(4) = tmpTemperatureArray.TemperatureData(count).HR4
-					ModuleData.AXOutputs.WB(4) = tmpTemperatureArray.TemperatureData(count).WB4
-					ModuleData.AXOutputs.HR(5) = tmpTemperatureArray.TemperatureData(count).HR5
-					ModuleData.AXOutputs.WB(5) = tmpTemperatureArray.TemperatureData(count).WB5
-					ModuleData.AXOutputs.HR(6) = tmpTemperatureArray.TemperatureData(count).HR6
-					ModuleData.AXOutputs.WB(6) = tmpTemperatureArray.TemperatureData(count).WB6
+					ModuleData.AXOutputs.HR(1) = MonthTemps.TemperatureData(count).HR1
+					ModuleData.AXOutputs.WB(1) = MonthTemps.TemperatureData(count).WB1
+					ModuleData.AXOutputs.HR(2) = MonthTemps.TemperatureData(count).HR2
+					ModuleData.AXOutputs.WB(2) = MonthTemps.TemperatureData(count).WB2
+					ModuleData.AXOutputs.HR(3) = MonthTemps.TemperatureData(count).HR3
+					ModuleData.AXOutputs.WB(3) = MonthTemps.TemperatureData(count).WB3
+					ModuleData.AXOutputs.HR(4) = MonthTemps.TemperatureData(count).HR4
+					ModuleData.AXOutputs.WB(4) = MonthTemps.TemperatureData(count).WB4
+					ModuleData.AXOutputs.HR(5) = MonthTemps.TemperatureData(count).HR5
+					ModuleData.AXOutputs.WB(5) = MonthTemps.TemperatureData(count).WB5
+					ModuleData.AXOutputs.HR(6) = MonthTemps.TemperatureData(count).HR6
+					ModuleData.AXOutputs.WB(6) = MonthTemps.TemperatureData(count).WB6
 					' A non-numeric temperature label ends the rest of this month's rows (Exit
 					' For below).
 					If IsNumeric(TLS) Then
@@ -330,9 +330,9 @@ Public Class OutputFunctions
 									' Moves outdoor dry bulb toward indoor by the sensible
 									' effectiveness. For example, DB 95, indoor 75,
 									' effectiveness 0.7 gives 81.
-									TwbEst = DB - NormALEffS(K) * (DB - dc.SummerDBIndoor)
+									SupplyDB = DB - NormALEffS(K) * (DB - dc.SummerDBIndoor)
 									HRy = ModuleData.AXOutputs.HumRatio(J) - NormALEffL(K) * (ModuleData.AXOutputs.HumRatio(J) - dc.SummerHRIndoor)
-									Es = Psychrometrics.Enthalpy(TwbEst, HRy)
+									Es = Psychrometrics.Enthalpy(SupplyDB, HRy)
 
 
 									' CALCULATES SUM FOR SYSTEM POWER/BTUH NORM  - FOR SUMMER
@@ -372,10 +372,10 @@ Public Class OutputFunctions
 										' rise of 10 rather than 15.
 										ModuleData.AXOutputs.PreTempRise = CType(IIf(dc.ControlTemperature - ModuleData.AXOutputs.Temp(H) > dc.ControlCapacity, dc.ControlCapacity, dc.ControlTemperature - ModuleData.AXOutputs.Temp(H)), Double)
 										DBx = DB + ModuleData.AXOutputs.PreTempRise
-										TwbEst = DBx + NormALEffS(K) * (dc.WinterDBIndoor - DBx)
+										SupplyDB = DBx + NormALEffS(K) * (dc.WinterDBIndoor - DBx)
 
 										HRy = ModuleData.AXOutputs.HumRatio(J) - NormALEffL(K) * (ModuleData.AXOutputs.HumRatio(J) - dc.WinterHRIndoor)
-										Es = Psychrometrics.Enthalpy(TwbEst, HRy)
+										Es = Psychrometrics.Enthalpy(SupplyDB, HRy)
 
 
 										' CALCULATES SUM FOR SYSTEM POWER/BTUH NORM  - FON WINTER
@@ -392,9 +392,9 @@ Public Class OutputFunctions
 										' CALCULATES THE PREHEAT PER UNIT
 										ModuleData.AXOutputs.TotPreUnit(K, H) = ModuleData.AXOutputs.TotPreUnit(K, H) + ModuleData.AXOutputs.EnergyPre * ModuleData.AXOutputs.HR(J)
 									Else
-										TwbEst = DB + NormALEffS(K) * (dc.WinterDBIndoor - DB)
+										SupplyDB = DB + NormALEffS(K) * (dc.WinterDBIndoor - DB)
 										HRy = ModuleData.AXOutputs.HumRatio(J) + NormALEffL(K) * (dc.WinterHRIndoor - ModuleData.AXOutputs.HumRatio(J))
-										Es = Psychrometrics.Enthalpy(TwbEst, HRy)
+										Es = Psychrometrics.Enthalpy(SupplyDB, HRy)
 
 										' CALCULATES SUM FOR SYSTEM POWER/BTUH NORM  - FON WINTER
 										ModuleData.AXOutputs.TotES(K, H) = ModuleData.AXOutputs.TotES(K, H) + Es * ModuleData.AXOutputs.HR(J)
@@ -405,9 +405,9 @@ Public Class OutputFunctions
 									' Wet-bulb search starts from the summer supply wet bulb
 									' estimate.
 									ModuleData.AXOutputs.TwbEsts = dc.SummerWBOutdoor - NormALEffS(K) * (dc.SummerWBOutdoor - dc.SummerWBIndoor)
-									tWB = Psychrometrics.WetBulbTemp(TwbEst, Es, ModuleData.AXOutputs.TwbEsts)
+									tWB = Psychrometrics.WetBulbTemp(SupplyDB, Es, ModuleData.AXOutputs.TwbEsts)
 									'' Failed sanity check.
-									If tWB > TwbEst Then
+									If tWB > SupplyDB Then
 										ModuleData.AXOutputs.mfRHError = True
 										Exit Sub
 									End If

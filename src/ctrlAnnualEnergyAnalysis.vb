@@ -286,69 +286,69 @@ Public Class ctrlAnnualEnergyAnalysis
             ' used as the combo key.
             For Each ModelItem As clsUnit In glP.TELBENEXGlobalPD.ModelArrayList
 
-                Dim ERCNIst As New AirXDLL.Inputs
-                ERCNIst.ModelID = ModelItem.Cassette
-                ERCNIst.Elevation = TelbeNexGlobals.gloElevation
-                ERCNIst.InDBSum = glP.TELBENEXDesignConditions.SummerDBIndoor
-                ERCNIst.InWBSum = glP.TELBENEXDesignConditions.SummerWBIndoor
-                ERCNIst.InDBWin = glP.TELBENEXDesignConditions.WinterDBIndoor
-                ERCNIst.InWBWin = glP.TELBENEXDesignConditions.WinterWBIndoor
-                ERCNIst.OutWBSum = glP.TELBENEXDesignConditions.SummerWBOutdoor
-                ERCNIst.DaysIndex = glP.TELBENEXDesignConditions.DaysIndex
-                ERCNIst.FreshSCFM = ModelItem.FreshSCFM
-                ERCNIst.ExhaustSCFM = ModelItem.ExhaustSCFM
-                ERCNIst.OutdoorFlow = ModelItem.OutdoorFlow
-                ERCNIst.EffValues = New AirXDLL.EffectivenessValues
-                ERCNIst.EffValues.SupSensibleEffectiveness = ModelItem.SupSensibleEffectiveness
-                ERCNIst.EffValues.SupLatentEffectiveness = ModelItem.SupLatentEffectiveness
-                ERCNIst.January = glP.TELBENEXDesignConditions.chkJanuary
-                ERCNIst.February = glP.TELBENEXDesignConditions.chkFebruary
-                ERCNIst.March = glP.TELBENEXDesignConditions.chkMarch
-                ERCNIst.April = glP.TELBENEXDesignConditions.chkApril
-                ERCNIst.May = glP.TELBENEXDesignConditions.chkMay
-                ERCNIst.June = glP.TELBENEXDesignConditions.chkJune
-                ERCNIst.July = glP.TELBENEXDesignConditions.chkJuly
-                ERCNIst.August = glP.TELBENEXDesignConditions.chkAugust
-                ERCNIst.September = glP.TELBENEXDesignConditions.chkSeptember
-                ERCNIst.October = glP.TELBENEXDesignConditions.chkOctober
-                ERCNIst.November = glP.TELBENEXDesignConditions.chkNovember
-                ERCNIst.December = glP.TELBENEXDesignConditions.chkDecember
-                ERCNIst.City = glP.TELBENEXDesignConditions.WeatherCity
-                ERCNIst.State = glP.TELBENEXDesignConditions.WeatherState
-                ERCNIst.NumRows = AXOutputs.mNumRows
-                ERCNIst.Temp = AXOutputs.Temp
-                ERCNIst.Period1 = glP.TELBENEXDesignConditions.chkMid4AM
-                ERCNIst.Period2 = glP.TELBENEXDesignConditions.chk4AM8Am
-                ERCNIst.Period3 = glP.TELBENEXDesignConditions.chk8AMNoon
-                ERCNIst.Period4 = glP.TELBENEXDesignConditions.chkNoon4PM
-                ERCNIst.Period5 = glP.TELBENEXDesignConditions.chk4PM8PM
-                ERCNIst.Period6 = glP.TELBENEXDesignConditions.chk8PMMid
-                ERCNIst.HeatingIndex = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.FuelIndex
-                ERCNIst.HeatingEfficiency = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.HeatingEfficiency
-                ERCNIst.HeatingEER = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.HeatingEER
-                ERCNIst.CoolingEER = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.CoolingEER
-                ERCNIst.FuelCost = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.FuelCost
-                ERCNIst.WinterElecCost = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.WinterElecCost
-                ERCNIst.SummerElecCost = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.SummerElecCost
-                ERCNIst.SummerDemandCost = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.SummerDemandCost
-                ERCNIst.FanPower = ModelItem.FanPower
-                ERCNIst.TOD = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.chkTOD
-                ERCNIst.TOD0 = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.TOD0
-                ERCNIst.TOD1 = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.TOD1
-                ERCNIst.TOD2 = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.TOD2
-                ERCNIst.TOD3 = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.TOD3
-                ERCNIst.TOD4 = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.TOD4
-                ERCNIst.TOD5 = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.TOD5
-                ERCNIst.Metric = TelbeNexGlobals.gloMetric
+                Dim EnergyInputs As New AirXDLL.Inputs
+                EnergyInputs.ModelID = ModelItem.Cassette
+                EnergyInputs.Elevation = TelbeNexGlobals.gloElevation
+                EnergyInputs.InDBSum = glP.TELBENEXDesignConditions.SummerDBIndoor
+                EnergyInputs.InWBSum = glP.TELBENEXDesignConditions.SummerWBIndoor
+                EnergyInputs.InDBWin = glP.TELBENEXDesignConditions.WinterDBIndoor
+                EnergyInputs.InWBWin = glP.TELBENEXDesignConditions.WinterWBIndoor
+                EnergyInputs.OutWBSum = glP.TELBENEXDesignConditions.SummerWBOutdoor
+                EnergyInputs.DaysIndex = glP.TELBENEXDesignConditions.DaysIndex
+                EnergyInputs.FreshSCFM = ModelItem.FreshSCFM
+                EnergyInputs.ExhaustSCFM = ModelItem.ExhaustSCFM
+                EnergyInputs.OutdoorFlow = ModelItem.OutdoorFlow
+                EnergyInputs.EffValues = New AirXDLL.EffectivenessValues
+                EnergyInputs.EffValues.SupSensibleEffectiveness = ModelItem.SupSensibleEffectiveness
+                EnergyInputs.EffValues.SupLatentEffectiveness = ModelItem.SupLatentEffectiveness
+                EnergyInputs.January = glP.TELBENEXDesignConditions.chkJanuary
+                EnergyInputs.February = glP.TELBENEXDesignConditions.chkFebruary
+                EnergyInputs.March = glP.TELBENEXDesignConditions.chkMarch
+                EnergyInputs.April = glP.TELBENEXDesignConditions.chkApril
+                EnergyInputs.May = glP.TELBENEXDesignConditions.chkMay
+                EnergyInputs.June = glP.TELBENEXDesignConditions.chkJune
+                EnergyInputs.July = glP.TELBENEXDesignConditions.chkJuly
+                EnergyInputs.August = glP.TELBENEXDesignConditions.chkAugust
+                EnergyInputs.September = glP.TELBENEXDesignConditions.chkSeptember
+                EnergyInputs.October = glP.TELBENEXDesignConditions.chkOctober
+                EnergyInputs.November = glP.TELBENEXDesignConditions.chkNovember
+                EnergyInputs.December = glP.TELBENEXDesignConditions.chkDecember
+                EnergyInputs.City = glP.TELBENEXDesignConditions.WeatherCity
+                EnergyInputs.State = glP.TELBENEXDesignConditions.WeatherState
+                EnergyInputs.NumRows = AXOutputs.mNumRows
+                EnergyInputs.Temp = AXOutputs.Temp
+                EnergyInputs.Period1 = glP.TELBENEXDesignConditions.chkMid4AM
+                EnergyInputs.Period2 = glP.TELBENEXDesignConditions.chk4AM8Am
+                EnergyInputs.Period3 = glP.TELBENEXDesignConditions.chk8AMNoon
+                EnergyInputs.Period4 = glP.TELBENEXDesignConditions.chkNoon4PM
+                EnergyInputs.Period5 = glP.TELBENEXDesignConditions.chk4PM8PM
+                EnergyInputs.Period6 = glP.TELBENEXDesignConditions.chk8PMMid
+                EnergyInputs.HeatingIndex = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.FuelIndex
+                EnergyInputs.HeatingEfficiency = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.HeatingEfficiency
+                EnergyInputs.HeatingEER = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.HeatingEER
+                EnergyInputs.CoolingEER = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.CoolingEER
+                EnergyInputs.FuelCost = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.FuelCost
+                EnergyInputs.WinterElecCost = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.WinterElecCost
+                EnergyInputs.SummerElecCost = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.SummerElecCost
+                EnergyInputs.SummerDemandCost = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.SummerDemandCost
+                EnergyInputs.FanPower = ModelItem.FanPower
+                EnergyInputs.TOD = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.chkTOD
+                EnergyInputs.TOD0 = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.TOD0
+                EnergyInputs.TOD1 = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.TOD1
+                EnergyInputs.TOD2 = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.TOD2
+                EnergyInputs.TOD3 = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.TOD3
+                EnergyInputs.TOD4 = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.TOD4
+                EnergyInputs.TOD5 = TelbeNexGlobals.gProjectData.TELBENEXDesignConditions.TOD5
+                EnergyInputs.Metric = TelbeNexGlobals.gloMetric
 
-                ERCNIst.NeededValues = New AirXDLL.Values
-                ERCNIst.NeededValues.EnthSumI = AXOutputs.Enthsumi
-                ERCNIst.NeededValues.EnthWinI = AXOutputs.Enthwini
-                ERCNIst.ControlTemp = glP.TELBENEXDesignConditions.ControlTemperature
-                ERCNIst.OptFrost = glP.TELBENEXDesignConditions.optFrost
-                ERCNIst.Capacity = glP.TELBENEXDesignConditions.ControlCapacity
+                EnergyInputs.NeededValues = New AirXDLL.Values
+                EnergyInputs.NeededValues.EnthSumI = AXOutputs.Enthsumi
+                EnergyInputs.NeededValues.EnthWinI = AXOutputs.Enthwini
+                EnergyInputs.ControlTemp = glP.TELBENEXDesignConditions.ControlTemperature
+                EnergyInputs.OptFrost = glP.TELBENEXDesignConditions.optFrost
+                EnergyInputs.Capacity = glP.TELBENEXDesignConditions.ControlCapacity
 
-                ERCNIst.ConfigFileLocation = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\MeldaLor ERC 5.0\"
+                EnergyInputs.ConfigFileLocation = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\MeldaLor ERC 5.0\"
 
                 Dim BinData As New AirXDLL.BinEnergyData()
 
@@ -363,7 +363,7 @@ Public Class ctrlAnnualEnergyAnalysis
                 Dim ErrCodes As New List(Of AirXDLL.ErrFlags)
 
                 ' Fills output, BinData and ErrCodes for this unit.
-                ERCCalc.CalculateEnergy(ERCNIst, output, BinData, ErrCodes)
+                ERCCalc.CalculateEnergy(EnergyInputs, output, BinData, ErrCodes)
 
                 AXOutputs.TwbEsts = output.TwbEstw
 
@@ -480,56 +480,56 @@ Public Class ctrlAnnualEnergyAnalysis
             Dim ModelItem As New clsUnit
             ' The combo key is the zero-based index into ModelArrayList.
             ModelItem = glP.TELBENEXGlobalPD.ModelArrayList.Item(CType(Me.cboUnit1.SelectedItem, ListItem).key)
-            Dim ERCNIst As New AirXDLL.Inputs
-            ERCNIst.ModelID = ModelItem.Cassette
-            ERCNIst.Elevation = TelbeNexGlobals.gloElevation
-            ERCNIst.InDBSum = glP.TELBENEXDesignConditions.SummerDBIndoor
-            ERCNIst.InWBSum = glP.TELBENEXDesignConditions.SummerWBIndoor
-            ERCNIst.InDBWin = glP.TELBENEXDesignConditions.WinterDBIndoor
-            ERCNIst.InWBWin = glP.TELBENEXDesignConditions.WinterWBIndoor
-            ERCNIst.OutWBSum = glP.TELBENEXDesignConditions.SummerWBOutdoor
-            ERCNIst.DaysIndex = glP.TELBENEXDesignConditions.DaysIndex
-            ERCNIst.FreshSCFM = ModelItem.FreshSCFM
-            ERCNIst.ExhaustSCFM = ModelItem.ExhaustSCFM
-            ERCNIst.OutdoorFlow = ModelItem.OutdoorFlow
-            ERCNIst.EffValues = New AirXDLL.EffectivenessValues
-            ERCNIst.EffValues.SupSensibleEffectiveness = ModelItem.SupSensibleEffectiveness
-            ERCNIst.EffValues.SupLatentEffectiveness = ModelItem.SupLatentEffectiveness
-            ERCNIst.January = glP.TELBENEXDesignConditions.chkJanuary
-            ERCNIst.February = glP.TELBENEXDesignConditions.chkFebruary
-            ERCNIst.March = glP.TELBENEXDesignConditions.chkMarch
-            ERCNIst.April = glP.TELBENEXDesignConditions.chkApril
-            ERCNIst.May = glP.TELBENEXDesignConditions.chkMay
-            ERCNIst.June = glP.TELBENEXDesignConditions.chkJune
-            ERCNIst.July = glP.TELBENEXDesignConditions.chkJuly
-            ERCNIst.August = glP.TELBENEXDesignConditions.chkAugust
-            ERCNIst.September = glP.TELBENEXDesignConditions.chkSeptember
-            ERCNIst.October = glP.TELBENEXDesignConditions.chkOctober
-            ERCNIst.November = glP.TELBENEXDesignConditions.chkNovember
-            ERCNIst.December = glP.TELBENEXDesignConditions.chkDecember
-            ERCNIst.City = glP.TELBENEXDesignConditions.WeatherCity
-            ERCNIst.State = glP.TELBENEXDesignConditions.WeatherState
-            ERCNIst.NumRows = AXOutputs.mNumRows
-            ERCNIst.Temp = AXOutputs.Temp
-            ERCNIst.Period1 = glP.TELBENEXDesignConditions.chkMid4AM
-            ERCNIst.Period2 = glP.TELBENEXDesignConditions.chk4AM8Am
-            ERCNIst.Period3 = glP.TELBENEXDesignConditions.chk8AMNoon
-            ERCNIst.Period4 = glP.TELBENEXDesignConditions.chkNoon4PM
-            ERCNIst.Period5 = glP.TELBENEXDesignConditions.chk4PM8PM
-            ERCNIst.Period6 = glP.TELBENEXDesignConditions.chk8PMMid
+            Dim EnergyInputs As New AirXDLL.Inputs
+            EnergyInputs.ModelID = ModelItem.Cassette
+            EnergyInputs.Elevation = TelbeNexGlobals.gloElevation
+            EnergyInputs.InDBSum = glP.TELBENEXDesignConditions.SummerDBIndoor
+            EnergyInputs.InWBSum = glP.TELBENEXDesignConditions.SummerWBIndoor
+            EnergyInputs.InDBWin = glP.TELBENEXDesignConditions.WinterDBIndoor
+            EnergyInputs.InWBWin = glP.TELBENEXDesignConditions.WinterWBIndoor
+            EnergyInputs.OutWBSum = glP.TELBENEXDesignConditions.SummerWBOutdoor
+            EnergyInputs.DaysIndex = glP.TELBENEXDesignConditions.DaysIndex
+            EnergyInputs.FreshSCFM = ModelItem.FreshSCFM
+            EnergyInputs.ExhaustSCFM = ModelItem.ExhaustSCFM
+            EnergyInputs.OutdoorFlow = ModelItem.OutdoorFlow
+            EnergyInputs.EffValues = New AirXDLL.EffectivenessValues
+            EnergyInputs.EffValues.SupSensibleEffectiveness = ModelItem.SupSensibleEffectiveness
+            EnergyInputs.EffValues.SupLatentEffectiveness = ModelItem.SupLatentEffectiveness
+            EnergyInputs.January = glP.TELBENEXDesignConditions.chkJanuary
+            EnergyInputs.February = glP.TELBENEXDesignConditions.chkFebruary
+            EnergyInputs.March = glP.TELBENEXDesignConditions.chkMarch
+            EnergyInputs.April = glP.TELBENEXDesignConditions.chkApril
+            EnergyInputs.May = glP.TELBENEXDesignConditions.chkMay
+            EnergyInputs.June = glP.TELBENEXDesignConditions.chkJune
+            EnergyInputs.July = glP.TELBENEXDesignConditions.chkJuly
+            EnergyInputs.August = glP.TELBENEXDesignConditions.chkAugust
+            EnergyInputs.September = glP.TELBENEXDesignConditions.chkSeptember
+            EnergyInputs.October = glP.TELBENEXDesignConditions.chkOctober
+            EnergyInputs.November = glP.TELBENEXDesignConditions.chkNovember
+            EnergyInputs.December = glP.TELBENEXDesignConditions.chkDecember
+            EnergyInputs.City = glP.TELBENEXDesignConditions.WeatherCity
+            EnergyInputs.State = glP.TELBENEXDesignConditions.WeatherState
+            EnergyInputs.NumRows = AXOutputs.mNumRows
+            EnergyInputs.Temp = AXOutputs.Temp
+            EnergyInputs.Period1 = glP.TELBENEXDesignConditions.chkMid4AM
+            EnergyInputs.Period2 = glP.TELBENEXDesignConditions.chk4AM8Am
+            EnergyInputs.Period3 = glP.TELBENEXDesignConditions.chk8AMNoon
+            EnergyInputs.Period4 = glP.TELBENEXDesignConditions.chkNoon4PM
+            EnergyInputs.Period5 = glP.TELBENEXDesignConditions.chk4PM8PM
+            EnergyInputs.Period6 = glP.TELBENEXDesignConditions.chk8PMMid
 
-            ERCNIst.Metric = TelbeNexGlobals.gloMetric
+            EnergyInputs.Metric = TelbeNexGlobals.gloMetric
 
-            ERCNIst.NeededValues = New AirXDLL.Values
-            ERCNIst.NeededValues.EnthSumI = AXOutputs.Enthsumi
-            ERCNIst.NeededValues.EnthWinI = AXOutputs.Enthwini
+            EnergyInputs.NeededValues = New AirXDLL.Values
+            EnergyInputs.NeededValues.EnthSumI = AXOutputs.Enthsumi
+            EnergyInputs.NeededValues.EnthWinI = AXOutputs.Enthwini
 
-            ERCNIst.ControlTemp = glP.TELBENEXDesignConditions.ControlTemperature
-            ERCNIst.OptFrost = glP.TELBENEXDesignConditions.optFrost
+            EnergyInputs.ControlTemp = glP.TELBENEXDesignConditions.ControlTemperature
+            EnergyInputs.OptFrost = glP.TELBENEXDesignConditions.optFrost
 
-            ERCNIst.Capacity = glP.TELBENEXDesignConditions.ControlCapacity
+            EnergyInputs.Capacity = glP.TELBENEXDesignConditions.ControlCapacity
 
-            ERCNIst.ConfigFileLocation = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\MeldaLor ERC 5.0\"
+            EnergyInputs.ConfigFileLocation = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\MeldaLor ERC 5.0\"
 
             Dim BinData As New AirXDLL.BinEnergyData
 
@@ -539,7 +539,7 @@ Public Class ctrlAnnualEnergyAnalysis
 
             Dim ErrCodes As New List(Of AirXDLL.ErrFlags)
 
-            ERCCalc.CalculateEnergy(ERCNIst, output, BinData, ErrCodes)
+            ERCCalc.CalculateEnergy(EnergyInputs, output, BinData, ErrCodes)
 
             AXOutputs.TwbEsts = output.TwbEstw
 

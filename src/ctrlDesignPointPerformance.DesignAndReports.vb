@@ -11,7 +11,7 @@ Partial Public Class ctrlDesignPointPerformance
     Sub AllDesign()
         Dim Inputs As AirXDLL.Inputs
 
-        Dim lOut As AirXDLL.Calculate
+        Dim Calculator As AirXDLL.Calculate
         Dim lErr As List(Of AirXDLL.ErrFlags)
         Dim Outputs As AirXDLL.Outputs
         Dim iCount As Integer
@@ -120,9 +120,9 @@ Partial Public Class ctrlDesignPointPerformance
             ' Fresh output, calculator and error-list objects per unit keep one unit's results
             ' from mixing into the next.
             Outputs = New AirXDLL.Outputs
-            lOut = New AirXDLL.Calculate
+            Calculator = New AirXDLL.Calculate
             lErr = New List(Of ErrFlags)
-            lOut.CalculateOutputs(Inputs, Outputs, lErr, True)
+            Calculator.CalculateOutputs(Inputs, Outputs, lErr, True)
 
 
             glP.TELBENEXGlobalPD.ModelArrayList.Item(iLoop).Preheater = Outputs.PreHeater
@@ -256,7 +256,7 @@ Partial Public Class ctrlDesignPointPerformance
     Sub SingleDesign(ByRef J As Integer)
 
         Dim Inputs As New AirXDLL.Inputs
-        Dim lOut As AirXDLL.Calculate
+        Dim Calculator As AirXDLL.Calculate
         Dim lErr As List(Of AirXDLL.ErrFlags)
 
         Inputs.Elevation = gloElevation
@@ -287,9 +287,9 @@ Partial Public Class ctrlDesignPointPerformance
         Inputs.Sensible = glP.TELBENEXGlobalPD.ModelArrayList.Item(J).Sensible
 
         Dim Outputs As New AirXDLL.Outputs
-        lOut = New AirXDLL.Calculate
+        Calculator = New AirXDLL.Calculate
         lErr = New List(Of ErrFlags)
-        lOut.CalculateOutputs(Inputs, Outputs, lErr, True)
+        Calculator.CalculateOutputs(Inputs, Outputs, lErr, True)
 
 
         glP.TELBENEXGlobalPD.ModelArrayList.Item(J).Preheater = Outputs.PreHeater
@@ -390,7 +390,7 @@ Partial Public Class ctrlDesignPointPerformance
         Dim cm As ctrlOutput
         Dim f As frmPopup
         Dim iKey As Integer
-        Dim CtrlDiagram As ctrlPOutput
+        Dim PurgeDiagram As ctrlPOutput
         Dim fpop As frmPopup
 
         ' The item's key is used directly as the index into ModelArrayList.
@@ -400,36 +400,36 @@ Partial Public Class ctrlDesignPointPerformance
 
         ' Purge units get the ctrlPOutput diagram; all other units get ctrlOutput.
         If m.Purge Then
-            Dim Winflag As Boolean
-            Winflag = False
+            Dim IsWinter As Boolean
+            IsWinter = False
             ' Only index 1 selects winter; any other selection, including none, gives the summer
             ' diagram.
             If grpDiagram.SelectedIndex = 1 Then
-                Winflag = True
+                IsWinter = True
             End If
-            CtrlDiagram = New ctrlPOutput(i, Winflag)
-            fpop = New frmPopup(CtrlDiagram)
+            PurgeDiagram = New ctrlPOutput(i, IsWinter)
+            fpop = New frmPopup(PurgeDiagram)
 
 
             ' The title shows the unit tag, or the 1-based position when the tag is empty. Index 2
             ' with no tag gives "Unit: 3".
             fpop.Text = "Summer Unit Process Diagram for Unit: " & CStr(IIf(Not m.UnitTag = "", m.UnitTag, i + 1)).ToString
-            If Winflag Then
+            If IsWinter Then
                 fpop.Text = "Winter Unit Process Diagram for Unit: " & CStr(IIf(Not m.UnitTag = "", m.UnitTag, i + 1)).ToString
             End If
             fpop.ShowDialog()
         Else
-            Dim Winflag As Boolean
-            Winflag = False
+            Dim IsWinter As Boolean
+            IsWinter = False
             If grpDiagram.SelectedIndex = 1 Then
-                Winflag = True
+                IsWinter = True
             End If
-            cm = New ctrlOutput(i, Winflag)
+            cm = New ctrlOutput(i, IsWinter)
             f = New frmPopup(cm)
 
 
             f.Text = "Summer Unit Process Diagram for Unit: " & CStr(IIf(Not m.UnitTag = "", m.UnitTag, i + 1)).ToString
-            If Winflag Then
+            If IsWinter Then
                 f.Text = "Winter Unit Process Diagram for Unit: " & CStr(IIf(Not m.UnitTag = "", m.UnitTag, i + 1)).ToString
             End If
             f.ShowDialog()

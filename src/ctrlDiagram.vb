@@ -407,7 +407,7 @@ Public Class ctrlDiagram
     Public Sub CalculateLeakage()
         Dim Calculator As AirXDLL.Calculate
         Dim AllErrors As List(Of AirXDLL.ErrFlags)
-        Dim InputClass As New AirXDLL.Inputs
+        Dim LeakInputs As New AirXDLL.Inputs
 
         ' Declare variables to retrieve from air core leakage function
         Dim ReturnPress As Double, SupplyPress As Double
@@ -416,54 +416,54 @@ Public Class ctrlDiagram
             Case 1
                 SupplyPress = P1
                 ReturnPress = P3
-                InputClass.SSPress = P1
-                InputClass.ESPress = P3
-                InputClass.SSPresT = "oa"
-                InputClass.ESPresT = "ra"
+                LeakInputs.SSPress = P1
+                LeakInputs.ESPress = P3
+                LeakInputs.SSPresT = "oa"
+                LeakInputs.ESPresT = "ra"
                 gbOAPlenumS = True
                 gbRAPlenumS = True
             Case 2
                 SupplyPress = P1
                 ReturnPress = P4
-                InputClass.SSPress = P1
-                InputClass.ESPress = P4
-                InputClass.SSPresT = "oa"
-                InputClass.ESPresT = "ea"
+                LeakInputs.SSPress = P1
+                LeakInputs.ESPress = P4
+                LeakInputs.SSPresT = "oa"
+                LeakInputs.ESPresT = "ea"
                 gbOAPlenumS = True
                 gbRAPlenumS = False
             Case 3
                 SupplyPress = P2
                 ReturnPress = P3
-                InputClass.SSPress = P2
-                InputClass.ESPress = P3
-                InputClass.SSPresT = "sa"
-                InputClass.ESPresT = "ra"
+                LeakInputs.SSPress = P2
+                LeakInputs.ESPress = P3
+                LeakInputs.SSPresT = "sa"
+                LeakInputs.ESPresT = "ra"
                 gbOAPlenumS = False
                 gbRAPlenumS = True
             Case 4
                 SupplyPress = P2
                 ReturnPress = P4
-                InputClass.SSPress = P2
-                InputClass.ESPress = P4
-                InputClass.SSPresT = "sa"
-                InputClass.ESPresT = "ea"
+                LeakInputs.SSPress = P2
+                LeakInputs.ESPress = P4
+                LeakInputs.SSPresT = "sa"
+                LeakInputs.ESPresT = "ea"
                 gbOAPlenumS = False
                 gbRAPlenumS = False
         End Select
-        InputClass.FreshFlow = gTempUnit.FreshSupplyFlow
-        InputClass.Wheels = gTempUnit.Wheels
-        InputClass.OutFlow = gTempUnit.ExhaustReturnFlow
-        InputClass.FanEff = gTempUnit.FanEfficiency
-        InputClass.Elevation = gloElevation
+        LeakInputs.FreshFlow = gTempUnit.FreshSupplyFlow
+        LeakInputs.Wheels = gTempUnit.Wheels
+        LeakInputs.OutFlow = gTempUnit.ExhaustReturnFlow
+        LeakInputs.FanEff = gTempUnit.FanEfficiency
+        LeakInputs.Elevation = gloElevation
         ' The leakage library reads its configuration from this folder under My Documents.
-        InputClass.ConfigFileLocation = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\MeldaLor ERC 5.0\"
-        InputClass.ModelID = gsLeakageModel
+        LeakInputs.ConfigFileLocation = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\MeldaLor ERC 5.0\"
+        LeakInputs.ModelID = gsLeakageModel
         Dim Return1 As New AirXDLL.Outputs
 
         Calculator = New AirXDLL.Calculate
         AllErrors = New List(Of AirXDLL.ErrFlags)
 
-        Calculator.CalculateLeakage(InputClass, Return1, AllErrors)
+        Calculator.CalculateLeakage(LeakInputs, Return1, AllErrors)
 
         gTempUnit.EATR = Return1.EATR
         gTempUnit.OACF = Return1.OACF

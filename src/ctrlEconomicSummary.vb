@@ -358,8 +358,8 @@ Public Class ctrlEconomicSummary
         Call AllEconomics()
 
 
-        Dim TotalRows As Integer = glP.TELBENEXGlobalPD.ModelArrayList.Count
-        For S = 0 To TotalRows - 1
+        Dim UnitCount As Integer = glP.TELBENEXGlobalPD.ModelArrayList.Count
+        For S = 0 To UnitCount - 1
 
             ' Grid row S holds unit S + 1, because unit numbers in LoadMe start at 1 and the
             ' arrays start at 0.
@@ -381,7 +381,7 @@ Public Class ctrlEconomicSummary
         Next S
 
         'Fill total row
-        dr = dtES.Rows(TotalRows + 1)
+        dr = dtES.Rows(UnitCount + 1)
         dr.Item("CoolgSaved") = (EnergyToDisplay(AXOutputs.CoolTot) / 1000).ToString("#,###")
         dr.Item("CoolingSSaved") = (AXOutputs.CoolCost).ToString("#,###")
         dr.Item("HeatgSaved") = (EnergyToDisplay(AXOutputs.HeatTot) / 1000).ToString("#,###")

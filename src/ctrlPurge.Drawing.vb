@@ -13,18 +13,18 @@ Partial Public Class ctrlPurge
             Exit Sub
         End If
 
-        globalR = radius
-        globalA = angle
+        lineRadius = radius
+        lineAngle = angle
         AngleSetFlag = radius > 0
         If m_BufferGraphics Is Nothing Then Exit Sub
 
         m_BufferGraphics.Clear(Color.Transparent)
         If AngleSetFlag Then
             Dim center As New Point(AngleDrawingRect.Left + AngleDrawingRect.Width \ 2, AngleDrawingRect.Top + AngleDrawingRect.Height \ 2)
-            ceterlineTop = New Point(center.X, center.Y - radius)
+            centerlineTop = New Point(center.X, center.Y - radius)
             centerlineBottom = New Point(center.X, center.Y + radius)
             Dim tip As New Point(center.X + CInt(radius * Math.Sin(angle)), center.Y - CInt(radius * Math.Cos(angle)))
-            m_BufferGraphics.DrawLine(Pens.Black, ceterlineTop, centerlineBottom)
+            m_BufferGraphics.DrawLine(Pens.Black, centerlineTop, centerlineBottom)
             Using p As New Pen(Color.Red, 2)
                 m_BufferGraphics.DrawLine(p, center, tip)
             End Using
@@ -37,7 +37,7 @@ Partial Public Class ctrlPurge
     ''' are drawn over it.
     ''' </summary>
     Private Sub PictureBox2_Paint(ByVal sender As Object, ByVal e As PaintEventArgs)
-        DrawAngleLine(globalR, globalA, e.Graphics)
+        DrawAngleLine(lineRadius, lineAngle, e.Graphics)
     End Sub
 
     ''' <summary>
@@ -54,7 +54,7 @@ Partial Public Class ctrlPurge
         m_BufferBitmap = New Bitmap(sz.Width, sz.Height)
         m_BufferGraphics = Graphics.FromImage(m_BufferBitmap)
         m_BufferGraphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
-        If AngleSetFlag Then DrawAngleLine(side \ 2, globalA, Nothing)
+        If AngleSetFlag Then DrawAngleLine(side \ 2, lineAngle, Nothing)
     End Sub
 
     Private Sub DisposeBuffer() Handles Me.Disposed

@@ -60,10 +60,10 @@ Partial Public Class ctrlPurge
     Dim AngleDrawingRect As System.Drawing.Rectangle
     Private m_BufferBitmap As Bitmap '  offscreen bitmap
     Private m_BufferGraphics As Graphics '  graphics for offscreen bitmap
-    Dim ceterlineTop As Point
+    Dim centerlineTop As Point
     Dim centerlineBottom As Point
     Dim AngleSetFlag As Boolean = False
-    Dim globalR As Integer, globalA As Double
+    Dim lineRadius As Integer, lineAngle As Double
     Private mAddUnit As Boolean
 
     Public Sub New(ByVal addUnit As Boolean)

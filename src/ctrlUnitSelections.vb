@@ -22,7 +22,7 @@ Public Class ctrlUnitSelections
     ''' These flow limits come from the selected model. MaxFlow and MinFlow hold them as
     ''' display-unit strings for the Leave clamps.
     ''' </summary>
-    Private mTempVal As TelbeNexGlobals.TempVals
+    Private mFlowLimits As TelbeNexGlobals.TempVals
     Private mfLoadingDefaults As Boolean
     Private MaxFlow As String = ""
     Private MinFlow As String = ""
@@ -101,9 +101,9 @@ Public Class ctrlUnitSelections
             End If
 
             Me.lblSugMinAirflow.Text = IIf(.Metric, "Suggested MIN Airflow, cu. m/h", "Suggested MIN Airflow, cfm").ToString
-            Me.txtMinSugAirflow.Text = VolumeFlowToDisplay(mTempVal.MinSuggestedFlow).ToString("0")
+            Me.txtMinSugAirflow.Text = VolumeFlowToDisplay(mFlowLimits.MinSuggestedFlow).ToString("0")
             Me.lblSugMaxAirflow.Text = IIf(.Metric, "Suggested MAX Airflow, cu. m/h", "Suggested MAX Airflow, cfm").ToString
-            Me.txtMaxSugAirflow.Text = VolumeFlowToDisplay(mTempVal.MaxSuggestedFlow).ToString("0")
+            Me.txtMaxSugAirflow.Text = VolumeFlowToDisplay(mFlowLimits.MaxSuggestedFlow).ToString("0")
             Me.lblSupplyRate.Text = IIf(.Metric, "Net Outdoor Airflow Rate, cu. m/h", "Net Outdoor Airflow Rate, cfm").ToString
             Me.txtUnitTag.Text = gTempUnit.UnitTag
             Me.txtFAFlow.Text = VolumeFlowToDisplay(gTempUnit.FreshSupplyFlow).ToString("0")
@@ -129,8 +129,8 @@ Public Class ctrlUnitSelections
             ' otherwise.
             Me.txtPressureDrop.Text = AXConversions.PressureToDisplay(Str(gTempUnit.MaxPressureDrop)).ToString((IIf(gloMetric, "0", "0.00")).ToString)
 
-            MinFlow = Str$(AXConversions.VolumeFlowToDisplay(mTempVal.MinFlow))
-            MaxFlow = Str$(AXConversions.VolumeFlowToDisplay(mTempVal.MaxFlow))
+            MinFlow = Str$(AXConversions.VolumeFlowToDisplay(mFlowLimits.MinFlow))
+            MaxFlow = Str$(AXConversions.VolumeFlowToDisplay(mFlowLimits.MaxFlow))
 
         End With
         gfLoading = False
@@ -282,7 +282,7 @@ Public Class ctrlUnitSelections
 
         'Sorts through models that meet selection criteria and adds to cboModels
 
-        Dim minenthalpyeffectiveness As Double
+        Dim RatedEff As Double
         Dim pressuredrop As Double
         Dim factor As Integer
         Dim dry_Fresh, dry_Exh As Double
@@ -371,10 +371,10 @@ Public Class ctrlUnitSelections
                                 fresh_AF = gTempUnit.FreshSCFM / factor
                                 exh_AF = gTempUnit.ExhaustSCFM / factor
                                 'The temp unit is not fully loaded at this point, so the fresh and exhaust flows are passed in manually
-                                minenthalpyeffectiveness = RatedEffectiveness(CurrentModel.TelbeNexModelID, fresh_AF, exh_AF)
+                                RatedEff = RatedEffectiveness(CurrentModel.TelbeNexModelID, fresh_AF, exh_AF)
                                 ' The target is stored as a percent and the rating as a fraction,
                                 ' so 70 compares as 0.70.
-                                If minenthalpyeffectiveness >= gTempUnit.MinEnthalpyEffectiveness / 100 Then ' success
+                                If RatedEff >= gTempUnit.MinEnthalpyEffectiveness / 100 Then ' success
                                     cboModels.Properties.Items.Add(New ListItem(CurrentModel.ID, CurrentModel.OEMModelName))
                                 End If
 
@@ -388,8 +388,8 @@ Public Class ctrlUnitSelections
                             exh_AF = gTempUnit.ExhaustSCFM / factor
 
                             'The temp unit is not fully loaded at this point, so the fresh and exhaust flows are passed in manually
-                            minenthalpyeffectiveness = RatedEffectiveness(CurrentModel.TelbeNexModelID, fresh_AF, exh_AF)
-                            If minenthalpyeffectiveness >= gTempUnit.MinEnthalpyEffectiveness / 100 Then ' success
+                            RatedEff = RatedEffectiveness(CurrentModel.TelbeNexModelID, fresh_AF, exh_AF)
+                            If RatedEff >= gTempUnit.MinEnthalpyEffectiveness / 100 Then ' success
                                 cboModels.Properties.Items.Add(New ListItem(CurrentModel.ID, CurrentModel.OEMModelName))
                             End If
 
@@ -450,8 +450,8 @@ Public Class ctrlUnitSelections
                                 pressuredrop = GlobalFunctions.PressureDrop(CurrentModel.TelbeNexModelID, dry_Fresh, dry_Exh)
                                 fresh_AF = gTempUnit.FreshSCFM / factor
                                 exh_AF = gTempUnit.ExhaustSCFM / factor
-                                minenthalpyeffectiveness = RatedEffectiveness(CurrentModel.TelbeNexModelID, fresh_AF, exh_AF)
-                                If minenthalpyeffectiveness >= gTempUnit.MinEnthalpyEffectiveness / 100 And pressuredrop <> 0 And pressuredrop <= gTempUnit.MaxPressureDrop Then 'success 
+                                RatedEff = RatedEffectiveness(CurrentModel.TelbeNexModelID, fresh_AF, exh_AF)
+                                If RatedEff >= gTempUnit.MinEnthalpyEffectiveness / 100 And pressuredrop <> 0 And pressuredrop <= gTempUnit.MaxPressureDrop Then 'success 
                                     cboModels.Properties.Items.Add(New ListItem(CurrentModel.ID, CurrentModel.OEMModelName))
                                 End If
                             End If
@@ -464,8 +464,8 @@ Public Class ctrlUnitSelections
                             pressuredrop = GlobalFunctions.PressureDrop(CurrentModel.TelbeNexModelID, gTempUnit.FreshSupplyFlow, gTempUnit.ExhaustReturnFlow)
                             fresh_AF = gTempUnit.FreshSCFM / factor
                             exh_AF = gTempUnit.ExhaustSCFM / factor
-                            minenthalpyeffectiveness = RatedEffectiveness(CurrentModel.TelbeNexModelID, fresh_AF, exh_AF)
-                            If minenthalpyeffectiveness >= gTempUnit.MinEnthalpyEffectiveness / 100 And pressuredrop <> 0 And pressuredrop <= gTempUnit.MaxPressureDrop Then 'success 
+                            RatedEff = RatedEffectiveness(CurrentModel.TelbeNexModelID, fresh_AF, exh_AF)
+                            If RatedEff >= gTempUnit.MinEnthalpyEffectiveness / 100 And pressuredrop <> 0 And pressuredrop <= gTempUnit.MaxPressureDrop Then 'success 
                                 cboModels.Properties.Items.Add(New ListItem(CurrentModel.ID, CurrentModel.OEMModelName))
                             End If
 
@@ -600,7 +600,7 @@ Public Class ctrlUnitSelections
                     End Select
             End Select
         End With
-        Dim dicStandardLeakDA As New AirXDLL.Inputs
+        Dim LeakInputs As New AirXDLL.Inputs
 
         ' Each setup chooses which plenum pressures feed the supply and exhaust side inputs, and
         ' which stream tag each is measured at.
@@ -609,56 +609,56 @@ Public Class ctrlUnitSelections
                 rafactor_fresh = SupplyPlenumPress
                 raFactor_Exh = ExhaustPlenumPress
                 'We simulate that we measure in the lab:
-                dicStandardLeakDA.SSPress = SupplyPlenumPress
-                dicStandardLeakDA.ESPress = ExhaustPlenumPress
-                dicStandardLeakDA.SSPresT = "oa"
-                dicStandardLeakDA.ESPresT = "ra"
+                LeakInputs.SSPress = SupplyPlenumPress
+                LeakInputs.ESPress = ExhaustPlenumPress
+                LeakInputs.SSPresT = "oa"
+                LeakInputs.ESPresT = "ra"
 
 
             Case 2
                 rafactor_fresh = SupplyPlenumPress
                 raFactor_Exh = SBExhPress
-                dicStandardLeakDA.SSPress = SupplyPlenumPress
-                dicStandardLeakDA.ESPress = SBExhPress
-                dicStandardLeakDA.SSPresT = "oa"
-                dicStandardLeakDA.ESPresT = "ea"
+                LeakInputs.SSPress = SupplyPlenumPress
+                LeakInputs.ESPress = SBExhPress
+                LeakInputs.SSPresT = "oa"
+                LeakInputs.ESPresT = "ea"
 
 
             Case 3
                 rafactor_fresh = RAPlenumPress
                 raFactor_Exh = ExhaustPlenumPress
-                dicStandardLeakDA.SSPress = RAPlenumPress
-                dicStandardLeakDA.ESPress = ExhaustPlenumPress
-                dicStandardLeakDA.SSPresT = "sa"
-                dicStandardLeakDA.ESPresT = "ra"
+                LeakInputs.SSPress = RAPlenumPress
+                LeakInputs.ESPress = ExhaustPlenumPress
+                LeakInputs.SSPresT = "sa"
+                LeakInputs.ESPresT = "ra"
 
             Case 4
                 rafactor_fresh = RAPlenumPress
                 raFactor_Exh = SBExhPress
-                dicStandardLeakDA.SSPress = RAPlenumPress
-                dicStandardLeakDA.ESPress = SBExhPress
-                dicStandardLeakDA.SSPresT = "sa"
-                dicStandardLeakDA.ESPresT = "ea"
+                LeakInputs.SSPress = RAPlenumPress
+                LeakInputs.ESPress = SBExhPress
+                LeakInputs.SSPresT = "sa"
+                LeakInputs.ESPresT = "ea"
 
         End Select
         'Fill in Material Balance Inputs
-        dicStandardLeakDA.FreshFlow = gTempUnit.FreshSupplyFlow
-        dicStandardLeakDA.Wheels = gTempUnit.Wheels
-        dicStandardLeakDA.OutFlow = gTempUnit.ExhaustReturnFlow
-        dicStandardLeakDA.FanEff = gTempUnit.FanEfficiency
+        LeakInputs.FreshFlow = gTempUnit.FreshSupplyFlow
+        LeakInputs.Wheels = gTempUnit.Wheels
+        LeakInputs.OutFlow = gTempUnit.ExhaustReturnFlow
+        LeakInputs.FanEff = gTempUnit.FanEfficiency
 
         ' The leakage module reads its configuration file from a folder under the user's Documents
         ' folder.
-        dicStandardLeakDA.ConfigFileLocation = System.Environment.GetFolderPath _
+        LeakInputs.ConfigFileLocation = System.Environment.GetFolderPath _
     (System.Environment.SpecialFolder.MyDocuments) & "\MeldaLor ERC 5.0\" 'set up path for configuration file
-        dicStandardLeakDA.ModelID = gsLeakageModel
+        LeakInputs.ModelID = gsLeakageModel
         Dim MBOutputs As New AirXDLL.Outputs()
 
-        Dim anewcalcmodule As New AirXDLL.Calculate
+        Dim Calculator As New AirXDLL.Calculate
         Dim ErrSum As New List(Of AirXDLL.ErrFlags)
 
         'Run Material Balance
-        anewcalcmodule.CalculateLeakage(dicStandardLeakDA, MBOutputs, ErrSum)
+        Calculator.CalculateLeakage(LeakInputs, MBOutputs, ErrSum)
 
 
         ' Update current measured value with result of Material Balance Code
@@ -985,15 +985,15 @@ Public Class ctrlUnitSelections
         gloChkSensible = chkSensible.Checked
         If gloExpandedVersion Then
             If chkSensible.Checked = False Then
-                For Each copyModel As TELBENEXData.clsUnit In (gProjectData.TELBENEXGlobalPD.ModelArrayList)
-                    copyModel.Sensible = False
+                For Each ProjectUnit As TELBENEXData.clsUnit In (gProjectData.TELBENEXGlobalPD.ModelArrayList)
+                    ProjectUnit.Sensible = False
                 Next
                 gfLoading = True
                 RefreshBinding()
                 gfLoading = False
             Else
-                For Each copyModel As TELBENEXData.clsUnit In (gProjectData.TELBENEXGlobalPD.ModelArrayList)
-                    copyModel.Sensible = True
+                For Each ProjectUnit As TELBENEXData.clsUnit In (gProjectData.TELBENEXGlobalPD.ModelArrayList)
+                    ProjectUnit.Sensible = True
                 Next
                 gfLoading = True
                 RefreshBinding()
@@ -1457,7 +1457,7 @@ Public Class ctrlUnitSelections
 
     Private Sub txtMaxSugAirflow_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMaxSugAirflow.EditValueChanged
         If Not gfLoading Then
-            mTempVal.MaxSuggestedFlow = DisplayToVolumeFlow(CStr(Val(Me.txtMaxSugAirflow.Text)))
+            mFlowLimits.MaxSuggestedFlow = DisplayToVolumeFlow(CStr(Val(Me.txtMaxSugAirflow.Text)))
         End If
     End Sub
     Private Sub cboModels_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboModels.SelectedIndexChanged
@@ -1530,37 +1530,37 @@ Public Class ctrlUnitSelections
                 ' With custom models, the OEM MinCFM and MaxCFM serve as both the suggested limits
                 ' and the hard limits.
                 If gloCustomModels Then
-                    mTempVal.MinSuggestedFlow = CurrentModel.MinCFM
-                    mTempVal.MaxSuggestedFlow = CurrentModel.MaxCFM
-                    mTempVal.MinFlow = CurrentModel.MinCFM
-                    mTempVal.MaxFlow = CurrentModel.MaxCFM
+                    mFlowLimits.MinSuggestedFlow = CurrentModel.MinCFM
+                    mFlowLimits.MaxSuggestedFlow = CurrentModel.MaxCFM
+                    mFlowLimits.MinFlow = CurrentModel.MinCFM
+                    mFlowLimits.MaxFlow = CurrentModel.MaxCFM
                 Else
                     ' Names containing "(2W)" get doubled limits from the per-wheel model data, so
                     ' a MAXSUGGFLOW of 2000 gives 4000.
                     If Me.cboModels.Text.Contains("(2W)") Then
-                        mTempVal.MinSuggestedFlow = 2 * CurrentAirXModel.ModelData.MINSUGGFLOW
-                        mTempVal.MaxSuggestedFlow = 2 * CurrentAirXModel.ModelData.MAXSUGGFLOW
-                        mTempVal.MinFlow = 2 * CurrentAirXModel.ModelData.MINFLOW
-                        mTempVal.MaxFlow = 2 * CurrentAirXModel.ModelData.MAXFLOW
+                        mFlowLimits.MinSuggestedFlow = 2 * CurrentAirXModel.ModelData.MINSUGGFLOW
+                        mFlowLimits.MaxSuggestedFlow = 2 * CurrentAirXModel.ModelData.MAXSUGGFLOW
+                        mFlowLimits.MinFlow = 2 * CurrentAirXModel.ModelData.MINFLOW
+                        mFlowLimits.MaxFlow = 2 * CurrentAirXModel.ModelData.MAXFLOW
                     Else
-                        mTempVal.MinSuggestedFlow = CurrentAirXModel.ModelData.MINSUGGFLOW
-                        mTempVal.MaxSuggestedFlow = CurrentAirXModel.ModelData.MAXSUGGFLOW
-                        mTempVal.MinFlow = CurrentAirXModel.ModelData.MINFLOW
-                        mTempVal.MaxFlow = CurrentAirXModel.ModelData.MAXFLOW
+                        mFlowLimits.MinSuggestedFlow = CurrentAirXModel.ModelData.MINSUGGFLOW
+                        mFlowLimits.MaxSuggestedFlow = CurrentAirXModel.ModelData.MAXSUGGFLOW
+                        mFlowLimits.MinFlow = CurrentAirXModel.ModelData.MINFLOW
+                        mFlowLimits.MaxFlow = CurrentAirXModel.ModelData.MAXFLOW
                     End If
                 End If
 
-                Me.txtMinSugAirflow.Text = AXConversions.VolumeFlowToDisplay(mTempVal.MinSuggestedFlow).ToString("0")
-                Me.txtMaxSugAirflow.Text = AXConversions.VolumeFlowToDisplay(mTempVal.MaxSuggestedFlow).ToString("0")
+                Me.txtMinSugAirflow.Text = AXConversions.VolumeFlowToDisplay(mFlowLimits.MinSuggestedFlow).ToString("0")
+                Me.txtMaxSugAirflow.Text = AXConversions.VolumeFlowToDisplay(mFlowLimits.MaxSuggestedFlow).ToString("0")
                 ' Str$ and Val both use a period as the decimal sign, so these strings read back
                 ' the same under any regional setting.
-                MinFlow = Str$(AXConversions.VolumeFlowToDisplay(mTempVal.MinFlow))
-                MaxFlow = Str$(AXConversions.VolumeFlowToDisplay(mTempVal.MaxFlow))
+                MinFlow = Str$(AXConversions.VolumeFlowToDisplay(mFlowLimits.MinFlow))
+                MaxFlow = Str$(AXConversions.VolumeFlowToDisplay(mFlowLimits.MaxFlow))
 
                 ' When gfLoading is False these assignments fire the flow handlers. Those handlers
                 ' replace the MaxCFM flows set above with the suggested maximum.
-                Me.txtFAFlow.Text = AXConversions.VolumeFlowToDisplay(mTempVal.MaxSuggestedFlow).ToString("0")
-                Me.txtExhAF.Text = AXConversions.VolumeFlowToDisplay(mTempVal.MaxSuggestedFlow).ToString("0")
+                Me.txtFAFlow.Text = AXConversions.VolumeFlowToDisplay(mFlowLimits.MaxSuggestedFlow).ToString("0")
+                Me.txtExhAF.Text = AXConversions.VolumeFlowToDisplay(mFlowLimits.MaxSuggestedFlow).ToString("0")
 
             End If
         End If

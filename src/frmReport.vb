@@ -14,8 +14,8 @@ Public Class frmReport
 
         ' Add any initialization after the InitializeComponent() call.
 
-        For Each butt As Control In DirectCast(ControlToAdd, TelbeNexBaseForm).CloseButtons
-            AddHandler CType(butt, DevExpress.XtraEditors.SimpleButton).Click, AddressOf CloseMe
+        For Each CloseButton As Control In DirectCast(ControlToAdd, TelbeNexBaseForm).CloseButtons
+            AddHandler CType(CloseButton, DevExpress.XtraEditors.SimpleButton).Click, AddressOf CloseMe
         Next
 
     End Sub
