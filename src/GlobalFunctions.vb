@@ -398,7 +398,7 @@ Public Class GlobalFunctions
         Dim fPopup As frmPopup
         Dim mUnit As TELBENEXData.clsUnit
 
-        mUnit = DirectCast(gProjectData.TELBENEXGlobalPD.ModelArrayList.Item(J), TELBENEXData.clsUnit)
+        mUnit = gProjectData.TELBENEXGlobalPD.ModelArrayList.Item(J)
 
         ' Purge units render with ctrlPOutput, others with ctrlOutput. Both paths show, refresh,
         ' capture and then close the popup.

@@ -25,7 +25,7 @@ Public Class OutputFunctions
 		Dim proj As TELBENEXData.TELBENEXProjects.TELBENEXProject = TelbeNexGlobals.gProjectData
 
 		Dim N As Integer
-		N = CType(proj.TELBENEXGlobalPD.ModelArrayList, List(Of TELBENEXData.clsUnit)).Count
+		N = proj.TELBENEXGlobalPD.ModelArrayList.Count
 		' ReDim(N) gives indexes 0..N, but only 0..N-1 are filled, one per unit in
 		' ModelArrayList.
 		ReDim AXOutputs.SAF(N)
@@ -61,7 +61,7 @@ Public Class OutputFunctions
 		' CALCULATE THE SCFM IN EACH CWAH
 		Dim u As New clsUnit
 		For I = 0 To N - 1
-			u = CType(proj.TELBENEXGlobalPD.ModelArrayList, List(Of TELBENEXData.clsUnit)).Item(I)
+			u = proj.TELBENEXGlobalPD.ModelArrayList.Item(I)
 			' Recovery and fan cost factors are per-unit sums across all months, so they are
 			' cleared once here before the month loop.
 			AXOutputs.RecFactorC(I) = 0
@@ -556,7 +556,7 @@ Public Class OutputFunctions
 			DmdSav = dc.SummerDemandCost * 4.5 * SCFMSA(I) * MaxCapFac
 			ModuleData.AXOutputs.RecCostC(I) = 4.5 * SCFMSA(I) * ModuleData.AXOutputs.Factor * ModuleData.AXOutputs.RecFactorC(I) + DmdSav
 			ModuleData.AXOutputs.RecCostH(I) = 4.5 * SCFMSA(I) * ModuleData.AXOutputs.Factor * ModuleData.AXOutputs.RecFactorH(I)
-			u = CType(proj.TELBENEXGlobalPD.ModelArrayList, List(Of TELBENEXData.clsUnit)).Item(I)
+			u = proj.TELBENEXGlobalPD.ModelArrayList.Item(I)
 			' Fan cost combines energy (Factor × ElecUnits·hours) and summer demand (one
 			' charge per month the fan ran).
 			ModuleData.AXOutputs.FanCost(I) = u.FanPower * (ModuleData.AXOutputs.Factor * ModuleData.AXOutputs.FanFactor(I) + FanCapFac * proj.TELBENEXDesignConditions.SummerDemandCost)

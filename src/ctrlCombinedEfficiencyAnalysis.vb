@@ -97,7 +97,7 @@ Public Class ctrlCombinedEfficiencyAnalysis
         With TelbeNexGlobals.gProjectData
             ' Print All is enabled only when at least one unit exists and every unit has EERDone.
             ' An empty list leaves it disabled.
-            cmdPrintAll.Enabled = IIf(.TELBENEXGlobalPD.ModelArrayList.Count > 0, True, False)
+            cmdPrintAll.Enabled = .TELBENEXGlobalPD.ModelArrayList.Count > 0
             For Each mymodel As TELBENEXData.clsUnit In .TELBENEXGlobalPD.ModelArrayList
                 If mymodel.EERDone = False Then
                     cmdPrintAll.Enabled = False

@@ -413,9 +413,9 @@ Partial Public Class ctrlDesignPointPerformance
 
             ' The title shows the unit tag, or the 1-based position when the tag is empty. Index 2
             ' with no tag gives "Unit: 3".
-            fpop.Text = "Summer Unit Process Diagram for Unit: " & CStr(IIf(Not m.UnitTag = "", m.UnitTag, i + 1)).ToString
+            fpop.Text = "Summer Unit Process Diagram for Unit: " & CStr(IIf(Not m.UnitTag = "", m.UnitTag, i + 1))
             If IsWinter Then
-                fpop.Text = "Winter Unit Process Diagram for Unit: " & CStr(IIf(Not m.UnitTag = "", m.UnitTag, i + 1)).ToString
+                fpop.Text = "Winter Unit Process Diagram for Unit: " & CStr(IIf(Not m.UnitTag = "", m.UnitTag, i + 1))
             End If
             fpop.ShowDialog()
         Else
@@ -428,9 +428,9 @@ Partial Public Class ctrlDesignPointPerformance
             f = New frmPopup(cm)
 
 
-            f.Text = "Summer Unit Process Diagram for Unit: " & CStr(IIf(Not m.UnitTag = "", m.UnitTag, i + 1)).ToString
+            f.Text = "Summer Unit Process Diagram for Unit: " & CStr(IIf(Not m.UnitTag = "", m.UnitTag, i + 1))
             If IsWinter Then
-                f.Text = "Winter Unit Process Diagram for Unit: " & CStr(IIf(Not m.UnitTag = "", m.UnitTag, i + 1)).ToString
+                f.Text = "Winter Unit Process Diagram for Unit: " & CStr(IIf(Not m.UnitTag = "", m.UnitTag, i + 1))
             End If
             f.ShowDialog()
         End If

@@ -31,11 +31,11 @@ Partial Public Class ctrlDesignPointPerformance
         Dim RedHTGLoad As Double
 
         ' An empty unit list gives only the summary rows, with all totals at zero.
-        For m As Integer = 0 To CType(glP.TELBENEXGlobalPD.ModelArrayList, List(Of TELBENEXData.clsUnit)).Count - 1
+        For m As Integer = 0 To glP.TELBENEXGlobalPD.ModelArrayList.Count - 1
             ' Must run for unit m before any AXOutputs value at index m is read below; keep this
             ' call ahead of the row-building steps.
             Call SingleDesign(m)
-            AU = CType(glP.TELBENEXGlobalPD.ModelArrayList, List(Of TELBENEXData.clsUnit))(m)
+            AU = glP.TELBENEXGlobalPD.ModelArrayList(m)
 
             dr = dt.NewRow
             dr("ModelUnit") = String.Format("{0}{1}", AU.OEMmodelName, IIf(AU.Sensible, " (S)", ""))

@@ -45,7 +45,7 @@ Public Class ctrlHPCost
         ' 10.239 displays as 3.000.
         txtHPEER.Text = (DesignCond.HeatingEER / 3.413).ToString("0.000")
 
-        txtHPCost.Text = CStr(DesignCond.WinterElecCost.ToString("0.000"))
+        txtHPCost.Text = DesignCond.WinterElecCost.ToString("0.000")
         mfDisplaying = False
         DesignCond = Nothing
 

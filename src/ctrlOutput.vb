@@ -23,7 +23,7 @@ Public Class ctrlOutput
         Me.lblSIMetricUnits.Text = IIf(gloMetric, "Pressure is in Pa    Flow is in cu. m/h   Temperature is in C", "Pressure is in in. wc   Flow is in cfm   Temperature is in F").ToString
         ' Index is a zero-based position in ModelArrayList, so it must be in range when the
         ' control binds; u is held so Load can read it after this call.
-        u = CType(gProjectData.TELBENEXGlobalPD.ModelArrayList, System.Collections.Generic.List(Of TELBENEXData.clsUnit)).Item(Me.Index)
+        u = gProjectData.TELBENEXGlobalPD.ModelArrayList.Item(Me.Index)
         If IsWinter Then
             With Me
                 ' " (S)" is appended only when the unit is Sensible.

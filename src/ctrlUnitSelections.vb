@@ -504,7 +504,7 @@ Public Class ctrlUnitSelections
             Select Case e.Column.Name
                 Case "colUnitNo"
                     ' Numbering follows the list position, not the order of rows on screen.
-                    e.DisplayText = (CInt(e.ListSourceRowIndex + 1).ToString)
+                    e.DisplayText = (e.ListSourceRowIndex + 1).ToString
                 Case "colModel"
                     ' Sensible is a hidden column, but its value is still readable by field name.
                     ' It adds " (S)" to the model name.
@@ -1240,7 +1240,7 @@ Public Class ctrlUnitSelections
 
             ' Any change to the target invalidates the filtered list, so Add is disabled until it
             ' is listed again.
-            gTempUnit.MinEnthalpyEffectiveness = CDbl(Val(Me.txtEffectiveness.Text))
+            gTempUnit.MinEnthalpyEffectiveness = Val(Me.txtEffectiveness.Text)
             Me.cboModels.Properties.Items.Clear()
             Me.btnAddUnits.Enabled = False
         End If
@@ -1261,13 +1261,13 @@ Public Class ctrlUnitSelections
     Private Sub txtEffectiveness_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEffectiveness.Leave
         ' The value is clamped to 0 to 100, so 120 becomes 100.
         If Val(Me.txtEffectiveness.Text) > 100 Then
-            Me.txtEffectiveness.Text = CStr(100)
+            Me.txtEffectiveness.Text = "100"
             DevExpress.XtraEditors.XtraMessageBox.Show("Minimum enthalpy effectiveness was not between 0% and 100%!" & vbCrLf _
             & "It has been changed to the closest allowed value." & vbCrLf & "Please check your data.", _
             " Warning", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Me.txtEffectiveness.Focus()
         ElseIf Val(Me.txtEffectiveness.Text) < 0 Then
-            Me.txtEffectiveness.Text = CStr(0)
+            Me.txtEffectiveness.Text = "0"
             DevExpress.XtraEditors.XtraMessageBox.Show("Minimum enthalpy effectiveness was not between 0% and 100%!" & vbCrLf _
             & "It has been changed to the closest allowed value." & vbCrLf & "Please check your data.", _
             " Warning", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -1409,7 +1409,7 @@ Public Class ctrlUnitSelections
         If Not gloBedeSpecial Then
             ' The value is clamped to 20 to 90 unless gloBedeSpecial is set, so 95 becomes 90.
             If Val(Me.txtFanEff.Text) > 90 Then
-                Me.txtFanEff.Text = CStr(90)
+                Me.txtFanEff.Text = "90"
                 msg = "Fan efficiency was not between 20% and 90%!"
                 msg += vbCrLf & "It has been changed to the closest allowed value."
                 msg += vbCrLf & "Please check your data."
@@ -1417,7 +1417,7 @@ Public Class ctrlUnitSelections
                 DevExpress.XtraEditors.XtraMessageBox.Show(msg, title, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Me.txtFanEff.Focus()
             ElseIf Val(Me.txtFanEff.Text) < 20 Then
-                Me.txtFanEff.Text = CStr(20)
+                Me.txtFanEff.Text = "20"
                 msg = "Fan efficiency was not between 20% and 90%!"
                 msg += vbCrLf & "It has been changed to the closest allowed value."
                 msg += vbCrLf & "Please check your data."
@@ -1432,7 +1432,7 @@ Public Class ctrlUnitSelections
         If Not gfLoading Then
             ' Metric input is in Pa and stored in in. wc, so 249 Pa gives 1.0 and 125 gives about
             ' 0.50.
-            gTempUnit.MaxPressureDrop = IIf(gloMetric, CDbl(Val(Me.txtPressureDrop.Text) / 249), CDbl(Val(Me.txtPressureDrop.Text)))
+            gTempUnit.MaxPressureDrop = IIf(gloMetric, Val(Me.txtPressureDrop.Text) / 249, Val(Me.txtPressureDrop.Text))
             Me.cboModels.Properties.Items.Clear()
             Me.btnAddUnits.Enabled = False
         End If
