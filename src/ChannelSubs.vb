@@ -53,9 +53,6 @@ Public Class ChannelSubs
             ModuleData.MyLoadedOEMModelsCollection. _
                 OEMModel(TelbeNexGlobals.gTempUnit.OEMmodel)
 
-        Dim CM As TELBENEXModels.Model
-        CM = ModuleData.MyLoadedModelsCollection.Model(TelbeNexGlobals.gTempUnit.Cassette)
-
         Dim ModelData As TELBENEXModels.ModelData
         Dim msg, title As String
 

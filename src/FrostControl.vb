@@ -19,7 +19,6 @@ Public Class FrostControl
         Dim S1, Z, tfr, Wiz, Wos, Alpha1, Beta1 As Double
         Dim Qs, Qr As Double
         Dim message, title As String
-        Dim Flags As Integer
         A = 5.5125
         B = 0.27174
         C = 0.007332
@@ -50,7 +49,6 @@ Public Class FrostControl
                 message = message & vbNewLine & "You may enter values manually, however, this will"
                 message = message & vbNewLine & "result in excessive energy use and reduced savings."
                 title = "Estimate of Preheater Parameters"
-                Flags = MsgBoxStyle.OKOnly
                 DevExpress.XtraEditors.XtraMessageBox.Show(message, title, MessageBoxButtons.OK, MessageBoxIcon.None)
                 Capacity = 0.0
                 Tfrost = gProjectData.TELBENEXDesignConditions.WinterDBOutdoor

@@ -37,7 +37,6 @@ Public Class GlobalFunctions
             ' Have to use values from DDP document
             Dim winterLatent As Double = 3.028571428571429
             Dim winterSens As Double = 4.8
-            Dim winterTotal As Double = winterLatent + winterSens
             'winter rated effectiveness
             Try
                 ' Winter rated effectiveness weights latent and sensible 3.0286 to 4.8, about 39%
@@ -725,7 +724,6 @@ Public Class GlobalFunctions
             Return False
         Else
             Dim strLogoFile As String = String.Format("{0}\Logo_{1}.bmp", String.Concat(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "\MeldaLor ERC 5.0"), MyLoadedCustomer.TELBENEXCompanyRegCode)
-            Dim strLogoFile2 As String = String.Format("{0}\Logo.bmp", String.Concat(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "\MeldaLor ERC 5.0"))
             Dim fi As FileInfo = New FileInfo(strLogoFile)
             ' The logo is downloaded only when no file for this reg code exists. The URL uses the
             ' customer name with spaces removed.

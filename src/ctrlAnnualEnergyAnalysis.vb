@@ -173,7 +173,6 @@ Public Class ctrlAnnualEnergyAnalysis
     Private Sub cboUnit1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboUnit1.SelectedIndexChanged
         Dim index As Integer
 
-        Dim d As TelbeNexProjects.DesignConditions = glP.TELBENEXDesignConditions
         ' This is turned back on only at the end of a successful CalculateEnergy.
         cmdPrint.Enabled = False
 
@@ -197,7 +196,6 @@ Public Class ctrlAnnualEnergyAnalysis
 
             LoadTableValues()
         End If
-        d = Nothing
     End Sub
 
     Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click

@@ -6,11 +6,9 @@ Partial Public Class ctrlDesignPointPerformance
     Private Sub cmdCalcdes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCalcdes.Click
 
 
-        Dim RH As TELBENEXData.clsUnit = New TELBENEXData.clsUnit
         Dim j As Integer
         Dim TotPrh As Double
         Dim Unit As Integer
-        Dim outtext As String
 
         ' The flag is set before any validation, so it stays set even when the routine exits early
         ' on an empty selection or a condensation error.
@@ -137,25 +135,6 @@ Partial Public Class ctrlDesignPointPerformance
             ' The list item key is used directly as an index into the model list, so it must match
             ' the unit's position there.
             With glP.TELBENEXGlobalPD.ModelArrayList(Unit)
-                outtext = "   HEATING NET EFFECTIVENESSES"
-                ' "0#.00" forces at least two integer digits, so 5.2 % shows as "05.20 %".
-                outtext = outtext & vbCrLf & vbCrLf & " Sensible:  " & (100 * .Eswn).ToString("0#.00") & " %"
-                outtext = outtext & vbCrLf & "   Latent:  " & (100 * .Elwn).ToString("0#.00") & " %"
-                outtext = outtext & vbCrLf & "    Total:  " & (100 * .Etwn).ToString("0#.00") & " %"
-                outtext = outtext & vbCrLf & vbCrLf & "   HEATING MEASURED EFFECTIVENESSES"
-
-                outtext = outtext & vbCrLf & vbCrLf & " Sensible:  " & (100 * .Eswm).ToString("0#.00") & " %"
-                outtext = outtext & vbCrLf & "   Latent:  " & (100 * .Elwm).ToString("0#.00") & " %"
-                outtext = outtext & vbCrLf & "    Total:  " & (100 * .Etwm).ToString("0#.00") & " %"
-                outtext = outtext & vbCrLf & vbCrLf & "   COOLING NET EFFECTIVENESSES"
-                outtext = outtext & vbCrLf & vbCrLf & " Sensible:  " & (100 * .Essn).ToString("0#.00") & " %"
-                outtext = outtext & vbCrLf & "   Latent:  " & (100 * .Elsn).ToString("0#.00") & " %"
-                outtext = outtext & vbCrLf & "    Total:  " & (100 * .Etsn).ToString("0#.00") & " %"
-                outtext = outtext & vbCrLf & vbCrLf & "   COOLING MEASURED EFFECTIVENESSES"
-                outtext = outtext & vbCrLf & vbCrLf & " Sensible:  " & (100 * .Essm).ToString("0#.00") & " %"
-                outtext = outtext & vbCrLf & "   Latent:  " & (100 * .Elsm).ToString("0#.00") & " %"
-                outtext = outtext & vbCrLf & "    Total:  " & (100 * .Etsm).ToString("0#.00") & " %"
-
                 ' A zero effectiveness is shown as "n/a" rather than "0.0".
                 txtMeasEffSum.Text = IIf(.Etsm <> 0, (100 * .Etsm).ToString("0.0"), "n/a").ToString
                 txtNetEffSum.Text = IIf(.Etsn <> 0, (100 * .Etsn).ToString("0.0"), "n/a").ToString
@@ -173,9 +152,6 @@ Partial Public Class ctrlDesignPointPerformance
                     txtNetEffWin.Text = IIf(.Eswn <> 0, (100 * .Eswn).ToString("0.0"), "n/a").ToString
                 End If
             End With
-
-            'Gets the unit from the project's global model array list
-            RH = glP.TELBENEXGlobalPD.ModelArrayList(Unit)
 
             txtDbsups.Text = TemperatureToDisplay(gDbsupsNet).ToString("#0.00")
             txtDbsupw.Text = TemperatureToDisplay(gDbsupwNet).ToString("#0.00")

@@ -18,7 +18,6 @@ Partial Public Class ctrlDesignPointPerformance
         Dim iLoop As Integer
 
         Dim listOfRecovered() As Double
-        Dim dr As TELBENEXData.TELBENEXProjects.DesignConditions
 
         iCount = glP.TELBENEXGlobalPD.ModelArrayList.Count
         ' ReDim takes the upper bound, so each array gets Count + 1 slots (indices 0 to Count).
@@ -84,7 +83,6 @@ Partial Public Class ctrlDesignPointPerformance
         ' One Inputs object is reused for all units. Every field set here is reassigned on each
         ' pass, so only fields not set in the loop carry over between units.
         Inputs = New AirXDLL.Inputs
-        dr = glP.TELBENEXDesignConditions
         ' With an empty model list the loop does not run. All totals stay zero and each array has
         ' one zero slot.
         For iLoop = 0 To glP.TELBENEXGlobalPD.ModelArrayList.Count - 1
@@ -245,8 +243,6 @@ Partial Public Class ctrlDesignPointPerformance
         ' give 135.
         gHTGSav = System.Math.Abs(gRECwin) + AXOutputs.Preheat
 
-        dr = Nothing
-
 
     End Sub
     ''' <summary>
@@ -323,7 +319,6 @@ Partial Public Class ctrlDesignPointPerformance
         AXOutputs.TwbEstw = Outputs.TwbEstw
         gWbsupwNet = Outputs.WBsupwNet
         gRhsupwNet = Outputs.RHsupwNet
-        gWbsupwNet = Outputs.WBsupwNet
 
         ' These overwrite the project totals with one unit's values, replacing any all-units sums.
         gOASsum = Outputs.OASensSum
@@ -389,13 +384,11 @@ Partial Public Class ctrlDesignPointPerformance
         Dim m As TELBENEXData.clsUnit
         Dim cm As ctrlOutput
         Dim f As frmPopup
-        Dim iKey As Integer
         Dim PurgeDiagram As ctrlPOutput
         Dim fpop As frmPopup
 
         ' The item's key is used directly as the index into ModelArrayList.
-        iKey = DirectCast(cboUnit2.SelectedItem, ListItem).key
-        i = iKey
+        i = DirectCast(cboUnit2.SelectedItem, ListItem).key
         m = gProjectData.TELBENEXGlobalPD.ModelArrayList(i)
 
         ' Purge units get the ctrlPOutput diagram; all other units get ctrlOutput.

@@ -26,8 +26,6 @@ Public Class ctrlFuelCost
     End Sub
 
     Private Sub ctrlFuelCost_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.VisibleChanged
-        Dim teststop As Boolean = Visible
-
     End Sub
 
     Private Sub DisplayProjectData()

@@ -30,9 +30,6 @@ Public Class ctrlHPCost
 
 
     Private Sub ctrlHPCost_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
-        Dim fVisible As Boolean
-
-        fVisible = Me.Visible
     End Sub
     Private Sub DisplayProjectData()
         Dim DesignCond As TELBENEXData.TELBENEXProjects.DesignConditions

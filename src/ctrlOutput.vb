@@ -179,9 +179,6 @@ Public Class ctrlOutput
     End Sub
 
     Private Sub ctrlOutput_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
-        Dim bVisible As Boolean = Me.Visible
-
-
     End Sub
 
     Private Sub btnFans_Click(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -20,7 +20,6 @@ Public Class ctrlPreheat
     End Sub
 
     Private Sub ctrlPreheat_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
-        Dim onOff As Boolean = Me.Visible
     End Sub
 
     Private Sub DisplayProjectData()

@@ -33,7 +33,6 @@ Public Class ctrlSchedule
     End Sub
 
     Private Sub ctrlSchedule_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
-        Dim fVisible As Boolean = Me.Visible
     End Sub
 
     ''' <summary>

@@ -192,7 +192,6 @@ Public Class ctrlUnitSelections
         gfChangesMade = False
         gfLoading = True
 
-        Dim loading As Boolean = True
         ' With this cleared first, DisplayProjectData always leaves the sensible box unchecked at
         ' load.
         gloChkSensible = False
@@ -213,8 +212,6 @@ Public Class ctrlUnitSelections
 
         DisplayProjectData()
 
-        loading = False
-
         Call SetAirProperties()
         gfFans = False
         gloCrystalMessage = True 'Used to limit the cassette pressure drop if the first message was canceled
@@ -229,7 +226,6 @@ Public Class ctrlUnitSelections
     End Sub
 
     Private Sub ctrlUnitSelections_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
-        Dim temp As Boolean = Me.Visible
     End Sub
     Private Sub btnListAllowableUnits_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnListAllowableUnits.Click
         ' Only blank boxes are rejected here. Method 3 checks just the pressure drop box, and
@@ -499,7 +495,6 @@ Public Class ctrlUnitSelections
     ''' GetRowCellValue elsewhere returns those raw values.
     ''' </summary>
     Private Sub gvwUnits_CustomColumnDisplayText(sender As Object, e As DevExpress.XtraGrid.Views.Base.CustomColumnDisplayTextEventArgs) Handles gvwUnits.CustomColumnDisplayText
-        Dim gv As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
         If e.RowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then 'InvalidRowHandle is -999997
             Select Case e.Column.Name
                 Case "colUnitNo"
