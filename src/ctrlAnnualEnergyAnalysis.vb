@@ -596,14 +596,12 @@ Public Class ctrlAnnualEnergyAnalysis
 
             m_row = dtEnergyAnalysis.Rows.Item(AXOutputs.mNumRows + 1)
             ' The hour totals already carry the days-per-week Factor: 1500.4 shows "1500".
-            Hours = AXOutputs.HRSTotC
-            m_row("Annual") = Hours.ToString("#")
+            m_row("Annual") = AXOutputs.HRSTotC.ToString("#")
             m_row("Ventilation") = (AXConversions.EnergyToDisplay(AXOutputs.VENTTotC) / 1000.0).ToString("#,###")
             m_row("Recovered") = (AXConversions.EnergyToDisplay(AXOutputs.RECTotC) / 1000.0).ToString("#,###")
             m_row("NetVent") = (AXConversions.EnergyToDisplay(AXOutputs.NETTotC) / 1000.0).ToString("#,###")
             m_row = dtEnergyAnalysis.Rows.Item(AXOutputs.mNumRows + 2)
-            Hours = AXOutputs.HRSTotH
-            m_row("Annual") = Hours.ToString("#")
+            m_row("Annual") = AXOutputs.HRSTotH.ToString("#")
             m_row("Ventilation") = (AXConversions.EnergyToDisplay(Math.Abs(AXOutputs.VENTTotH)) / 1000.0).ToString("#,###")
             m_row("Recovered") = (AXConversions.EnergyToDisplay(Math.Abs(AXOutputs.RECTotH)) / 1000.0).ToString("#,###")
             m_row("NetVent") = (AXConversions.EnergyToDisplay(Math.Abs(AXOutputs.NETTotH)) / 1000.0).ToString("#,###")
