@@ -125,29 +125,29 @@ Public Class OutputFunctions
 		For m As Integer = 0 To 11 ' LOOPS FOR THE 12 MONTHS
 			tmon = False
 			Select Case m + 1
-				Case 1 ' JAN
+				Case GlobalStatics.MonthNames.January
 					If dc.chkJanuary = False Then tmon = True
-				Case 2 ' FEB
+				Case GlobalStatics.MonthNames.February
 					If dc.chkFebruary = False Then tmon = True
-				Case 3 ' MAR
+				Case GlobalStatics.MonthNames.March
 					If dc.chkMarch = False Then tmon = True
-				Case 4 ' APR
+				Case GlobalStatics.MonthNames.April
 					If dc.chkApril = False Then tmon = True
-				Case 5 ' MAY
+				Case GlobalStatics.MonthNames.May
 					If dc.chkMay = False Then tmon = True
-				Case 6 ' JUN
+				Case GlobalStatics.MonthNames.June
 					If dc.chkJune = False Then tmon = True
-				Case 7 ' JUL
+				Case GlobalStatics.MonthNames.July
 					If dc.chkJuly = False Then tmon = True
-				Case 8 ' AUG
+				Case GlobalStatics.MonthNames.August
 					If dc.chkAugust = False Then tmon = True
-				Case 9 ' SEPT
+				Case GlobalStatics.MonthNames.September
 					If dc.chkSeptember = False Then tmon = True
-				Case 10 ' OCT
+				Case GlobalStatics.MonthNames.October
 					If dc.chkOctober = False Then tmon = True
-				Case 11 ' NOV
+				Case GlobalStatics.MonthNames.November
 					If dc.chkNovember = False Then tmon = True
-				Case 12 ' DEC
+				Case GlobalStatics.MonthNames.December
 					If dc.chkDecember = False Then tmon = True
 			End Select
 			If tmon = False Then ' MONTH IS TURNED ON

@@ -232,12 +232,12 @@ Public Class ctrlUnitSelections
         ' ListAll then tests it against the flows already in gTempUnit.
         If Not Me.grpSelectionMethod.EditValue Is Nothing Then
             Select Case CInt(Me.grpSelectionMethod.EditValue)
-                Case 1
+                Case TelbeNexGlobals.SelectionMethod.BasedOnAirflow
                     If Me.txtFAFlow.Text = "" Or Me.txtExhAF.Text = "" Then
                         MessageBox.Show("Please enter both Outside Air Flow and Exhaust Air Flow Values", "Values Required")
                         Exit Sub
                     End If
-                Case 2
+                Case TelbeNexGlobals.SelectionMethod.BasedOnEffectiveness
                     If Me.txtEffectiveness.Text = "" Then
                         MessageBox.Show("Please enter an Effectiveness Value", "Value Required")
                         Exit Sub
@@ -247,12 +247,12 @@ Public Class ctrlUnitSelections
                         MessageBox.Show("Please enter both Outside Air Flow and Exhaust Air Flow Values", "Values Required")
                         Exit Sub
                     End If
-                Case 3
+                Case TelbeNexGlobals.SelectionMethod.BasedOnPressureDrop
                     If Me.txtPressureDrop.Text = "" Then
                         MessageBox.Show("Please enter a Pressure Drop Value", "Value Required")
                         Exit Sub
                     End If
-                Case 4
+                Case TelbeNexGlobals.SelectionMethod.BasedOnPressureDropAndEffectiveness
                     If Me.txtPressureDrop.Text = "" Or Me.txtEffectiveness.Text = "" Then
                         MessageBox.Show("Please enter both Pressure Drop and Effectiveness values", "Values Required")
                         Exit Sub
@@ -292,7 +292,7 @@ Public Class ctrlUnitSelections
         ' Wheel types 0 and 2 are standard matrix (Purge False) and 1 and 3 are channel matrix
         ' (Purge True). A model must match both this flag and the wheel count.
         If gloMatrixSelection = True Then
-            If CInt(Me.grpPurge.EditValue) = 0 Or CInt(Me.grpPurge.EditValue) = 2 Then
+            If CInt(Me.grpPurge.EditValue) = PurgeMethod.StandardMatrix Or CInt(Me.grpPurge.EditValue) = PurgeMethod.TwoWheelStandardMatrix Then
                 matrix = False
             Else
                 matrix = True
@@ -302,12 +302,12 @@ Public Class ctrlUnitSelections
         ' When grpPurge is hidden it is never given a value. CInt of Nothing is 0, so factor stays
         ' 1.
         factor = 1 'Number of wheels
-        If CInt(Me.grpPurge.EditValue) = 3 Then
+        If CInt(Me.grpPurge.EditValue) = PurgeMethod.TwoWheelChannelMatrix Then
             factor = 2
         End If
 
 
-        If CInt(Me.grpPurge.EditValue) = 2 Then
+        If CInt(Me.grpPurge.EditValue) = PurgeMethod.TwoWheelStandardMatrix Then
             factor = 2
         End If
 
@@ -1614,7 +1614,7 @@ Public Class ctrlUnitSelections
 
         ' Only index 1 sets Purge here. For the other types gTempUnit.Purge keeps its value until
         ' a model is picked, because cboModels_SelectedIndexChanged assigns it from the model.
-        If CInt(Me.grpPurge.EditValue) = 1 Then
+        If CInt(Me.grpPurge.EditValue) = PurgeMethod.ChannelMatrix Then
             gTempUnit.Purge = True
         End If
         Call TextChange()
