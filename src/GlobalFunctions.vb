@@ -8,7 +8,7 @@ Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 Imports AIRXXML
 
 Public Class GlobalFunctions
-#Region "testing energy calculations for buggy"
+#Region "Rated effectiveness and pressure drop"
     Public Shared Function RatedEffectiveness(ByVal ModelID As Integer, ByRef SupplyFlow As Double, ByRef ExhaustFlow As Double) As Double
 
         Dim ERTRef As Double

@@ -3,7 +3,7 @@ Imports System.Threading
 
 ''' <summary>
 ''' The data-service jobs against the service's stand-in on this machine: Check for Update on the
-''' welcome screen (J4), and frmUpdate's manual (J8) and automatic (J9) data updates.
+''' welcome screen, and frmUpdate's manual and automatic data updates.
 ''' </summary>
 Public Class DataServiceTests
     Implements IClassFixture(Of StandIn)
