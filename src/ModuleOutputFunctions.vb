@@ -181,11 +181,6 @@ Public Class OutputFunctions
 						ElecUnits = dc.WinterElecCost
 					End If
 				Else
-					' NEW - DEMAND COSTS - ZERO SUMMER TOTALS
-					For I = 0 To N - 1
-						AXOutputs.MaxDemFac(m, I) = 0
-						AXOutputs.FanDemFac(m, I) = 0
-					Next
 					If dc.FuelIndex = 0 Then
 						EH = dc.HeatingEfficiency / 100
 						EC = 1000 * dc.CoolingEER
