@@ -181,10 +181,11 @@ Public Class ctrlDesignConditions
                 typeOfFrm.ShowDialog()
                 ' gfChangesMade is set whichever button closed the popup.
                 TelbeNexGlobals.gfChangesMade = True
-                ' If the popup closes without either flag, neither handler runs.
-                If ctr.cancelClicked Then
+                ' Closing the popup without OK counts as Cancel, which enables the button and the
+                ' radio item again.
+                If Not ctr.okClicked Then
                     PreheatCancel()
-                ElseIf ctr.okClicked Then
+                Else
                     PreheatOK(ctr)
                 End If
             Else

@@ -70,13 +70,17 @@ Public Class DesignConditionsTests
 
     ''' <summary>
     ''' Choosing preheat frost control estimates the frost threshold for humid indoor air (70 F, 60 F
-    ''' wet bulb) against the -4 F design and offers it in the popup; OK keeps it.
+    ''' wet bulb) against the -4 F design and offers it in the popup; OK keeps it. Closing the popup
+    ''' without OK leaves no frost control, with the choice and the button open again.
     ''' </summary>
     <Fact>
     Public Sub PreheatFrostControlOffersTheEstimatedThreshold()
         WithMainWindow(OpenMainWindow(), Sub(main)
             Dim dc As ctrlDesignConditions = Panel(Of ctrlDesignConditions)(main)
             dc.txtWbwini.Text = "60"
+            Answer(Sub() dc.grpFrostControl.SelectedIndex = 1)
+            Assert.Equal(0, dc.grpFrostControl.SelectedIndex)
+            Assert.True(dc.grpFrostControl.Properties.Items(0).Enabled AndAlso dc.btnFrost.Enabled)
             Dim offered As String() = Nothing
             Answer(Sub() dc.grpFrostControl.SelectedIndex = 1,
                    Sub(f)
