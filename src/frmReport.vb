@@ -5,12 +5,12 @@ Public Class frmReport
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
 
-        ' Fill lets the hosted panel follow this window when it is resized.
-        ControlToAdd.Dock = DockStyle.Fill
-
         Me.PanelControl1.Controls.Add(ControlToAdd)
         Me.Text = DirectCast(ControlToAdd, TelbeNexBaseForm).Title
         Me.ClientSize = ControlToAdd.Size
+        ' Fill, set once the window has the hosted panel's own size, lets the panel follow this
+        ' window when it is resized.
+        ControlToAdd.Dock = DockStyle.Fill
 
         ' Add any initialization after the InitializeComponent() call.
 
