@@ -27,9 +27,10 @@ Public Class ChannelSubs
 
     ''' <summary>
     ''' Works out leakage for gTempUnit and appends a separate copy of it to the project's unit
-    ''' list. An unrecognised fan setup exits before anything is calculated or added.
+    ''' list, or for ReCalc copies it into record curRow. An unrecognised fan setup exits before
+    ''' anything is calculated or added.
     ''' </summary>
-    Public Shared Sub ChannelLeak()
+    Public Shared Sub ChannelLeak(ByVal isNewUnit As Boolean, ByVal curRow As Integer)
 
 
         'Entry point for calculations
@@ -197,7 +198,7 @@ Public Class ChannelSubs
 
         '----------------------------------------------------------------------
 
-        Dim LeakTU As New TELBENEXData.clsUnit
+        Dim LeakTU As TELBENEXData.clsUnit = If(isNewUnit, New TELBENEXData.clsUnit, TelbeNexGlobals.gProjectData.TELBENEXGlobalPD.ModelArrayList(curRow))
 
         With TelbeNexGlobals.gTempUnit
             LeakTU.Cassette = .Cassette
@@ -244,7 +245,7 @@ Public Class ChannelSubs
 
         End With
 
-        TelbeNexGlobals.gProjectData.TELBENEXGlobalPD.ModelArrayList.Add(LeakTU)
+        If isNewUnit Then TelbeNexGlobals.gProjectData.TELBENEXGlobalPD.ModelArrayList.Add(LeakTU)
         TelbeNexGlobals.gfChangesMade = True
         TelbeNexGlobals.gfFans = False
 

@@ -525,9 +525,10 @@ Public Class ctrlUnitSelections
 
     ''' <summary>
     ''' Runs the leakage and material balance calculation for a standard matrix unit and stores the
-    ''' result as a new project record. gTempUnit.OEMmodel and gsLeakageModel must be set first.
+    ''' result as a new project record, or for ReCalc in record curRow. gTempUnit.OEMmodel and
+    ''' gsLeakageModel must be set first.
     ''' </summary>
-    Public Sub StandardLeak()
+    Public Sub StandardLeak(ByVal isNewUnit As Boolean, ByVal curRow As Integer)
 
         Dim lOEMModel As TELBENEXData.AIRXOEMModels.OEMModel
         lOEMModel = ModuleData.MyLoadedOEMModelsCollection.OEMModel(gTempUnit.OEMmodel, True)
@@ -731,10 +732,10 @@ Public Class ctrlUnitSelections
             DevExpress.XtraEditors.XtraMessageBox.Show(msg, title, MessageBoxButtons.OK, MessageBoxIcon.None)
         End If
 
-        ' The values go into a new clsUnit rather than gTempUnit itself, so later edits to
-        ' gTempUnit do not change the stored record. NewVersion is not assigned here, and
-        ' btnReCalc_Click refuses records whose NewVersion is False.
-        Dim tempUnit As New TELBENEXData.clsUnit
+        ' The values go into a new clsUnit, or for ReCalc into record curRow, rather than gTempUnit
+        ' itself, so later edits to gTempUnit do not change the stored record. NewVersion is not
+        ' assigned here, and btnReCalc_Click refuses records whose NewVersion is False.
+        Dim tempUnit As TELBENEXData.clsUnit = If(isNewUnit, New TELBENEXData.clsUnit, gProjectData.TELBENEXGlobalPD.ModelArrayList(curRow))
         With tempUnit
             With gTempUnit
                 tempUnit.Cassette = .Cassette
@@ -780,7 +781,7 @@ Public Class ctrlUnitSelections
             End With
 
 
-            gProjectData.TELBENEXGlobalPD.ModelArrayList.Add(tempUnit)
+            If isNewUnit Then gProjectData.TELBENEXGlobalPD.ModelArrayList.Add(tempUnit)
             gfChangesMade = True
         End With
 
@@ -1206,13 +1207,12 @@ Public Class ctrlUnitSelections
             gTempUnit.Sensible = chkSensible.Checked
 
             If gTempUnit.Purge = False Then
-                ' StandardLeak always appends a new record to ModelArrayList. It does not look at
-                ' isNewUnit or curRow.
-                Call StandardLeak()
+                ' StandardLeak appends a new record, or changes record curRow for ReCalc.
+                Call StandardLeak(isNewUnit, curRow)
 
             Else
 
-                ChannelSubs.ChannelLeak() 'channel matrix leakage calculation
+                ChannelSubs.ChannelLeak(isNewUnit, curRow) 'channel matrix leakage calculation
 
                 gfLoading = True
                 RefreshBinding()

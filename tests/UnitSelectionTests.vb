@@ -62,7 +62,7 @@ Public Class UnitSelectionTests
     ''' <summary>
     ''' With pressures input, Add opens the diagram: closed before Calculate it adds nothing, but the
     ''' pressures set as defaults open the next one; after Calculate it adds the unit; ReCalculate
-    ''' opens it on that unit and changes it in place.
+    ''' opens it on that unit and changes it in place, as it does without pressures input.
     ''' </summary>
     <Fact>
     Public Sub DiagramPopupAddsAndEditsAStandardUnit()
@@ -103,6 +103,12 @@ Public Class UnitSelectionTests
                    End Sub)
             Assert.Same(u, Assert.Single(Units))
             Assert.Equal(-0.3, u.ReturnPressure, 6)
+
+            gloPressuresInput = False
+            unitInfo.txtFAFlow.Text = "1200"
+            Answer(Sub() unitInfo.btnReCalc.PerformClick())
+            Assert.Same(u, Assert.Single(Units))
+            Assert.Equal(1200.0, u.FreshSupplyFlow)
         End Sub)
     End Sub
 
@@ -143,6 +149,7 @@ Public Class UnitSelectionTests
     ''' <summary>
     ''' Typing an angle stores it plus gdPAOffset and draws the purge line at that angle (sampled
     ''' on the picture, part way out from the centre); the stored unit keeps the angle itself.
+    ''' ReCalculate without pressures input changes that unit in place.
     ''' </summary>
     <Fact>
     Public Sub PurgePopupStoresAndDrawsTheTypedAngle()
@@ -173,6 +180,10 @@ Public Class UnitSelectionTests
             Dim u As TELBENEXData.clsUnit = Assert.Single(Units)
             Assert.True(u.Purge AndAlso u.EATR > 0)
             Assert.Equal(10, u.PurgeAngle, 6)
+
+            gloPressuresInput = False
+            Answer(Sub() unitInfo.btnReCalc.PerformClick())
+            Assert.Same(u, Assert.Single(Units))
         End Sub)
     End Sub
 
